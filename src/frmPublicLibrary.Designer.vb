@@ -1,0 +1,270 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmPublicLibrary
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPublicLibrary))
+		Me.TabControl1 = New System.Windows.Forms.TabControl()
+		Me.TabPage1 = New System.Windows.Forms.TabPage()
+		Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
+		Me.TabPage3 = New System.Windows.Forms.TabPage()
+		Me.WebBrowser3 = New System.Windows.Forms.WebBrowser()
+		Me.TabPage4 = New System.Windows.Forms.TabPage()
+		Me.WebBrowser4 = New System.Windows.Forms.WebBrowser()
+		Me.ForwardButton = New PinkieControls.ButtonXP()
+		Me.BackButton = New PinkieControls.ButtonXP()
+		Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
+		Me.ButtonPROPERTY = New PinkieControls.ButtonXP()
+		Me.ButtonSAVAS = New PinkieControls.ButtonXP()
+		Me.ButtonPRNTPREV = New PinkieControls.ButtonXP()
+		Me.ButtonPRINT = New PinkieControls.ButtonXP()
+		Me.TabControl1.SuspendLayout()
+		Me.TabPage1.SuspendLayout()
+		Me.TabPage3.SuspendLayout()
+		Me.TabPage4.SuspendLayout()
+		Me.SuspendLayout()
+		'
+		'TabControl1
+		'
+		Me.TabControl1.Controls.Add(Me.TabPage1)
+		Me.TabControl1.Controls.Add(Me.TabPage3)
+		Me.TabControl1.Controls.Add(Me.TabPage4)
+		Me.TabControl1.HotTrack = True
+		Me.TabControl1.Location = New System.Drawing.Point(-27, 56)
+		Me.TabControl1.Name = "TabControl1"
+		Me.TabControl1.SelectedIndex = 0
+		Me.TabControl1.Size = New System.Drawing.Size(823, 510)
+		Me.TabControl1.SizeMode = System.Windows.Forms.TabSizeMode.FillToRight
+		Me.TabControl1.TabIndex = 503
+		'
+		'TabPage1
+		'
+		Me.TabPage1.AutoScroll = True
+		Me.TabPage1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Me.TabPage1.Controls.Add(Me.WebBrowser1)
+		Me.TabPage1.Location = New System.Drawing.Point(4, 28)
+		Me.TabPage1.Name = "TabPage1"
+		Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
+		Me.TabPage1.Size = New System.Drawing.Size(815, 478)
+		Me.TabPage1.TabIndex = 0
+		Me.TabPage1.Text = "4shared"
+		Me.TabPage1.UseVisualStyleBackColor = True
+		'
+		'WebBrowser1
+		'
+		Me.WebBrowser1.Location = New System.Drawing.Point(0, 3)
+		Me.WebBrowser1.Margin = New System.Windows.Forms.Padding(6, 5, 6, 5)
+		Me.WebBrowser1.MinimumSize = New System.Drawing.Size(40, 34)
+		Me.WebBrowser1.Name = "WebBrowser1"
+		Me.WebBrowser1.Size = New System.Drawing.Size(770, 468)
+		Me.WebBrowser1.TabIndex = 6
+		'
+		'TabPage3
+		'
+		Me.TabPage3.Controls.Add(Me.WebBrowser3)
+		Me.TabPage3.Location = New System.Drawing.Point(4, 28)
+		Me.TabPage3.Name = "TabPage3"
+		Me.TabPage3.Size = New System.Drawing.Size(815, 478)
+		Me.TabPage3.TabIndex = 2
+		Me.TabPage3.Text = "كتب عربية"
+		Me.TabPage3.UseVisualStyleBackColor = True
+		'
+		'WebBrowser3
+		'
+		Me.WebBrowser3.Location = New System.Drawing.Point(7, 5)
+		Me.WebBrowser3.Margin = New System.Windows.Forms.Padding(6, 5, 6, 5)
+		Me.WebBrowser3.MinimumSize = New System.Drawing.Size(40, 34)
+		Me.WebBrowser3.Name = "WebBrowser3"
+		Me.WebBrowser3.Size = New System.Drawing.Size(770, 468)
+		Me.WebBrowser3.TabIndex = 7
+		'
+		'TabPage4
+		'
+		Me.TabPage4.Controls.Add(Me.WebBrowser4)
+		Me.TabPage4.Location = New System.Drawing.Point(4, 28)
+		Me.TabPage4.Name = "TabPage4"
+		Me.TabPage4.Size = New System.Drawing.Size(815, 478)
+		Me.TabPage4.TabIndex = 3
+		Me.TabPage4.Text = "فيديوهات عربية"
+		Me.TabPage4.UseVisualStyleBackColor = True
+		'
+		'WebBrowser4
+		'
+		Me.WebBrowser4.Location = New System.Drawing.Point(5, 5)
+		Me.WebBrowser4.Margin = New System.Windows.Forms.Padding(6, 5, 6, 5)
+		Me.WebBrowser4.MinimumSize = New System.Drawing.Size(40, 34)
+		Me.WebBrowser4.Name = "WebBrowser4"
+		Me.WebBrowser4.Size = New System.Drawing.Size(770, 468)
+		Me.WebBrowser4.TabIndex = 7
+		'
+		'ForwardButton
+		'
+		Me.ForwardButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+		Me.ForwardButton.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.ForwardButton.DefaultScheme = True
+		Me.ForwardButton.DialogResult = System.Windows.Forms.DialogResult.None
+		Me.ForwardButton.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+		Me.ForwardButton.Hint = ""
+		Me.ForwardButton.Location = New System.Drawing.Point(365, 3)
+		Me.ForwardButton.Name = "ForwardButton"
+		Me.ForwardButton.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+		Me.ForwardButton.Scheme = PinkieControls.ButtonXP.Schemes.Silver
+		Me.ForwardButton.Size = New System.Drawing.Size(85, 47)
+		Me.ForwardButton.TabIndex = 505
+		Me.ForwardButton.Text = "<"
+		'
+		'BackButton
+		'
+		Me.BackButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+		Me.BackButton.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.BackButton.DefaultScheme = True
+		Me.BackButton.DialogResult = System.Windows.Forms.DialogResult.None
+		Me.BackButton.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+		Me.BackButton.Hint = ""
+		Me.BackButton.Location = New System.Drawing.Point(288, 3)
+		Me.BackButton.Name = "BackButton"
+		Me.BackButton.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+		Me.BackButton.Scheme = PinkieControls.ButtonXP.Schemes.Silver
+		Me.BackButton.Size = New System.Drawing.Size(85, 47)
+		Me.BackButton.TabIndex = 504
+		Me.BackButton.Text = ">"
+		'
+		'ProgressBar1
+		'
+		Me.ProgressBar1.ForeColor = System.Drawing.Color.Lime
+		Me.ProgressBar1.Location = New System.Drawing.Point(3, 3)
+		Me.ProgressBar1.Name = "ProgressBar1"
+		Me.ProgressBar1.Size = New System.Drawing.Size(285, 47)
+		Me.ProgressBar1.TabIndex = 506
+		'
+		'ButtonPROPERTY
+		'
+		Me.ButtonPROPERTY.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+		Me.ButtonPROPERTY.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.ButtonPROPERTY.DefaultScheme = True
+		Me.ButtonPROPERTY.DialogResult = System.Windows.Forms.DialogResult.None
+		Me.ButtonPROPERTY.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+		Me.ButtonPROPERTY.Hint = ""
+		Me.ButtonPROPERTY.Location = New System.Drawing.Point(702, 3)
+		Me.ButtonPROPERTY.Name = "ButtonPROPERTY"
+		Me.ButtonPROPERTY.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+		Me.ButtonPROPERTY.Scheme = PinkieControls.ButtonXP.Schemes.Silver
+		Me.ButtonPROPERTY.Size = New System.Drawing.Size(85, 47)
+		Me.ButtonPROPERTY.TabIndex = 510
+		Me.ButtonPROPERTY.Text = "المفضلة"
+		'
+		'ButtonSAVAS
+		'
+		Me.ButtonSAVAS.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+		Me.ButtonSAVAS.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.ButtonSAVAS.DefaultScheme = True
+		Me.ButtonSAVAS.DialogResult = System.Windows.Forms.DialogResult.None
+		Me.ButtonSAVAS.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+		Me.ButtonSAVAS.Hint = ""
+		Me.ButtonSAVAS.Location = New System.Drawing.Point(446, 3)
+		Me.ButtonSAVAS.Name = "ButtonSAVAS"
+		Me.ButtonSAVAS.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+		Me.ButtonSAVAS.Scheme = PinkieControls.ButtonXP.Schemes.Silver
+		Me.ButtonSAVAS.Size = New System.Drawing.Size(85, 47)
+		Me.ButtonSAVAS.TabIndex = 507
+		Me.ButtonSAVAS.Text = "حفظ بأسم"
+		'
+		'ButtonPRNTPREV
+		'
+		Me.ButtonPRNTPREV.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+		Me.ButtonPRNTPREV.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.ButtonPRNTPREV.DefaultScheme = True
+		Me.ButtonPRNTPREV.DialogResult = System.Windows.Forms.DialogResult.None
+		Me.ButtonPRNTPREV.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+		Me.ButtonPRNTPREV.Hint = ""
+		Me.ButtonPRNTPREV.Location = New System.Drawing.Point(527, 3)
+		Me.ButtonPRNTPREV.Name = "ButtonPRNTPREV"
+		Me.ButtonPRNTPREV.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+		Me.ButtonPRNTPREV.Scheme = PinkieControls.ButtonXP.Schemes.Silver
+		Me.ButtonPRNTPREV.Size = New System.Drawing.Size(98, 47)
+		Me.ButtonPRNTPREV.TabIndex = 508
+		Me.ButtonPRNTPREV.Text = "معاينة طباعة"
+		'
+		'ButtonPRINT
+		'
+		Me.ButtonPRINT.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+		Me.ButtonPRINT.Cursor = System.Windows.Forms.Cursors.Hand
+		Me.ButtonPRINT.DefaultScheme = True
+		Me.ButtonPRINT.DialogResult = System.Windows.Forms.DialogResult.None
+		Me.ButtonPRINT.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+		Me.ButtonPRINT.Hint = ""
+		Me.ButtonPRINT.Location = New System.Drawing.Point(621, 3)
+		Me.ButtonPRINT.Name = "ButtonPRINT"
+		Me.ButtonPRINT.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+		Me.ButtonPRINT.Scheme = PinkieControls.ButtonXP.Schemes.Silver
+		Me.ButtonPRINT.Size = New System.Drawing.Size(85, 47)
+		Me.ButtonPRINT.TabIndex = 509
+		Me.ButtonPRINT.Text = "طباعة"
+		'
+		'frmPublicLibrary
+		'
+		Me.AutoScaleDimensions = New System.Drawing.SizeF(10.0!, 19.0!)
+		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+		Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+		Me.ClientSize = New System.Drawing.Size(800, 578)
+		Me.Controls.Add(Me.TabControl1)
+		Me.Controls.Add(Me.ForwardButton)
+		Me.Controls.Add(Me.BackButton)
+		Me.Controls.Add(Me.ProgressBar1)
+		Me.Controls.Add(Me.ButtonPROPERTY)
+		Me.Controls.Add(Me.ButtonSAVAS)
+		Me.Controls.Add(Me.ButtonPRNTPREV)
+		Me.Controls.Add(Me.ButtonPRINT)
+		Me.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.ForeColor = System.Drawing.Color.White
+		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+		Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+		Me.KeyPreview = True
+		Me.Margin = New System.Windows.Forms.Padding(5, 4, 5, 4)
+		Me.MaximizeBox = False
+		Me.Name = "frmPublicLibrary"
+		Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+		Me.RightToLeftLayout = True
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+		Me.Text = "المكتبة الشاملة"
+		Me.TabControl1.ResumeLayout(False)
+		Me.TabPage1.ResumeLayout(False)
+		Me.TabPage3.ResumeLayout(False)
+		Me.TabPage4.ResumeLayout(False)
+		Me.ResumeLayout(False)
+
+	End Sub
+	Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+	Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+	Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+	Friend WithEvents ForwardButton As PinkieControls.ButtonXP
+	Friend WithEvents BackButton As PinkieControls.ButtonXP
+	Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents ButtonPROPERTY As PinkieControls.ButtonXP
+    Friend WithEvents ButtonSAVAS As PinkieControls.ButtonXP
+    Friend WithEvents ButtonPRNTPREV As PinkieControls.ButtonXP
+	Friend WithEvents ButtonPRINT As PinkieControls.ButtonXP
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents WebBrowser3 As System.Windows.Forms.WebBrowser
+	Friend WithEvents WebBrowser4 As System.Windows.Forms.WebBrowser
+End Class
