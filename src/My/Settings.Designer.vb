@@ -43,6 +43,30 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property Demo() As Boolean
+            Get
+                Return CType(Me("Demo"),Boolean)
+            End Get
+            Set
+                Me("Demo") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("2000-01-01")>  _
+        Public Property MyDate() As Date
+            Get
+                Return CType(Me("MyDate"),Date)
+            End Get
+            Set
+                Me("MyDate") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
