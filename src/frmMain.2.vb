@@ -285,10 +285,7 @@ Partial Public Class frmMAIN
 
     End Sub
 
-    ''' <summary>
-    ''' This handler has no Handles clause. It is reached only through F7 and CMENU11.
-    ''' </summary>
-    Private Sub MENU3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MENU3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU3.Click
         On Error Resume Next
         Dim frm As frmMyCosts
         frm = New frmMyCosts
