@@ -103,7 +103,6 @@ Partial Public Class frmMAIN
     Private Sub MENU18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU18.Click
         On Error Resume Next
         NotifyIcon1.Visible = False
-        Me.Hide()
         frmLOGIN.Show()
         Me.Dispose()
     End Sub

@@ -77,4 +77,110 @@ Public Class MainWindowTests
         Assert.False(again.mnutransaction.Visible Or again.MNUCERTICATE.Visible)
         Drop(again)
     End Sub
+    <Fact>
+    Public Sub ToolbarAndNewsBarTogglesPersist()
+        mykey.SetValue("TBAR", "NO")
+        mykey.SetValue("TNEWS", "NO")
+        Dim main As frmMAIN = ShownMain()
+        Assert.False(main.ToolStrip1.Visible Or main.Panel1.Visible)
+        Invoke(main, "MNUTOOLBARVIEW_Click")
+        main.TBUTTON5.PerformClick()
+        Assert.True(main.ToolStrip1.Visible And main.MNUTOOLBARVIEW.Checked And main.Panel1.Visible And main.MNUNEWSBARVIEW.Checked)
+        Assert.Equal("YES", mykey.GetValue("TBAR"))
+        Assert.Equal("YES", mykey.GetValue("TNEWS"))
+        Drop(main)
+        Dim again As frmMAIN = ShownMain()
+        Assert.True(again.ToolStrip1.Visible And again.Panel1.Visible)
+        Invoke(again, "MNUNEWSBARVIEW_Click")
+        Assert.False(again.Panel1.Visible Or again.MNUNEWSBARVIEW.Checked)
+        Assert.Equal("NO", mykey.GetValue("TNEWS"))
+        Drop(again)
+    End Sub
+
+    <Fact>
+    Public Sub LockThenLoginAgainGivesTheMenusOfTheUserWhoLogsIn()
+        M1 = True : M2 = False : M3 = False : M4 = True : M5 = False : M6 = True : M7 = False : M8 = False
+        Dim main As frmMAIN = ShownMain()
+        Assert.False(main.MAIN2.Enabled)
+        Invoke(main, "MENU17_Click")
+        Assert.False(main.MAIN1.Enabled)
+        Assert.True(main.MENU18.Enabled)
+        ClosingMessageBoxes(Sub() Invoke(main, "MENU18_Click"))
+        Assert.True(main.IsDisposed)
+        mykey.SetValue("PROBE", "1")
+        Dim login As frmLOGIN = OpenForm(Of frmLOGIN)()
+        Assert.True(login.Visible)
+
+        ' The trial user logs in (the second click of the trial link, within its 10 days).
+        Global.Mohaseb.My.MySettings.Default.Demo = True
+        Global.Mohaseb.My.MySettings.Default.MyDate = Now.Date
+        Dim seen As frmMAIN = Nothing
+        Dim menus As Boolean() = Nothing
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               seen = OpenForm(Of frmMAIN)()
+                               If seen Is Nothing OrElse Not seen.Visible Then Exit Sub
+                               t.Stop()
+                               menus = {seen.MAIN1.Enabled, seen.MAIN2.Enabled, seen.MAIN7.Enabled, seen.MENU17.Enabled, seen.MENU18.Enabled}
+                               seen.Dispose()
+                           End Sub
+        t.Start()
+        Invoke(login, "LinkLabel1_Click")
+        Assert.Equal(New Boolean() {True, True, True, True, False}, menus)
+        mykey.SetValue("TBAR", "NO")
+        login.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub StatusBarShowsTimeDatesAndUser()
+        USERNAME = "ahmed"
+        Dim main As New frmMAIN
+        Invoke(main, "Timer1_Tick")
+        Dim h As New Globalization.HijriCalendar
+        Assert.Equal(Format(Now, "dd-MM-yyyy"), main.TSL5.Text)
+        Assert.Equal(h.GetYear(Now).ToString, main.TSL6.Text.Split("-"c)(2))
+        Assert.Equal("ahmed", main.TSL7.Text)
+        Assert.Equal(2, main.TSL1.Text.Length)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ThePlayingSongStartsAgainWhenItEnds()
+        mykey.SetValue("PLAY", "YES")
+        mykey.SetValue("SONG", "/tmp/song.mp3")
+        Dim main As frmMAIN = ShownMain()
+        mykey.SetValue("PLAY", "NO")
+        Assert.True(main.Timer4.Enabled)
+        main.AxWindowsMediaPlayer1.Ctlcontrols.stop()
+        Invoke(main, "Timer4_Tick")
+        Assert.Equal(3, main.AxWindowsMediaPlayer1.playState)
+        Drop(main)
+    End Sub
+
+    <Fact>
+    Public Sub DownloadSavesTheFileAtTheAddress()
+        Dim listener As New Net.HttpListener
+        listener.Prefixes.Add("http://127.0.0.1:18437/")
+        listener.Start()
+        Dim server As New Threading.Thread(Sub()
+                                               Dim ctx As Net.HttpListenerContext = listener.GetContext()
+                                               Dim body As Byte() = Text.Encoding.UTF8.GetBytes("محتوى الملف")
+                                               ctx.Response.OutputStream.Write(body, 0, body.Length)
+                                               ctx.Response.Close()
+                                           End Sub)
+        server.Start()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath, "mohaseb-download.txt")
+        IO.File.Delete(file)
+        Dim main As New frmMAIN
+        Invoke(main, "MNUDOWNLOAD_Click")
+        Dim frm As frmDownload = OpenForm(Of frmDownload)()
+        frm.TextBox1.Text = "http://127.0.0.1:18437/a.txt"
+        frm.TextBox2.Text = file
+        Dim texts As List(Of String) = ClosingMessageBoxes(Sub() frm.ButtonDOWNLOAD.PerformClick())
+        listener.Stop()
+        Assert.Equal("محتوى الملف", IO.File.ReadAllText(file))
+        Assert.Contains("تم تحميل الملف", texts)
+        frm.Dispose()
+        main.Dispose()
+    End Sub
 End Class
