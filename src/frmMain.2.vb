@@ -38,7 +38,8 @@ Partial Public Class frmMAIN
         NotifyIcon1.Visible = False
         mykey.Close()
         ' Exits the whole application, not just this form, so every other open screen closes with
-        ' it.
+        ' it. Application.Exit closes this form again, so this handler must not run twice.
+        RemoveHandler Me.FormClosing, AddressOf frmMY10_FormClosing
         Application.Exit()
     End Sub
 
