@@ -66,4 +66,70 @@ Public Class LoginTests
         Assert.True(enabled)
         Assert.True(Module1.BUTTONPRINT)
     End Sub
+
+    ' The 10-day check ends the program (End), so it runs in a program of its own, driven on the display.
+    <Fact>
+    Public Sub TrialPastTenDaysEndsTheProgram()
+        Dim home As String = IO.Path.Combine(IO.Path.GetTempPath(), "mohaseb-trial-" & Guid.NewGuid.ToString("N"))
+        Dim first As Process = StartProgram(home)
+        ClickTrialLink(first)
+        Dim config As String = Nothing
+        For i As Integer = 1 To 60
+            config = IO.Directory.GetFiles(home, "user.config", IO.SearchOption.AllDirectories).FirstOrDefault()
+            If config IsNot Nothing Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        first.Kill()
+        first.WaitForExit()
+        Assert.NotNull(config)
+        IO.File.WriteAllText(config, IO.File.ReadAllText(config).Replace(Format(Date.Today, "yyyy-MM-dd"), Format(Date.Today.AddDays(-11), "yyyy-MM-dd")))
+
+        Dim second As Process = StartProgram(home)
+        ClickTrialLink(second)
+        For i As Integer = 1 To 60
+            If second.HasExited Then Exit For
+            Shell("xdotool search --name '^OK$' key Return")
+            Threading.Thread.Sleep(500)
+        Next
+        Dim ended As Boolean = second.HasExited
+        If Not ended Then second.Kill()
+        Assert.True(ended)
+        Assert.DoesNotContain("نسخة تجريبية""", Shell("xwininfo -root -tree"))
+    End Sub
+
+    Private Shared Function StartProgram(ByVal home As String) As Process
+        Dim info As New ProcessStartInfo("mono", """" & GetType(frmLOGIN).Assembly.Location & """")
+        info.UseShellExecute = False
+        info.EnvironmentVariables("HOME") = home
+        Return Process.Start(info)
+    End Function
+
+    Private Shared Function Shell(ByVal command As String) As String
+        Dim info As New ProcessStartInfo("bash", "-c """ & command & " 2>/dev/null""")
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        Using p As Process = Process.Start(info)
+            Dim text As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return text
+        End Using
+    End Function
+
+    ' Waits for the login window, answers the start-up messages, and clicks the trial link once.
+    Private Shared Sub ClickTrialLink(ByVal program As Process)
+        For i As Integer = 1 To 120
+            Shell("xdotool search --name '^OK$' key Return")
+            Dim line As String = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)}).FirstOrDefault(Function(l) l.Contains("""تشغيل نسخة تجريبية"))
+            If line IsNot Nothing AndAlso Shell("xdotool search --name '^OK$'").Trim = "" Then
+                Dim m = Text.RegularExpressions.Regex.Match(line, "(\d+)x(\d+)\+-?\d+\+-?\d+ +\+(-?\d+)\+(-?\d+)")
+                Dim x As Integer = CInt(m.Groups(3).Value) + CInt(m.Groups(1).Value) \ 2
+                Dim y As Integer = CInt(m.Groups(4).Value) + CInt(m.Groups(2).Value) \ 2
+                Threading.Thread.Sleep(1000)
+                Shell("xdotool mousemove " & x & " " & y & " click 1")
+                Return
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Throw New TimeoutException("the login window did not appear")
+    End Sub
 End Class
