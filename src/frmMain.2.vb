@@ -20,7 +20,7 @@ Imports System.Web.Mail
 Partial Public Class frmMAIN
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents BS As BindingSource
+    Private WithEvents BS As New BindingSource
 
     Private Sub frmMY10_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next

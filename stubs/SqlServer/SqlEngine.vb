@@ -143,7 +143,7 @@ Public Class SqlEngine
         SyncLock gate
             Dim conn As SqliteConnection = Nothing
             Try
-                If Regex.IsMatch(sql, "^\s*CREATE\s+PROC", Opts) Then
+                If Regex.IsMatch(sql, "^(\s*--[^\n]*\n)*\s*CREATE\s+PROC", Opts) Then
                     Run(st, conn, sql.Trim, prms, results)
                 Else
                     For Each s As String In Split(sql)
@@ -354,17 +354,18 @@ Public Class SqlEngine
             If mn.Success Then RenameDb(db, Unquote(mn.Groups(1).Value))
             Return
         End If
-        m = Regex.Match(s, "^BACKUP\s+DATABASE\s+" & NamePat & "\s+TO\s+DISK\s*=\s*N?'((?:[^']|'')*)'", Opts)
+        m = Regex.Match(s, "^BACKUP\s+DATABASE\s+" & NamePat & "\s+TO\s+DISK\s*=\s*(N?'(?:[^']|'')*'|@\w+)", Opts)
         If m.Success Then
             Dim row = NeedDb(Unquote(m.Groups(1).Value))
-            File.Copy(CStr(row(4)), Phys(m.Groups(2).Value.Replace("''", "'")), True)
+            File.Copy(CStr(row(4)), Phys(CStr(ParseArgs(m.Groups(2).Value, prms)(0))), True)
             Return
         End If
-        m = Regex.Match(s, "^RESTORE\s+DATABASE\s+" & NamePat & "\s+FROM\s+DISK\s*=\s*N?'((?:[^']|'')*)'", Opts)
+        m = Regex.Match(s, "^RESTORE\s+DATABASE\s+" & NamePat & "\s+FROM\s+DISK\s*=\s*(N?'(?:[^']|'')*'|@\w+)", Opts)
         If m.Success Then
             Dim db As String = Unquote(m.Groups(1).Value)
-            Dim src As String = Phys(m.Groups(2).Value.Replace("''", "'"))
-            If Not File.Exists(src) Then Throw New SqlError(3201, "Cannot open backup device '" & m.Groups(2).Value & "'. Operating system error 2(The system cannot find the file specified.).")
+            Dim disk As String = CStr(ParseArgs(m.Groups(2).Value, prms)(0))
+            Dim src As String = Phys(disk)
+            If Not File.Exists(src) Then Throw New SqlError(3201, "Cannot open backup device '" & disk & "'. Operating system error 2(The system cannot find the file specified.).")
             Dim row = CatRow(db)
             If row Is Nothing Then
                 Dim f As String = Path.Combine(DataDir, db & "_Data.mdf")
