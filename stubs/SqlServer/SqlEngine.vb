@@ -130,7 +130,7 @@ Public Class SqlEngine
         Dim setup As String = "ATTACH DATABASE '" & catalogFile.Replace("'", "''") & "' AS syscat;" &
             "CREATE TEMP VIEW information_schema_tables AS SELECT '" & db & "' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, CASE type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE FROM main.sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%';" &
             "CREATE TEMP VIEW information_schema_views AS SELECT '" & db & "' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, sql AS VIEW_DEFINITION, 'NONE' AS CHECK_OPTION, 'NO' AS IS_UPDATABLE FROM main.sqlite_master WHERE type = 'view';" &
-            "CREATE TEMP VIEW information_schema_columns AS SELECT '" & db & "' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.dflt_value AS COLUMN_DEFAULT, CASE p.""notnull"" WHEN 0 THEN 'YES' ELSE 'NO' END AS IS_NULLABLE, lower(trim(substr(p.type, 1, instr(p.type || '(', '(') - 1))) AS DATA_TYPE FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view') AND m.name NOT LIKE 'sqlite_%' ORDER BY m.name, p.cid;"
+            "CREATE TEMP VIEW information_schema_columns AS SELECT '" & db & "' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.dflt_value AS COLUMN_DEFAULT, CASE p.""notnull"" WHEN 0 THEN 'YES' ELSE 'NO' END AS IS_NULLABLE, replace(lower(trim(substr(p.type, 1, instr(p.type || '(', '(') - 1))), 'integer', 'int') AS DATA_TYPE FROM main.sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view') AND m.name NOT LIKE 'sqlite_%' ORDER BY m.name, p.cid;"
         Using cmd As New SqliteCommand(setup, c)
             cmd.ExecuteNonQuery()
         End Using
@@ -791,6 +791,11 @@ Public Class SqlEngine
                 Else
                     m = Regex.Match(rest, "^ADD\s+" & NamePat & "\s+(.+?)\s*(NOT\s+NULL|NULL)?\s*$", Opts)
                     If Not m.Success Then Return False
+                    If m.Groups(3).Value.ToUpperInvariant.StartsWith("NOT") Then
+                        Using cmd As New SqliteCommand("SELECT count(*) FROM " & Q(table), c)
+                            If CLng(cmd.ExecuteScalar()) > 0 Then Throw New SqlError(4901, "ALTER TABLE only allows columns to be added that can contain nulls, or have a DEFAULT definition specified, or the column being added is an identity or timestamp column, or alternatively if none of the previous conditions are satisfied the table must be empty to allow addition of this column. Column '" & Unquote(m.Groups(1).Value) & "' cannot be added to non-empty table '" & table & "' because it does not satisfy these conditions.")
+                        End Using
+                    End If
                     If find(Unquote(m.Groups(1).Value)) >= 0 Then Throw New SqlError(2705, "Column names in each table must be unique. Column name '" & Unquote(m.Groups(1).Value) & "' in table '" & table & "' is specified more than once.")
                     cols.Add(New String() {Unquote(m.Groups(1).Value), Translate(m.Groups(2).Value.Trim), If(m.Groups(3).Value.ToUpperInvariant.StartsWith("NOT"), "1", "0"), "0"})
                 End If

@@ -121,6 +121,31 @@ Public Class SqlJobsTests
     End Sub
 
     <Fact>
+    Public Sub EditingAUserChangesItWithoutAddingADuplicate()
+        NewProgramDatabase()
+        Dim users As New frmUSERS
+        users.Show()
+        users.TEXTBOX3.Text = "new"
+        users.TEXTBOX4.Text = "new"
+        WithWindows(Sub() Invoke(users, "EDITBUTTON_Click"))
+        users.Close()
+        Dim rows = Module1.ds.Tables("USERS").Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal("new", rows(0)("USR3"))
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAUserRemovesItsRow()
+        NewProgramDatabase()
+        Dim users As New frmUSERS
+        users.Show()
+        Assert.Equal("1", users.TEXTBOX1.Text)
+        WithWindows(Sub() Invoke(users, "DELETEBUTTON_Click"), Sub(f) f.DialogResult = DialogResult.Yes)
+        users.Close()
+        Assert.Equal(0, Module1.ds.Tables("USERS").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub NewsBarShowsTheCompanyRows()
         Dim name As String = NewProgramDatabase()
         ExecuteSql(name, "INSERT INTO COMPANY (CMP1, CMP2, CMP3, CMP4, CMP5, CMP6) VALUES (1, N'شركة', N'b', N'c', N'd', N'e')")
