@@ -20,7 +20,7 @@ Imports System.Web.Mail
 Partial Public Class frmMAIN
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents BS As BindingSource
+    Private WithEvents BS As New BindingSource
 
     Private Sub frmMY10_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
@@ -38,7 +38,8 @@ Partial Public Class frmMAIN
         NotifyIcon1.Visible = False
         mykey.Close()
         ' Exits the whole application, not just this form, so every other open screen closes with
-        ' it.
+        ' it. Application.Exit closes this form again, so this handler must not run twice.
+        RemoveHandler Me.FormClosing, AddressOf frmMY10_FormClosing
         Application.Exit()
     End Sub
 

@@ -1,9 +1,9 @@
 Imports System.Reflection
 
-' The login screen's trial path and the settings it saves.
+' The login screen: what it saves for the next start, and the trial way in.
 Public Class LoginTests
 
-    Private Shared Sub Invoke(ByVal target As Object, ByVal name As String)
+    Private Shared Sub Click(ByVal target As Object, ByVal name As String)
         target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, New Object() {target, EventArgs.Empty})
     End Sub
 
@@ -13,12 +13,123 @@ Public Class LoginTests
         login.COMBO1.Text = "MOHASEBTEST"
         login.Label3.Text = "/tmp/mohaseb-test.mdb"
         login.GetType().GetMethod("REGDATAIN_REGISTERY", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(login, Nothing)
-        Module1.MYDATABASE1 = "" : Module1.MYDATABASE2 = "" : Module1.constring = ""
+        Module1.MYDATABASE1 = "" : Module1.MYDATABASE2 = "" : Module1.constring = "" : RSSModule.constring6 = ""
         Module1.LoadMyDatabase()
         Assert.Equal("MOHASEBTEST", Module1.MYDATABASE1)
         Assert.Equal("/tmp/mohaseb-test.mdb", Module1.MYDATABASE2)
         Assert.Contains("Initial Catalog=MOHASEBTEST;", Module1.constring)
         Assert.Equal(Module1.constring, Module1.SqlConnection1.ConnectionString)
         Assert.Equal("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=/tmp/mohaseb-test.mdb", RSSModule.constring6)
+    End Sub
+
+    <Fact>
+    Public Sub TrialLinkFirstRecordsTheStartThenOpensTheMainWindowWithAllMenus()
+        Dim err As Exception = Nothing
+        Dim th As New Threading.Thread(Sub()
+                                           Try
+                                               TrialBody()
+                                           Catch ex As Exception
+                                               err = ex
+                                           End Try
+                                       End Sub, 64 * 1024 * 1024)
+        th.SetApartmentState(Threading.ApartmentState.STA)
+        th.Start()
+        th.Join()
+        If err IsNot Nothing Then Throw err
+    End Sub
+
+    Private Sub TrialBody()
+        Global.Mohaseb.My.MySettings.Default.Demo = False
+        Module1.M1 = False : Module1.M8 = False : Module1.BUTTONPRINT = False
+        Dim login As New frmLOGIN
+        Click(login, "LinkLabel1_Click")
+        Assert.True(Global.Mohaseb.My.MySettings.Default.Demo)
+        Assert.Equal(Date.Today, Global.Mohaseb.My.MySettings.Default.MyDate)
+        Assert.Empty(Application.OpenForms.OfType(Of frmMAIN)())
+
+        Dim seen As frmMAIN = Nothing
+        Dim enabled As Boolean
+        Dim t As New Timer With {.Interval = 500}
+        AddHandler t.Tick, Sub()
+                               seen = Application.OpenForms.OfType(Of frmMAIN)().FirstOrDefault()
+                               If seen Is Nothing OrElse Not seen.Visible Then Return
+                               t.Stop()
+                               enabled = seen.MAIN1.Enabled And seen.MAIN2.Enabled And seen.MAIN3.Enabled And seen.MAIN4.Enabled And seen.MMAIN5.Enabled And seen.MAINSQL.Enabled And seen.MAIN7.Enabled And seen.ToolStripMenuItem10.Enabled
+                               seen.Hide()
+                           End Sub
+        t.Start()
+        Click(login, "LinkLabel1_Click")
+        ' Closing the main window closed the settings key; later tests need it open.
+        Module1.mykey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("software \ CUSTOMS \ CUSTOMERS")
+        Assert.NotNull(seen)
+        Assert.EndsWith("نسخة تجريبية", seen.Text)
+        Assert.True(enabled)
+        Assert.True(Module1.BUTTONPRINT)
+    End Sub
+
+    ' The 10-day check ends the program (End), so it runs in a program of its own, driven on the display.
+    <Fact>
+    Public Sub TrialPastTenDaysEndsTheProgram()
+        Dim home As String = IO.Path.Combine(IO.Path.GetTempPath(), "mohaseb-trial-" & Guid.NewGuid.ToString("N"))
+        Dim first As Process = StartProgram(home)
+        ClickTrialLink(first)
+        Dim config As String = Nothing
+        For i As Integer = 1 To 60
+            config = IO.Directory.GetFiles(home, "user.config", IO.SearchOption.AllDirectories).FirstOrDefault()
+            If config IsNot Nothing Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        first.Kill()
+        first.WaitForExit()
+        Assert.NotNull(config)
+        IO.File.WriteAllText(config, IO.File.ReadAllText(config).Replace(Format(Date.Today, "yyyy-MM-dd"), Format(Date.Today.AddDays(-11), "yyyy-MM-dd")))
+
+        Dim second As Process = StartProgram(home)
+        ClickTrialLink(second)
+        For i As Integer = 1 To 60
+            If second.HasExited Then Exit For
+            Shell("xdotool search --name '^OK$' key Return")
+            Threading.Thread.Sleep(500)
+        Next
+        Dim ended As Boolean = second.HasExited
+        If Not ended Then second.Kill()
+        Assert.True(ended)
+        Assert.DoesNotContain("نسخة تجريبية""", Shell("xwininfo -root -tree"))
+    End Sub
+
+    Private Shared Function StartProgram(ByVal home As String) As Process
+        Dim info As New ProcessStartInfo("mono", """" & GetType(frmLOGIN).Assembly.Location & """")
+        info.UseShellExecute = False
+        info.EnvironmentVariables("HOME") = home
+        Return Process.Start(info)
+    End Function
+
+    Private Shared Function Shell(ByVal command As String) As String
+        Dim info As New ProcessStartInfo("bash", "-c """ & command & " 2>/dev/null""")
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        Using p As Process = Process.Start(info)
+            Dim text As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return text
+        End Using
+    End Function
+
+    ' Waits for the login window, answers the start-up messages, and clicks the trial link once.
+    Private Shared Sub ClickTrialLink(ByVal program As Process)
+        For i As Integer = 1 To 120
+            Shell("xdotool search --name '^OK$' key Return")
+            Dim line As String = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)}).FirstOrDefault(Function(l) l.Contains("""تشغيل نسخة تجريبية"))
+            If line IsNot Nothing AndAlso Shell("xdotool search --name '^OK$'").Trim = "" Then
+                Dim m = Text.RegularExpressions.Regex.Match(line, "(\d+)x(\d+)\+-?\d+\+-?\d+ +\+(-?\d+)\+(-?\d+)")
+                Dim x As Integer = CInt(m.Groups(3).Value) + CInt(m.Groups(1).Value) \ 2
+                Dim y As Integer = CInt(m.Groups(4).Value) + CInt(m.Groups(2).Value) \ 2
+                Threading.Thread.Sleep(1000)
+                Shell("xdotool mousemove " & x & " " & y & " click 1")
+                Return
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Throw New TimeoutException("the login window did not appear")
     End Sub
 End Class
