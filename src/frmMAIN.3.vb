@@ -291,4 +291,36 @@ Partial Public Class frmMAIN
         frm.Show()
     End Sub
 
+#Region "Access databases, code library and news ticker"
+    Private Sub MNUNEWFACCESS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUNEWFACCESS.Click
+        On Error Resume Next
+        Dim frm As New frmNewFileAccess
+        frm.Show()
+    End Sub
+
+    Private Sub MNUCREATEDBACCESS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUCREATEDBACCESS.Click
+        On Error Resume Next
+        Dim frm As New frmCreateDatabaseAccess
+        frm.Show()
+    End Sub
+
+    Private Sub MNUPRESSTUREDATABASEACCESS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUPRESSTUREDATABASEACCESS.Click
+        On Error Resume Next
+        Dim frm As New frmBackupAccess
+        frm.Show()
+    End Sub
+
+    Private Sub MNUVODE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUVODE.Click
+        On Error Resume Next
+        Dim frm As New frmLibraryCode
+        frm.Show()
+    End Sub
+
+    Private Sub MNURSS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNURSS.Click, CMENU14.Click
+        On Error Resume Next
+        Dim frm As New Form1
+        frm.Show()
+    End Sub
+#End Region
+
 End Class
