@@ -25,12 +25,6 @@ Partial Public Class frmMAIN
         mykey.SetValue("TNEWS", IIf(Panel1.Visible, "YES", "NO"))
     End Sub
 
-    Private Sub CMENU14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMENU14.Click
-        On Error Resume Next
-        Dim frm As New Form1
-        frm.Show()
-    End Sub
-
     Private Sub TBUTTON9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBUTTON9.Click
         On Error Resume Next
         AxWindowsMediaPlayer1.Visible = Not AxWindowsMediaPlayer1.Visible
@@ -97,14 +91,51 @@ Partial Public Class frmMAIN
     End Sub
 
     ''' <summary>
-    ''' The way back after MENU17: this window goes and the login screen comes back; the user who
-    ''' logs in there gets a new main window with his own menus.
+    ''' The way back after MENU17: a user logs in again (name and password as on the login screen)
+    ''' and the menus follow his permissions, as frmLOGIN reads them and Load applies them.
     ''' </summary>
     Private Sub MENU18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU18.Click
         On Error Resume Next
-        NotifyIcon1.Visible = False
-        frmLOGIN.Show()
-        Me.Dispose()
+        Dim user As String = Trim(InputBox("اسم المستخدم", MENU18.Text))
+        Dim pass As String = Trim(InputBox("كلمة السر", MENU18.Text))
+        ds.Clear()
+        SqlConnection1.ConnectionString = constring
+        SqlDataAdapter1 = New SqlClient.SqlDataAdapter("select * from USERS where USR2=@USR2 and USR3=@USR3", SqlConnection1)
+        SqlDataAdapter1.SelectCommand.Parameters.AddWithValue("@USR2", user)
+        SqlDataAdapter1.SelectCommand.Parameters.AddWithValue("@USR3", pass)
+        SqlDataAdapter1.Fill(ds, "USERS")
+        SqlDataAdapter1.Dispose()
+        If ds.Tables("USERS").Rows.Count = 0 Then
+            MessageBox.Show("تأكد من ادخال كلمة السر أو اسم المستخدم بشكل صحيح", "كلمة السر", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+            Exit Sub
+        End If
+        USERNAME = user
+        PASSWORD = pass
+        With ds.Tables("USERS").Rows(0)
+            M1 = CType(.Item("USR5"), Boolean)
+            M2 = CType(.Item("USR6"), Boolean)
+            M3 = CType(.Item("USR7"), Boolean)
+            M4 = CType(.Item("USR11"), Boolean)
+            M5 = CType(.Item("USR12"), Boolean)
+            M7 = CType(.Item("USR14"), Boolean)
+            M6 = True
+            M8 = CType(.Item("USR15"), Boolean)
+            BUTTONSAVE = CType(.Item("USR8"), Boolean)
+            BUTTONEDIT = CType(.Item("USR9"), Boolean)
+            BUTTONDELETE = CType(.Item("USR10"), Boolean)
+            BUTTONPRINT = CType(.Item("USR16"), Boolean)
+        End With
+        MAIN1.Enabled = M1
+        MAIN2.Enabled = M2
+        MAIN3.Enabled = M3
+        MAIN4.Enabled = M4
+        MMAIN5.Enabled = M5
+        MAINSQL.Enabled = M6
+        MAIN7.Enabled = M7
+        ToolStripMenuItem10.Enabled = M8
+        Call SHOWMAIN5()
+        MENU17.Enabled = True
+        MENU18.Enabled = False
     End Sub
 
     ''' <summary>
