@@ -3,11 +3,11 @@ Imports System.Reflection
 ' frmMAIN's own jobs, driven through its handlers.
 Public Class MainWindowTests
 
-    Private Shared Sub Invoke(ByVal target As Object, ByVal name As String)
+    Friend Shared Sub Invoke(ByVal target As Object, ByVal name As String)
         target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, New Object() {target, EventArgs.Empty})
     End Sub
 
-    Private Shared Function OpenForm(Of T As Form)() As T
+    Friend Shared Function OpenForm(Of T As Form)() As T
         For Each f As Form In Application.OpenForms
             If TypeOf f Is T Then Return CType(f, T)
         Next
@@ -15,16 +15,15 @@ Public Class MainWindowTests
     End Function
 
     ' Runs an action while a timer closes every message box it raises; returns their texts.
-    Private Shared Function ClosingMessageBoxes(ByVal action As Action) As List(Of String)
+    Friend Shared Function ClosingMessageBoxes(ByVal action As Action) As List(Of String)
         Dim texts As New List(Of String)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
                                    If f.GetType().Name.Contains("MessageBox") Then
-                                       For Each c As Control In f.Controls
-                                           If c.Text <> "" Then texts.Add(c.Text)
-                                       Next
-                                       texts.Add(f.Text)
+                                       ' Mono's message box keeps its text in a private field.
+                                       Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                       If fi IsNot Nothing Then texts.Add(CStr(fi.GetValue(f)))
                                        f.Close()
                                    End If
                                Next
@@ -37,6 +36,15 @@ Public Class MainWindowTests
         End Try
         Return texts
     End Function
+
+    ' The program's Access database, made and chosen as frmNewFileAccess does.
+    Friend Shared Sub NewProgramMdb()
+        Dim f As New frmNewFileAccess
+        f.TextBox1.Text = IO.Path.Combine(IO.Path.GetTempPath, "mohaseb-main-" & Guid.NewGuid.ToString("N") & ".mdb")
+        ClosingMessageBoxes(Sub() Invoke(f, "ButtonNCREATEDATABASEACCESS_Click"))
+        Invoke(f, "ButtonSAVEDEFDATABASE_Click")
+        f.Dispose()
+    End Sub
 
     ' A main window shown and loaded, to be hidden and disposed (never closed) by the caller.
     Private Shared Function ShownMain() As frmMAIN
@@ -98,40 +106,6 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub LockThenLoginAgainGivesTheMenusOfTheUserWhoLogsIn()
-        M1 = True : M2 = False : M3 = False : M4 = True : M5 = False : M6 = True : M7 = False : M8 = False
-        Dim main As frmMAIN = ShownMain()
-        Assert.False(main.MAIN2.Enabled)
-        Invoke(main, "MENU17_Click")
-        Assert.False(main.MAIN1.Enabled)
-        Assert.True(main.MENU18.Enabled)
-        ClosingMessageBoxes(Sub() Invoke(main, "MENU18_Click"))
-        Assert.True(main.IsDisposed)
-        mykey.SetValue("PROBE", "1")
-        Dim login As frmLOGIN = OpenForm(Of frmLOGIN)()
-        Assert.True(login.Visible)
-
-        ' The trial user logs in (the second click of the trial link, within its 10 days).
-        Global.Mohaseb.My.MySettings.Default.Demo = True
-        Global.Mohaseb.My.MySettings.Default.MyDate = Now.Date
-        Dim seen As frmMAIN = Nothing
-        Dim menus As Boolean() = Nothing
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               seen = OpenForm(Of frmMAIN)()
-                               If seen Is Nothing OrElse Not seen.Visible Then Exit Sub
-                               t.Stop()
-                               menus = {seen.MAIN1.Enabled, seen.MAIN2.Enabled, seen.MAIN7.Enabled, seen.MENU17.Enabled, seen.MENU18.Enabled}
-                               seen.Dispose()
-                           End Sub
-        t.Start()
-        Invoke(login, "LinkLabel1_Click")
-        Assert.Equal(New Boolean() {True, True, True, True, False}, menus)
-        mykey.SetValue("TBAR", "NO")
-        login.Dispose()
-    End Sub
-
-    <Fact>
     Public Sub StatusBarShowsTimeDatesAndUser()
         USERNAME = "ahmed"
         Dim main As New frmMAIN
@@ -181,6 +155,194 @@ Public Class MainWindowTests
         Assert.Equal("محتوى الملف", IO.File.ReadAllText(file))
         Assert.Contains("تم تحميل الملف", texts)
         frm.Dispose()
+        main.Dispose()
+    End Sub
+    <Fact>
+    Public Sub AgendaShowsTheAppointmentsDueAndTheStartSeesThem()
+        NewProgramMdb()
+        Assert.False(MYVDATE())
+        Dim main As New frmMAIN
+        Invoke(main, "MNUNOTE_Click")
+        Dim frm As frmDATE = OpenForm(Of frmDATE)()
+        frm.DateTimePicker1.Value = Date.Today.AddDays(3)
+        frm.TextBox1.Text = "موعد قادم"
+        ClosingMessageBoxes(Sub() frm.ButtonSAVE.PerformClick())
+        Assert.False(MYVDATE())
+        Assert.Equal(0, frm.DataGridView1.Rows.Count)
+        frm.DateTimePicker1.Value = Date.Today
+        frm.TextBox1.Text = "مراجعة الجمرك"
+        ClosingMessageBoxes(Sub() frm.ButtonSAVE.PerformClick())
+        Assert.True(MYVDATE())
+        Assert.Equal(1, frm.DataGridView1.Rows.Count)
+        Assert.Equal("مراجعة الجمرك", frm.DataGridView1.Rows(0).Cells("FIELD3").Value)
+        frm.Dispose()
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub EMailGoesThroughTheSmtpServerOfTheSettingsAndIsKept()
+        NewProgramMdb()
+        Dim received As String = ""
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port As Integer = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        Dim server As New Threading.Thread(Sub()
+                                               Using client As Net.Sockets.TcpClient = listener.AcceptTcpClient()
+                                                   Dim r As New IO.StreamReader(client.GetStream)
+                                                   Dim w As New IO.StreamWriter(client.GetStream) With {.AutoFlush = True, .NewLine = vbCrLf}
+                                                   w.WriteLine("220 test")
+                                                   Dim line As String = r.ReadLine()
+                                                   While line IsNot Nothing
+                                                       received &= line & vbLf
+                                                       If line.StartsWith("DATA") Then
+                                                           w.WriteLine("354 go")
+                                                           Do
+                                                               line = r.ReadLine()
+                                                               received &= line & vbLf
+                                                           Loop Until line = "."
+                                                           w.WriteLine("250 ok")
+                                                       ElseIf line.StartsWith("QUIT") Then
+                                                           w.WriteLine("221 bye")
+                                                           Exit While
+                                                       Else
+                                                           w.WriteLine("250 ok")
+                                                       End If
+                                                       line = r.ReadLine()
+                                                   End While
+                                               End Using
+                                           End Sub)
+        server.Start()
+        Dim main As New frmMAIN
+        Invoke(main, "MNUNEWEMAIL_Click_1")
+        Dim frm As frmSendEMail = OpenForm(Of frmSendEMail)()
+        frm.TextBox1.Text = "127.0.0.1"
+        frm.TextBox2.Text = port.ToString
+        frm.TextBox3.Text = "office@mohaseb.test"
+        ClosingMessageBoxes(Sub() frm.ButtonSAVESETTING.PerformClick())
+        frm.Dispose()
+        Invoke(main, "MNUNEWEMAIL_Click_1")
+        frm = OpenForm(Of frmSendEMail)()
+        Assert.Equal(port.ToString, frm.TextBox2.Text)
+        frm.ComboBox1.Text = "client@mohaseb.test"
+        frm.TextBox5.Text = "Invoice"
+        frm.TextBox6.Text = "Your invoice is ready"
+        Dim texts As List(Of String) = ClosingMessageBoxes(Sub() frm.ButtonSEND.PerformClick())
+        server.Join(5000)
+        listener.Stop()
+        Assert.Contains("تم ارسال الرسالة", texts)
+        Assert.Contains("RCPT TO:<client@mohaseb.test>", received)
+        Assert.Contains("Your invoice is ready", received)
+        Assert.Equal(1, frm.DataGridView1.Rows.Count)
+        Assert.Contains("client@mohaseb.test", frm.ComboBox1.Items.Cast(Of Object).Select(Function(x) x.ToString))
+        frm.Dispose()
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub EncyclopaediaAndReportsKeepWhatIsSaved()
+        NewProgramMdb()
+        Dim learn As New frmLearnByInternet
+        learn.Show()
+        learn.TextBox1.Text = "الجمارك"
+        learn.TextBox2.Text = "http://127.0.0.1/customs"
+        learn.ButtonSAVE.PerformClick()
+        learn.Dispose()
+        learn = New frmLearnByInternet
+        learn.Show()
+        Assert.Equal("http://127.0.0.1/customs", learn.DataGridView1.Rows(0).Cells("FIELD3").Value)
+        learn.Dispose()
+
+        Dim main As New frmMAIN
+        Invoke(main, "MNOACCESSPRINTREPORT_Click")
+        Dim rep As frmAccessPrintReport = OpenForm(Of frmAccessPrintReport)()
+        rep.TextBox1.Text = "تقرير الشهر"
+        rep.TextBox2.Text = "نص التقرير"
+        rep.ButtonSAVE.PerformClick()
+        Assert.Equal("تقرير الشهر", rep.DataGridView1.Rows(0).Cells("FIELD2").Value)
+        rep.Dispose()
+        main.Dispose()
+    End Sub
+End Class
+
+' The main window's jobs on the program's SQL database (SQL Server stand-in).
+<Collection("SqlServer")>
+Public Class MainWindowSqlTests
+
+    Private Shared Function ProgramDatabase() As String
+        Dim scripts As String = IO.Path.Combine(Application.StartupPath, "Databases")
+        IO.Directory.CreateDirectory(scripts)
+        For Each f As String In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Databases"), "MOHASEB*.sql")
+            IO.File.Copy(f, IO.Path.Combine(scripts, IO.Path.GetFileName(f)), True)
+        Next
+        Dim name As String = "MOHASEB" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        ExecuteSql("master", "CREATE DATABASE [" & name & "]")
+        ExecutesqlFile(name, scripts & "\MOHASEB2005.sql")
+        MYDATABASE1 = name
+        constring = "Data Source=" & My.Computer.Name & "\SQLEXPRESS;Initial Catalog=" & name & ";Integrated Security=SSPI;persist security info=False;"
+        Return name
+    End Function
+
+    <Fact>
+    Public Sub LockThenLoginAgainGivesTheMenusOfTheUserWhoLogsIn()
+        Dim name As String = ProgramDatabase()
+        ExecuteSql(name, "INSERT INTO USERS (USR2, USR3, USR4, USR5, USR6, USR7, USR8, USR9, USR10, USR11, USR12, USR13, USR14, USR15, USR16) VALUES (N'sara', N'pw', N'', 1, 0, 1, 1, 1, 1, 1, 0, 1, 0, 1, 1)")
+        M1 = True : M2 = True : M3 = True : M4 = True : M5 = True : M6 = True : M7 = True : M8 = True
+        Dim main As New frmMAIN
+        MainWindowTests.Invoke(main, "MENU17_Click")
+        Assert.False(main.MAIN1.Enabled Or main.MAIN2.Enabled)
+        Assert.True(main.MENU18.Enabled)
+
+        Dim answers As New Queue(Of String)({"sara", "pw"})
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   Dim box As TextBox = f.Controls.OfType(Of TextBox).FirstOrDefault
+                                   If box Is Nothing OrElse TypeOf f Is frmMAIN OrElse answers.Count = 0 Then Continue For
+                                   box.Text = answers.Dequeue()
+                                   CType(f.AcceptButton, Button).PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        MainWindowTests.Invoke(main, "MENU18_Click")
+        t.Stop()
+        Assert.Equal("sara", USERNAME)
+        Assert.True(main.MAIN1.Enabled And main.MAIN3.Enabled And main.MENU17.Enabled)
+        Assert.False(main.MAIN2.Enabled Or main.MMAIN5.Enabled Or main.MAIN7.Enabled Or main.MENU18.Enabled)
+        Assert.False(main.CMENU1.Enabled)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TimedBackupRunsEveryChosenMinutesWhenSwitchedOn()
+        Dim name As String = ProgramDatabase()
+        Dim folder As String = IO.Path.Combine(Application.StartupPath, "BACKUP")
+        Dim main As New frmMAIN
+        mykey.SetValue("BACKUPTIME", "NO")
+        MainWindowTests.Invoke(main, "Timer3_Tick")
+        mykey.SetValue("BACKUPTIME", "YES")
+        mykey.SetValue("BACKUPCOMBO", "2")
+        MainWindowTests.Invoke(main, "Timer3_Tick")
+        Assert.False(IO.Directory.Exists(folder) AndAlso IO.Directory.GetFiles(folder, name & "_*.bak").Length > 0)
+        MainWindowTests.Invoke(main, "Timer3_Tick")
+        Assert.Single(IO.Directory.GetFiles(folder, name & "_*.bak"))
+        mykey.SetValue("BACKUPTIME", "NO")
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CompanySavedIsShownOnTheNewsBar()
+        ProgramDatabase()
+        Dim main As New frmMAIN
+        MainWindowTests.Invoke(main, "MENU1_Click")
+        Dim frm As frmCompany = MainWindowTests.OpenForm(Of frmCompany)()
+        frm.TextBox1.Text = "1"
+        frm.TextBox2.Text = "شركة النيل للملاحة"
+        frm.TextBox3.Text = "الاسكندرية"
+        frm.ButtonSAVE.PerformClick()
+        Assert.Equal(1, frm.DataGridView1.Rows.Count)
+        frm.Dispose()
+        main.GetType().GetMethod("NEWSBAR", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main, Nothing)
+        Assert.Contains("الاخبار  شركة النيل للملاحة @ الاسكندرية", main.NEWEVENTS.Text)
         main.Dispose()
     End Sub
 End Class
