@@ -1,8 +1,5 @@
 Imports System.Reflection
 
-' Windows of two tests at once crash Mono's drawing (libgdiplus/fontconfig): tests run one after another.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ' frmMAIN's own jobs, driven through its handlers.
 Public Class MainWindowTests
 
