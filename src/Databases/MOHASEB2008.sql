@@ -1,6 +1,6 @@
 -- The program database: the tables the program reads and writes.
 CREATE TABLE USERS (
-	USR1 int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	USR1 int NOT NULL PRIMARY KEY,
 	USR2 nvarchar(50) NULL,
 	USR3 nvarchar(50) NULL,
 	USR4 nvarchar(50) NULL,
@@ -19,7 +19,7 @@ CREATE TABLE USERS (
 )
 GO
 -- The first user, as the login screen fills it in.
-INSERT INTO USERS (USR2, USR3, USR4, USR5, USR6, USR7, USR8, USR9, USR10, USR11, USR12, USR13, USR14, USR15, USR16) VALUES (N'1', N'1', N'1', 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1)
+INSERT INTO USERS (USR1, USR2, USR3, USR4, USR5, USR6, USR7, USR8, USR9, USR10, USR11, USR12, USR13, USR14, USR15, USR16) VALUES (1, N'1', N'1', N'1', 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1)
 GO
 CREATE TABLE COMPANY (
 	CMP1 int NOT NULL PRIMARY KEY,

@@ -98,7 +98,8 @@ Public Class LoginTests
     End Sub
 
     Private Shared Function StartProgram(ByVal home As String) As Process
-        Dim info As New ProcessStartInfo("mono", """" & GetType(frmLOGIN).Assembly.Location & """")
+        ' The program beside the tests (not xunit's shadow copy, which lacks the stand-ins).
+        Dim info As New ProcessStartInfo("mono", """" & New Uri(GetType(frmLOGIN).Assembly.CodeBase).LocalPath & """")
         info.UseShellExecute = False
         info.EnvironmentVariables("HOME") = home
         Return Process.Start(info)
@@ -115,20 +116,21 @@ Public Class LoginTests
         End Using
     End Function
 
-    ' Waits for the login window, answers the start-up messages, and clicks the trial link once.
+    ' Answers the start-up messages, waits until the login window is shown and stands still (it slides in), and clicks the trial link once.
     Private Shared Sub ClickTrialLink(ByVal program As Process)
+        Dim last As String = ""
         For i As Integer = 1 To 120
             Shell("xdotool search --name '^OK$' key Return")
             Dim line As String = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)}).FirstOrDefault(Function(l) l.Contains("""تشغيل نسخة تجريبية"))
-            If line IsNot Nothing AndAlso Shell("xdotool search --name '^OK$'").Trim = "" Then
+            If line IsNot Nothing AndAlso line = last AndAlso Shell("xwininfo -id " & line.Trim.Split(" "c)(0)).Contains("IsViewable") Then
                 Dim m = Text.RegularExpressions.Regex.Match(line, "(\d+)x(\d+)\+-?\d+\+-?\d+ +\+(-?\d+)\+(-?\d+)")
                 Dim x As Integer = CInt(m.Groups(3).Value) + CInt(m.Groups(1).Value) \ 2
                 Dim y As Integer = CInt(m.Groups(4).Value) + CInt(m.Groups(2).Value) \ 2
-                Threading.Thread.Sleep(1000)
                 Shell("xdotool mousemove " & x & " " & y & " click 1")
                 Return
             End If
-            Threading.Thread.Sleep(500)
+            last = line
+            Threading.Thread.Sleep(1000)
         Next
         Throw New TimeoutException("the login window did not appear")
     End Sub
