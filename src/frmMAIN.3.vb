@@ -291,4 +291,53 @@ Partial Public Class frmMAIN
         frm.Show()
     End Sub
 
+    ' SQL Server screens of the MAINSQL menu.
+    Private Sub MNUNEWSATABASE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUNEWSATABASE.Click
+        On Error Resume Next
+        Dim frm As New frmNewDatabase
+        frm.Show()
+    End Sub
+
+    Private Sub MNUDELDATABASE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUDELDATABASE.Click
+        On Error Resume Next
+        Dim frm As New frmDelDataTable
+        frm.Show()
+    End Sub
+
+    Private Sub MNUSCRIPT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUSCRIPT.Click
+        On Error Resume Next
+        Dim frm As New frmGenerateScript
+        frm.Show()
+    End Sub
+
+    Private Sub MNUBROWSERDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUBROWSERDB.Click
+        On Error Resume Next
+        Dim frm As New frmShowDB
+        frm.Show()
+    End Sub
+
+    Private Sub MENUATTACH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENUATTACH.Click
+        On Error Resume Next
+        Dim frm As New frmSQLAttach
+        frm.Show()
+    End Sub
+
+    Private Sub BackupDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupDatabaseToolStripMenuItem.Click
+        On Error Resume Next
+        Dim frm As New frmBackup
+        frm.Show()
+    End Sub
+
+    Private Sub MNURESTOREDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNURESTOREDB.Click
+        On Error Resume Next
+        Dim frm As New frmRestore
+        frm.Show()
+    End Sub
+
+    Private Sub MNUDEATCH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUDEATCH.Click
+        On Error Resume Next
+        Dim frm As New frmDetach
+        frm.Show()
+    End Sub
+
 End Class
