@@ -546,6 +546,7 @@ Public Class frmNewDatabase
             TextBox1.Text = ""
             ' Clearing the grid leaves only the new-row placeholder, ready for the next table.
             DataGridView1.Rows.Clear()
+            Call LoadTables(ComboBox2.Text)
             Me.Cursor = Cursors.Default
 
 
