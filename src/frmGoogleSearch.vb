@@ -39,7 +39,7 @@ Public Class frmGoogleSearch
         On Error Resume Next
         ' With no network nothing happens and no message is shown.
         If My.Computer.Network.IsAvailable = True Then ' if u are connectede internet
-            If RightWebsite(TEXTBOX1.Text.Trim) = True Then
+            If Is_URL(TEXTBOX1.Text.Trim) = True Then
                 WebBrowser1.Navigate(TEXTBOX1.Text.Trim)
             Else
                 MessageBox.Show("هذا الرابط غير صحيح", "رابط خطأ", MessageBoxButtons.OK, MessageBoxIcon.Error)

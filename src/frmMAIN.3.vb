@@ -291,4 +291,22 @@ Partial Public Class frmMAIN
         frm.Show()
     End Sub
 
+    Private Sub MNUPLAYER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUPLAYER.Click
+        On Error Resume Next
+        Dim frm As New frmEgyPlayer()
+        frm.Show()
+    End Sub
+
+    Private Sub MNUTRANSLATE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUTRANSLATE.Click
+        On Error Resume Next
+        Dim frm As New frmTranslate()
+        frm.Show()
+    End Sub
+
+    Private Sub MENU25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU25.Click
+        On Error Resume Next
+        Dim frm As New frmJAWAL()
+        frm.Show()
+    End Sub
+
 End Class
