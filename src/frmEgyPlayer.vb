@@ -195,10 +195,10 @@ Public Class frmEgyPlayer
                     ListBox1.Items.Add(OpenFileDialog1.FileNames(i - 1))
                     ff = OpenFileDialog1.FileNames(i - 1)
                     fFn = StrReverse(ff)
-                    ' Takes the text after the last backslash. For "C:\Music\song.mp3" the
-                    ' reversed string has its first "\" at index 8, so Substring(17 - 8) gives
-                    ' "song.mp3".
-                    Fn = ff.Substring((Len(ff) - fFn.IndexOf("\")))
+                    ' Takes the text after the last backslash (or slash, as paths are written off
+                    ' Windows). For "C:\Music\song.mp3" the reversed string has its first "\" at
+                    ' index 8, so Substring(17 - 8) gives "song.mp3".
+                    Fn = ff.Substring((Len(ff) - fFn.IndexOfAny("\/".ToCharArray())))
                     ' Cuts the name at its first dot, so "song.mp3" becomes "song" and "a.b.mp3"
                     ' becomes "a".
                     fn1 = Strings.Left(Fn, Fn.IndexOf("."))
