@@ -40,6 +40,7 @@ Public Class frmGoogleSearch
         ' With no network nothing happens and no message is shown.
         If My.Computer.Network.IsAvailable = True Then ' if u are connectede internet
             If Is_URL(TEXTBOX1.Text.Trim) = True Then
+                ListView1.Visible = False
                 WebBrowser1.Navigate(TEXTBOX1.Text.Trim)
             Else
                 MessageBox.Show("هذا الرابط غير صحيح", "رابط خطأ", MessageBoxButtons.OK, MessageBoxIcon.Error)
