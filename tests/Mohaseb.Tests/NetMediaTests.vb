@@ -62,6 +62,32 @@ Public Class NetMediaTests
     End Sub
 
     <Fact>
+    Public Sub PlayerKeepsItsPlaylistForTheNextTime()
+        Dim dir As String = NewFolder()
+        Dim before As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = dir
+        Try
+            Dim player As New frmEgyPlayer
+            player.Show()
+            player.ListBox1.Items.AddRange({"/media/a.mp3", "/media/b.wma"})
+            player.ListBox2.Items.AddRange({"a", "b"})
+            player.Close()
+            Assert.True(File.Exists(Path.Combine(dir, "FileList.xml")))
+
+            Dim again As New frmEgyPlayer
+            again.Show()
+            Assert.Equal({"/media/a.mp3", "/media/b.wma"}, again.ListBox1.Items.Cast(Of String)().ToArray())
+            Assert.Equal({"a", "b"}, again.ListBox2.Items.Cast(Of String)().ToArray())
+            Assert.True(again.PreviousButton.Enabled)
+            again.MNU1003.PerformClick()
+            Assert.Equal("/media/a.mp3", again.AxWindowsMediaPlayer1.URL)
+            again.Dispose()
+        Finally
+            Environment.CurrentDirectory = before
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TranslateSavesTextAndLoadsItBack()
         Dim dir As String = NewFolder()
         Dim translate As New frmTranslate
