@@ -174,6 +174,22 @@ Module Module1
         Next
     End Sub
 
+    ' Points every table of a report at a database of this machine's SQL Server; no user name
+    ' means Windows (integrated) logon.
+    Public Sub GETSERVERNAMEANDDATABASENAME(ByVal rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument, ByVal DatabaseName As String, ByVal UserID As String, ByVal Password As String)
+        Dim logon As New CrystalDecisions.Shared.TableLogOnInfo
+        With logon.ConnectionInfo
+            .ServerName = My.Computer.Name & "\SQLEXPRESS"
+            .DatabaseName = DatabaseName
+            .UserID = UserID
+            .Password = Password
+            .IntegratedSecurity = (UserID = "")
+        End With
+        For Each tbl As CrystalDecisions.CrystalReports.Engine.Table In rpt.Database.Tables
+            tbl.ApplyLogOnInfo(logon)
+        Next
+    End Sub
+
     Public Sub FILLCOMBOBOXITEMSAccess(ByVal TABLE As String, ByVal FIELD As String, ByVal COMBO As Object)
         FILLCOMBOBOXITEMS1(TABLE, FIELD, COMBO)
     End Sub

@@ -291,4 +291,10 @@ Partial Public Class frmMAIN
         frm.Show()
     End Sub
 
+    Private Sub MNUSEARCHCUSTPMS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUSEARCHCUSTPMS.Click
+        On Error Resume Next
+        Dim frm As New frmSearchCustoms()
+        frm.Show()
+    End Sub
+
 End Class
