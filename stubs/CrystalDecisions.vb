@@ -188,13 +188,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
     ' Crystal record selection formulas, only the forms the program builds, as a SQL WHERE clause
     ' whose values go in as parameters:
-    '   {T.F}='v' (quotes doubled inside)   {T.F}=v   {T.F} Like '*v?'
+    '   {T.F}='v' (quotes doubled inside)   {T.F}=123 (a number)   {T.F} Like '*v?'
     '   {T.F} in DateTime (y, m, d, h, n, s) to DateTime (y, m, d, h, n, s)
     ' joined by And / Or.
     Friend Module SelectionFormula
         Private ReadOnly Term As New Regex(
             "\G\s*\{\w+\.(?<f>\w+)\}\s*(?:" &
-            "(?<op>=)\s*(?:'(?<s>(?:[^']|'')*)'|(?<n>[^\s']+?))(?=\s*$|\s*(?:and|or)\b)" &
+            "(?<op>=)\s*(?:'(?<s>(?:[^']|'')*)'|(?<n>-?\d+(?:\.\d+)?)(?![\w.]))" &
             "|(?<op>like)\s*'(?<s>(?:[^']|'')*)'" &
             "|(?<op>in)\s*DateTime\s*\((?<a>[^)]*)\)\s*to\s*DateTime\s*\((?<b>[^)]*)\))" &
             "\s*(?<j>and|or)?", RegexOptions.IgnoreCase)
@@ -210,7 +210,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Dim field As String = "[" & m.Groups("f").Value & "]"
                 Select Case m.Groups("op").Value.ToLower
                     Case "="
-                        Dim v As String = If(m.Groups("s").Success, m.Groups("s").Value.Replace("''", "'"), m.Groups("n").Value)
+                        Dim v As Object = m.Groups("s").Value.Replace("''", "'")
+                        If m.Groups("n").Success Then v = Number(m.Groups("n").Value)
                         sql.Append(field & " = " & Param(cmd, v))
                     Case "like"
                         Dim v As String = m.Groups("s").Value.Replace("''", "'").Replace("*", "%").Replace("?", "_")
@@ -232,6 +233,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Dim name As String = "@p" & cmd.Parameters.Count
             cmd.Parameters.AddWithValue(name, value)
             Return name
+        End Function
+
+        Private Function Number(ByVal text As String) As Object
+            Dim n As Long
+            If Long.TryParse(text, n) Then Return n
+            Return Decimal.Parse(text, Globalization.CultureInfo.InvariantCulture)
         End Function
 
         Private Function ToDate(ByVal args As String) As Date
