@@ -74,6 +74,7 @@ Public Class frmSearchCustoms
                     DateTimePicker4.Enabled = False
                     Module1.FILLCOMBOBOX("CABLESCUSTOMSEMPLOYEES", "CEMP4", combo2)
                 Case Is = "رقم البوليصة"
+                    combo2.Enabled = True
                     Module1.FILLCOMBOBOX("CABLESCUSTOMSEMPLOYEES", "CEMP9", combo2)
                 Case Is = "رقم الشهادة"
                     combo2.Enabled = True

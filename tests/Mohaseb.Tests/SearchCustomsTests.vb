@@ -133,6 +133,16 @@ Public Class SearchCustomsTests
         Assert.Empty(Shown())
     End Sub
 
+    ' After a choice that turns combo2 off, the bill of lading turns it on again.
+    <Fact>
+    Public Sub BillOfLadingAfterShowAllCanBePicked()
+        frm.combo1.SelectedItem = "عرض الكل"
+        Assert.False(frm.combo2.Enabled)
+        frm.combo1.SelectedItem = "رقم البوليصة"
+        Assert.True(frm.combo2.Enabled)
+        Assert.Equal(4, frm.combo2.Items.Count)
+    End Sub
+
     <Fact>
     Public Sub NoPrintPermissionDisablesSearch()
         Module1.BUTTONPRINT = False
