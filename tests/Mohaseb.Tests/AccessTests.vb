@@ -8,19 +8,27 @@ Public Class AccessTests
         target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, New Object() {target, EventArgs.Empty})
     End Sub
 
-    ' Closes every message box (and file dialog) that opens while the timer runs; keeps their captions.
+    ' Closes every message box that opens while the timer runs, keeping their captions; a file
+    ' dialog is answered with its Open button (the file name set beforehand).
     Private Shared Function CloseBoxes(ByVal seen As List(Of String)) As Timer
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                   If f.GetType.FullName.Contains("MessageBox") OrElse f.GetType.FullName.Contains("FileDialog") Then
+                                   If f.GetType.FullName.Contains("MessageBox") Then
                                        seen.Add(f.Text)
                                        f.Close()
+                                   ElseIf f.GetType.FullName.Contains("DialogForm") Then
+                                       Dim open = Descendants(f).OfType(Of Button).FirstOrDefault(Function(c) c.Text = "Open")
+                                       If open IsNot Nothing Then open.PerformClick()
                                    End If
                                Next
                            End Sub
         t.Start()
         Return t
+    End Function
+
+    Private Shared Function Descendants(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) New Control() {x}.Concat(Descendants(x)))
     End Function
 
     Private Shared Function TempMdb() As String
@@ -39,12 +47,29 @@ Public Class AccessTests
         Return f
     End Function
 
+    ' The tables frmNewFileAccess lists for a file and password (Nothing when it cannot open the file).
+    Private Shared Function ListedTables(ByVal file As String, ByVal password As String) As String()
+        Dim seen As New List(Of String)
+        Dim n As New frmNewFileAccess
+        n.Show()
+        n.TextBox1.Text = file
+        n.TextBox3.Text = password
+        Dim t = CloseBoxes(seen)
+        n.GetType().GetMethod("FILLCOMBOBOXITEMSAccess", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(n, Nothing)
+        t.Stop()
+        Dim names = n.List1.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("TABLE_NAME"))).OrderBy(Function(x) x).ToArray
+        n.Close()
+        Return If(seen.Contains("Error"), Nothing, names)
+    End Function
+
+    Private Shared ReadOnly EightTables As String() = New String() {"TCode", "TLearnByInternet", "TNewMail", "TNote", "TReport", "TRSSDatabase", "TSendEMail", "TSettingEmail"}.OrderBy(Function(n) n).ToArray
+
     <Fact>
     Public Sub NewFileAccessCreatesTheEightTables()
         Dim seen As New List(Of String)
         Dim f = NewProgramMdb(seen)
         Dim names = f.List1.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("TABLE_NAME"))).OrderBy(Function(n) n).ToArray
-        Assert.Equal(New String() {"TCode", "TLearnByInternet", "TNewMail", "TNote", "TReport", "TRSSDatabase", "TSendEMail", "TSettingEmail"}.OrderBy(Function(n) n).ToArray, names)
+        Assert.Equal(EightTables, names)
         Assert.Equal(New String() {"انشاء قاعدة بيانات جديد"}, seen.ToArray)
         f.Close()
     End Sub
@@ -61,20 +86,108 @@ Public Class AccessTests
         Invoke(b, "ButtonXP5_Click")
         t.Stop()
         Assert.Equal("", b.TextBox8.Text)
-        ' frmNewFileAccess lists the tables of the file named in its boxes: only with the new password.
-        Dim n As New frmNewFileAccess
-        n.Show()
-        n.TextBox1.Text = file
-        seen.Clear()
-        t = CloseBoxes(seen)
-        n.GetType().GetMethod("FILLCOMBOBOXITEMSAccess", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(n, Nothing)
-        Assert.Equal(New String() {"Error"}, seen.ToArray)
-        Assert.Equal(0, n.List1.Items.Count)
-        n.TextBox3.Text = "sesame"
-        n.GetType().GetMethod("FILLCOMBOBOXITEMSAccess", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(n, Nothing)
-        t.Stop()
-        Assert.Equal(8, n.List1.Items.Count)
-        n.Close()
+        ' frmNewFileAccess lists the tables of the file only with the new password.
+        Assert.Null(ListedTables(file, ""))
+        Assert.Equal(EightTables, ListedTables(file, "sesame"))
         b.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BackupAndRestoreCopyTheFile()
+        Dim seen As New List(Of String)
+        Dim file As String = NewProgramMdb(seen).TextBox1.Text
+        Dim backup As String = TempMdb()
+        Dim b As New frmBackupAccess
+        b.Show()
+        b.TextBox7.Text = file
+        b.TextBox6.Text = backup
+        seen.Clear()
+        Dim t = CloseBoxes(seen)
+        Invoke(b, "ButtonBACKUP_Click")
+        Assert.Equal(EightTables, ListedTables(backup, ""))
+        ' The live file changes after the backup (a news source is added); restore puts the backup back.
+        RSSModule.constring6 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file
+        Dim r As New frmRSS3
+        r.Show()
+        r.TextBox1.Text = "x"
+        Invoke(r, "ButtonSAVE_Click")
+        r.Close()
+        Dim before As Byte() = IO.File.ReadAllBytes(file)
+        b.OpenFileDialog1.FileName = backup
+        Invoke(b, "ButtonRESTORE_Click")
+        t.Stop()
+        Assert.Equal(backup, b.TextBox6.Text)
+        Assert.NotEqual(before, IO.File.ReadAllBytes(file))
+        Assert.Equal(IO.File.ReadAllBytes(backup), IO.File.ReadAllBytes(file))
+        Assert.Equal("استعادة البيانات", seen.Last)
+        b.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LibraryCodeAddsEditsFindsAndDeletesASnippet()
+        Dim seen As New List(Of String)
+        Dim file As String = NewProgramMdb(seen).TextBox1.Text
+        RSSModule.constring6 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file
+        BUTTONSAVE = True : BUTTONEDIT = True : BUTTONDELETE = True
+        seen.Clear()
+        Dim t = CloseBoxes(seen)
+        Dim f As New frmLibraryCode
+        f.Show()
+        For Each title As String In New String() {"Hello", "Sum"}
+            Invoke(f, "AddButton_Click")
+            f.Text2.Text = title
+            f.ComboBox.Text = "VB"
+            f.TextBox1.Text = "explains " & title
+            f.TextBox2.Text = "MsgBox(""" & title & """)"
+            Invoke(f, "SaveButton_Click")
+        Next
+        Assert.Equal(2, f.ListBox.Items.Count)
+        Assert.Equal("2", f.Text1.Text)
+        Assert.Equal(New Object() {"VB"}, f.ComboBox.Items.Cast(Of Object).ToArray)
+        ' Find: picking the first title in the list shows its snippet.
+        f.ListBox.SelectedIndex = 0
+        Invoke(f, "ListBox_Click")
+        Assert.Equal("1", f.Text1.Text)
+        Assert.Equal("MsgBox(""Hello"")", f.TextBox2.Text)
+        ' Edit it.
+        f.Text2.Text = "Hello world"
+        Invoke(f, "EditButton_Click")
+        Assert.Equal("Hello world", f.ds.Tables("TCode").Rows(0)("FIELD2"))
+        Assert.Equal("Hello world", f.Text2.Text)
+        ' Delete it.
+        Invoke(f, "DeleteButton_Click")
+        t.Stop()
+        Assert.Equal(1, f.ds.Tables("TCode").Rows.Count)
+        Assert.Equal("Sum", f.ds.Tables("TCode").Rows(0)("FIELD2"))
+        Assert.Equal(New String() {"حذف بيانات"}, seen.ToArray)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SourceAddedInRSS3IsReadByForm2()
+        Dim seen As New List(Of String)
+        Dim file As String = NewProgramMdb(seen).TextBox1.Text
+        RSSModule.constring6 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file
+        Dim feed As String = Path.Combine(Path.GetTempPath, "mohaseb-feed-" & Guid.NewGuid.ToString("N") & ".xml")
+        IO.File.WriteAllText(feed, "<?xml version=""1.0"" encoding=""utf-8""?><rss version=""2.0""><channel><title>Local</title>" &
+            "<item><title>خبر أول</title><link>http://127.0.0.1/1</link></item>" &
+            "<item><title>خبر ثان</title><link>http://127.0.0.1/2</link></item></channel></rss>")
+        seen.Clear()
+        Dim t = CloseBoxes(seen)
+        Dim r As New frmRSS3
+        r.Show()
+        r.TextBox1.Text = "أخبار محلية"
+        r.TextBox2.Text = New Uri(feed).AbsoluteUri
+        Invoke(r, "ButtonSAVE_Click")
+        Assert.Equal("", r.TextBox1.Text)
+        r.Close()
+        Dim f As New Form2
+        f.Show()
+        Assert.Equal("أخبار محلية", f.ComboBox1.Text)
+        Invoke(f, "ButtonSHOW_Click")
+        t.Stop()
+        Assert.Equal(New String() {"مصدر اخبارى جديد"}, seen.ToArray)
+        Assert.Equal(New String() {"خبر أول", "خبر ثان"}, f.ListBox1.Items.Cast(Of Object).Select(Function(i) f.ListBox1.GetItemText(i)).ToArray)
+        f.Close()
     End Sub
 End Class
