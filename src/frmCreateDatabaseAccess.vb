@@ -122,6 +122,7 @@ Public Class frmCreateDatabaseAccess
             List1.Items.Clear()
             List1.DataSource = AllDB
             List1.ValueMember = "TABLE_NAME"
+            List1.DisplayMember = "TABLE_NAME"
             List1.Refresh()
             ConAccess.Close()
         Else

@@ -291,6 +291,79 @@ Partial Public Class frmMAIN
         frm.Show()
     End Sub
 
+    ' SQL Server screens of the MAINSQL menu.
+    Private Sub MNUNEWSATABASE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUNEWSATABASE.Click
+        On Error Resume Next
+        Dim frm As New frmNewDatabase
+        frm.Show()
+    End Sub
+
+    Private Sub MNUDELDATABASE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUDELDATABASE.Click
+        On Error Resume Next
+        Dim frm As New frmDelDataTable
+        frm.Show()
+    End Sub
+
+    Private Sub MNUSCRIPT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUSCRIPT.Click
+        On Error Resume Next
+        Dim frm As New frmGenerateScript
+        frm.Show()
+    End Sub
+
+    Private Sub MNUBROWSERDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUBROWSERDB.Click
+        On Error Resume Next
+        Dim frm As New frmShowDB
+        frm.Show()
+    End Sub
+
+    Private Sub MENUATTACH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENUATTACH.Click
+        On Error Resume Next
+        Dim frm As New frmSQLAttach
+        frm.Show()
+    End Sub
+
+    Private Sub BackupDatabaseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupDatabaseToolStripMenuItem.Click
+        On Error Resume Next
+        Dim frm As New frmBackup
+        frm.Show()
+    End Sub
+
+    Private Sub MNURESTOREDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNURESTOREDB.Click
+        On Error Resume Next
+        Dim frm As New frmRestore
+        frm.Show()
+    End Sub
+
+    Private Sub MNUDEATCH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUDEATCH.Click
+        On Error Resume Next
+        Dim frm As New frmDetach
+        frm.Show()
+    End Sub
+
+    Private Sub MNUPLAYER_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUPLAYER.Click
+        On Error Resume Next
+        Dim frm As New frmEgyPlayer()
+        frm.Show()
+    End Sub
+
+    Private Sub MNUTRANSLATE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUTRANSLATE.Click
+        On Error Resume Next
+        Dim frm As New frmTranslate()
+        frm.Show()
+    End Sub
+
+    Private Sub MENU25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU25.Click
+        On Error Resume Next
+        Dim frm As New frmJAWAL()
+        frm.Show()
+    End Sub
+
+    Private Sub MNUSEARCHCUSTPMS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUSEARCHCUSTPMS.Click
+        On Error Resume Next
+        Dim frm As New frmSearchCustoms()
+        frm.Show()
+    End Sub
+
 #Region "Access databases, code library and news ticker"
     Private Sub MNUNEWFACCESS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MNUNEWFACCESS.Click
         On Error Resume Next

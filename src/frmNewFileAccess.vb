@@ -175,6 +175,7 @@ Public Class frmNewFileAccess
             List1.Items.Clear()
             List1.DataSource = dt
             List1.ValueMember = "TABLE_NAME"
+            List1.DisplayMember = "TABLE_NAME"
 
             cn.Close()
 
