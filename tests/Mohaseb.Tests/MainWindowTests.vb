@@ -285,7 +285,7 @@ Public Class MainWindowSqlTests
     <Fact>
     Public Sub LockThenLoginAgainGivesTheMenusOfTheUserWhoLogsIn()
         Dim name As String = ProgramDatabase()
-        ExecuteSql(name, "INSERT INTO USERS (USR2, USR3, USR4, USR5, USR6, USR7, USR8, USR9, USR10, USR11, USR12, USR13, USR14, USR15, USR16) VALUES (N'sara', N'pw', N'', 1, 0, 1, 1, 1, 1, 1, 0, 1, 0, 1, 1)")
+        ExecuteSql(name, "INSERT INTO USERS (USR1, USR2, USR3, USR4, USR5, USR6, USR7, USR8, USR9, USR10, USR11, USR12, USR13, USR14, USR15, USR16) VALUES (2, N'sara', N'pw', N'', 1, 0, 1, 1, 1, 1, 1, 0, 1, 0, 1, 1)")
         M1 = True : M2 = True : M3 = True : M4 = True : M5 = True : M6 = True : M7 = True : M8 = True
         Dim main As New frmMAIN
         MainWindowTests.Invoke(main, "MENU17_Click")
