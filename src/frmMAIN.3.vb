@@ -291,4 +291,10 @@ Partial Public Class frmMAIN
         frm.Show()
     End Sub
 
+    Private Sub ألةحاسيةToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ألةحاسيةToolStripMenuItem.Click
+        On Error Resume Next
+        Dim frm As New calculatorform()
+        frm.Show()
+    End Sub
+
 End Class

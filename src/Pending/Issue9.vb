@@ -1,5 +1,4 @@
 ' Placeholders until issue 9 writes these classes (this file goes when they exist).
-Public Class memstatform : Inherits Form : End Class
 Public Class frm_Main : Inherits Form : End Class
 Public Class frm_PrintPreview : Inherits Form : End Class
 Public Class frm_Editor : Inherits Form : End Class
