@@ -57,4 +57,105 @@ Public Class ToolsTests
         Assert.Equal(0.0, calculatorform.m2)
         calc2.Close()
     End Sub
+
+    ' A folder of its own with one picture: left half red, right half blue.
+    Private Shared Function MakeImage(ByVal name As String) As String
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "mohaseb-tools-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        Dim path As String = IO.Path.Combine(dir, name)
+        Using bmp As New Bitmap(40, 20)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.FillRectangle(Brushes.Red, 0, 0, 20, 20)
+                g.FillRectangle(Brushes.Blue, 20, 0, 20, 20)
+            End Using
+            bmp.Save(path, Imaging.ImageFormat.Png)
+        End Using
+        Return path
+    End Function
+
+    Private Shared Function OpenForm(Of T As Form)() As T
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is T Then Return f
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub ImageOpenedFromViewerRotatedAndSavedReadsBackRotated()
+        Dim path As String = MakeImage("pic.png")
+        Dim viewer As New frm_Main
+        viewer.Show()
+        viewer.ListImages(IO.Path.GetDirectoryName(path))
+        Assert.Equal(1, viewer.lvImgs.Items.Count)
+        viewer.lvImgs.Items(0).Selected = True
+        Assert.Equal(path, imgPath4mlvimgs)
+        Click(viewer, "btnEdit_Click")
+        Dim ed As frm_Editor = OpenForm(Of frm_Editor)()
+        Assert.Equal("pic.png", ed.pnlName.Text)
+        Assert.Equal("40 x 20", ed.pnldimension.Text)
+
+        ' The rotate dialog is modal: a timer presses its "90° Right" and closes it.
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim r As frm_Rotate = OpenForm(Of frm_Rotate)()
+                               If r Is Nothing Then Exit Sub
+                               t.Stop()
+                               r.btnRight.PerformClick()
+                               r.btnClose.PerformClick()
+                           End Sub
+        t.Start()
+        ed.GetType().GetMethod("ToolBar1_ButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ed, New Object() {ed.tb, New ToolBarButtonClickEventArgs(ed.rotate)})
+        Assert.False(t.Enabled)
+
+        ' Export with the PNG entry chosen: what the save dialog's OK leads to.
+        Dim saved As String = IO.Path.Combine(IO.Path.GetDirectoryName(path), "rotated.png")
+        ed.Dimg.Image.Save(saved, Imaging.ImageFormat.Png)
+        Using back As New Bitmap(saved)
+            Assert.Equal(20, back.Width)
+            Assert.Equal(40, back.Height)
+            Assert.Equal(Color.Red.ToArgb(), back.GetPixel(10, 5).ToArgb())
+            Assert.Equal(Color.Blue.ToArgb(), back.GetPixel(10, 35).ToArgb())
+        End Using
+        ed.Close()
+        viewer.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LevelsScaleTheChannelTheyName()
+        imgPath4mlvimgs = MakeImage("white.png")
+        Using bmp As New Bitmap(imgPath4mlvimgs)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                g.Clear(Color.White)
+            End Using
+            bmp.Save(imgPath4mlvimgs & ".tmp", Imaging.ImageFormat.Png)
+        End Using
+        IO.File.Copy(imgPath4mlvimgs & ".tmp", imgPath4mlvimgs, True)
+        Dim lv As New frm_Levels
+        lv.nudR.Value = 0.5D
+        lv.nudB.Value = 0.2D
+        ' The preview.
+        Using shot As New Bitmap(lv.Aimg.Width, lv.Aimg.Height)
+            Using g As Graphics = Graphics.FromImage(shot)
+                lv.AdjustImage(New PaintEventArgs(g, New Rectangle(0, 0, shot.Width, shot.Height)))
+            End Using
+            Dim p As Color = shot.GetPixel(5, 5)
+            Assert.InRange(CInt(p.R), 120, 135)
+            Assert.Equal(255, CInt(p.G))
+            Assert.InRange(CInt(p.B), 45, 58)
+        End Using
+        ' OK hands them to the editor, which draws the file through them.
+        Click(lv, "Button1_Click")
+        Dim ed As New frm_Editor
+        Using shot As New Bitmap(40, 20)
+            Using g As Graphics = Graphics.FromImage(shot)
+                ed.Dimg_Paint(ed.Dimg, New PaintEventArgs(g, New Rectangle(0, 0, 40, 20)))
+            End Using
+            Dim p As Color = shot.GetPixel(5, 5)
+            Assert.InRange(CInt(p.R), 120, 135)
+            Assert.Equal(255, CInt(p.G))
+            Assert.InRange(CInt(p.B), 45, 58)
+        End Using
+        imgRed = 0 : imgGreen = 0 : imgBlue = 0 : imgAlpha = 0
+        ed.Dispose()
+    End Sub
 End Class
