@@ -467,9 +467,9 @@ Public Class frm_Editor
             Width = bmp.Width
             Height = bmp.Height
 
-            Dim matches As Single()() = New Single()() {New Single() {imgBlue, 0.0F, 0.0F, 0.0F, 0.0F}, _
-            New Single() {0.0F, imgRed, 0.0F, 0.0F, 0.0F}, _
-            New Single() {0.0F, 0.0F, imgGreen, 0.0F, 0.0F}, _
+            Dim matches As Single()() = New Single()() {New Single() {imgRed, 0.0F, 0.0F, 0.0F, 0.0F}, _
+            New Single() {0.0F, imgGreen, 0.0F, 0.0F, 0.0F}, _
+            New Single() {0.0F, 0.0F, imgBlue, 0.0F, 0.0F}, _
             New Single() {0.0F, 0.0F, 0.0F, imgAlpha, 0.0F}, _
             New Single() {0.0F, 0.0F, 0.0F, 0.0F, 1.0F}}
             Dim cm As New Imaging.ColorMatrix(matches)

@@ -36,9 +36,9 @@ Public Class frm_Levels
         ' Diagonal entries scale each channel and the last row adds no offset. With every spinner
         ' range at 0 to 1, channels and alpha can only stay or dim.
         Dim colorMatrixElements As Single()() = { _
-            New Single() {CSng(nudB.Value), 0, 0, 0, 0}, _
-            New Single() {0, CSng(nudR.Value), 0, 0, 0}, _
-            New Single() {0, 0, CSng(nudG.Value), 0, 0}, _
+            New Single() {CSng(nudR.Value), 0, 0, 0, 0}, _
+            New Single() {0, CSng(nudG.Value), 0, 0, 0}, _
+            New Single() {0, 0, CSng(nudB.Value), 0, 0}, _
             New Single() {0, 0, 0, CSng(nudalpha.Value), 0}, _
             New Single() {0, 0, 0, 0, 1}}
 
