@@ -58,17 +58,17 @@ Public Class ToolsTests
         calc2.Close()
     End Sub
 
-    ' A folder of its own with one picture: left half red, right half blue.
+    ' A folder of its own with one 24-bit picture: left half red, right half blue.
     Private Shared Function MakeImage(ByVal name As String) As String
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "mohaseb-tools-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(dir)
         Dim path As String = IO.Path.Combine(dir, name)
-        Using bmp As New Bitmap(40, 20)
+        Using bmp As New Bitmap(40, 20, Imaging.PixelFormat.Format24bppRgb)
             Using g As Graphics = Graphics.FromImage(bmp)
                 g.FillRectangle(Brushes.Red, 0, 0, 20, 20)
                 g.FillRectangle(Brushes.Blue, 20, 0, 20, 20)
             End Using
-            bmp.Save(path, Imaging.ImageFormat.Png)
+            bmp.Save(path, Imaging.ImageFormat.Bmp)
         End Using
         Return path
     End Function
@@ -82,7 +82,7 @@ Public Class ToolsTests
 
     <Fact>
     Public Sub ImageOpenedFromViewerRotatedAndSavedReadsBackRotated()
-        Dim path As String = MakeImage("pic.png")
+        Dim path As String = MakeImage("pic.bmp")
         Dim viewer As New frm_Main
         viewer.Show()
         viewer.ListImages(IO.Path.GetDirectoryName(path))
@@ -91,7 +91,8 @@ Public Class ToolsTests
         Assert.Equal(path, imgPath4mlvimgs)
         Click(viewer, "btnEdit_Click")
         Dim ed As frm_Editor = OpenForm(Of frm_Editor)()
-        Assert.Equal("pic.png", ed.pnlName.Text)
+        ed.Refresh()
+        Assert.Equal("pic.bmp", ed.pnlName.Text)
         Assert.Equal("40 x 20", ed.pnldimension.Text)
 
         ' The rotate dialog is modal: a timer presses its "90° Right" and closes it.
@@ -122,12 +123,12 @@ Public Class ToolsTests
 
     <Fact>
     Public Sub LevelsScaleTheChannelTheyName()
-        imgPath4mlvimgs = MakeImage("white.png")
+        imgPath4mlvimgs = MakeImage("white.bmp")
         Using bmp As New Bitmap(imgPath4mlvimgs)
             Using g As Graphics = Graphics.FromImage(bmp)
                 g.Clear(Color.White)
             End Using
-            bmp.Save(imgPath4mlvimgs & ".tmp", Imaging.ImageFormat.Png)
+            bmp.Save(imgPath4mlvimgs & ".tmp", Imaging.ImageFormat.Bmp)
         End Using
         IO.File.Copy(imgPath4mlvimgs & ".tmp", imgPath4mlvimgs, True)
         Dim lv As New frm_Levels
