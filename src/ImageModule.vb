@@ -18,4 +18,23 @@ Module ImageModule
     Public imgRed, imgGreen, imgBlue, imgAlpha As Single
     ' Set when an editor closes, so the viewer reloads its list.
     Public ReceivedFocus4mEditor As Boolean
+
+    ' For frm_Rotate and frm_Flip. Mono's libgdiplus gets Image.RotateFlip wrong (it crashes
+    ' rotating a 24-bit image and leaves a 32-bit one unflipped), so the box's image is drawn
+    ' turned onto a new bitmap of the given size: corners are where its upper-left, upper-right
+    ' and lower-left corners go. The new image takes its place in the box and in the editor.
+    Public Sub ShowTurned(ByVal box As PictureBox, ByVal size As Size, ByVal ParamArray corners() As Point)
+        Dim turned As New Bitmap(size.Width, size.Height)
+        Using g As Graphics = Graphics.FromImage(turned)
+            g.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
+            g.DrawImage(box.Image, corners)
+        End Using
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is frm_Editor AndAlso CType(f, frm_Editor).Dimg.Image Is box.Image Then
+                CType(f, frm_Editor).Dimg.Image = turned
+                CType(f, frm_Editor).FullImage()
+            End If
+        Next
+        box.Image = turned
+    End Sub
 End Module

@@ -159,4 +159,17 @@ Public Class ToolsTests
         imgRed = 0 : imgGreen = 0 : imgBlue = 0 : imgAlpha = 0
         ed.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub FlipMirrorsTheImage()
+        Dim flip As New frm_Flip
+        Using src As New Bitmap(MakeImage("flip.bmp"))
+            flip.FImg.Image = New Bitmap(src)
+        End Using
+        Click(flip, "btnHorizontal_Click")
+        Dim b As Bitmap = flip.FImg.Image
+        Assert.Equal(Color.Blue.ToArgb(), b.GetPixel(5, 10).ToArgb())
+        Assert.Equal(Color.Red.ToArgb(), b.GetPixel(35, 10).ToArgb())
+        flip.Dispose()
+    End Sub
 End Class
