@@ -396,4 +396,11 @@ Partial Public Class frmMAIN
     End Sub
 #End Region
 
+
+    Private Sub ألةحاسيةToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ألةحاسيةToolStripMenuItem.Click
+        On Error Resume Next
+        Dim frm As New calculatorform()
+        frm.Show()
+    End Sub
+
 End Class
