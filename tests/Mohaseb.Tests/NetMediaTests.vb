@@ -98,14 +98,14 @@ Public Class NetMediaTests
         translate.TextBox2.Text = "Welcome"
 
         translate.SaveFileDialog1.InitialDirectory = dir
-        AnswerFileDialog(translate.SaveFileDialog1, "welcome.txt")
-        translate.Button.PerformClick()
         Dim saved As String = Path.Combine(dir, "welcome.txt")
+        AnswerFileDialog(translate.SaveFileDialog1, saved)
+        translate.Button.PerformClick()
         Assert.Equal("مرحبا بكم" & vbCrLf & vbCrLf & "Translate To  English" & vbCrLf & vbCrLf & "Welcome", File.ReadAllText(saved))
 
         translate.TextBox1.Text = ""
         translate.OpenFileDialog1.InitialDirectory = dir
-        AnswerFileDialog(translate.OpenFileDialog1, "welcome.txt")
+        AnswerFileDialog(translate.OpenFileDialog1, saved)
         translate.ButtonXP1.PerformClick()
         Assert.Equal(File.ReadAllText(saved, System.Text.Encoding.Default), translate.TextBox1.Text)
         Assert.StartsWith("مرحبا بكم", translate.TextBox1.Text)
