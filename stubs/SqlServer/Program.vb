@@ -18,35 +18,41 @@ Module Program
         Next
         Engine = New SqlEngine(Path.GetFullPath(dataDir))
 
-        Dim addr As IPAddress = IPAddress.Loopback
+        ' The loopback address, and this machine's own addresses that its name resolves to (Mono resolves
+        ' the machine's name to its interfaces' addresses, not to /etc/hosts): a client finds the
+        ' instance on whichever it asks.
+        Dim addrs As New List(Of IPAddress) From {IPAddress.Loopback}
         Try
             For Each a As IPAddress In Dns.GetHostAddresses(Environment.MachineName)
-                If a.AddressFamily = AddressFamily.InterNetwork AndAlso IPAddress.IsLoopback(a) Then addr = a : Exit For
+                If a.AddressFamily = AddressFamily.InterNetwork AndAlso Not addrs.Contains(a) Then addrs.Add(a)
             Next
         Catch
         End Try
 
-        Dim listener As New TcpListener(addr, port)
-        listener.Start()
-        port = CType(listener.LocalEndpoint, IPEndPoint).Port
+        For Each a As IPAddress In addrs
+            Dim listener As New TcpListener(a, port)
+            listener.Start()
+            port = CType(listener.LocalEndpoint, IPEndPoint).Port
+            Dim accepter As New Thread(Sub()
+                                           Do
+                                               Dim c As TcpClient = listener.AcceptTcpClient()
+                                               Dim t As New Thread(Sub() Call New TdsSession(c).Run())
+                                               t.IsBackground = True
+                                               t.Start()
+                                           Loop
+                                       End Sub)
+            accepter.IsBackground = True
+            accepter.Start()
+        Next
+        For Each a As IPAddress In addrs
+            Dim udp As New UdpClient(New IPEndPoint(a, 1434))
+            Dim tcpPort As Integer = port
+            Dim browser As New Thread(Sub() Browse(udp, tcpPort))
+            browser.IsBackground = True
+            browser.Start()
+        Next
 
-        Dim udp As New UdpClient(New IPEndPoint(addr, 1434))
-        Dim browser As New Thread(Sub() Browse(udp, port))
-        browser.IsBackground = True
-        browser.Start()
-
-        Dim accepter As New Thread(Sub()
-                                       Do
-                                           Dim c As TcpClient = listener.AcceptTcpClient()
-                                           Dim t As New Thread(Sub() Call New TdsSession(c).Run())
-                                           t.IsBackground = True
-                                           t.Start()
-                                       Loop
-                                   End Sub)
-        accepter.IsBackground = True
-        accepter.Start()
-
-        Console.WriteLine("SqlServer stand-in ready: " & Environment.MachineName & "\SQLEXPRESS on " & addr.ToString & ":" & port & ", data " & Engine.DataDir)
+        Console.WriteLine("SqlServer stand-in ready: " & Environment.MachineName & "\SQLEXPRESS on " & String.Join(", ", addrs) & " port " & port & ", data " & Engine.DataDir)
         Console.Out.Flush()
         Do While Console.In.ReadLine() IsNot Nothing
         Loop
