@@ -143,8 +143,11 @@ Module Module1
         End Try
     End Sub
 
-    ' Clears the input boxes inside one container of a form.
+    ' Clears the form's own text boxes and the input boxes inside one of its containers.
     Public Sub CLEARDATA(ByVal frm As Form, ByVal Container As Control)
+        For Each c As Control In frm.Controls
+            If TypeOf c Is TextBox Then c.Text = ""
+        Next
         For Each c As Control In Container.Controls
             If TypeOf c Is TextBox OrElse TypeOf c Is ComboBox Then
                 c.Text = ""

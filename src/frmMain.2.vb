@@ -41,6 +41,9 @@ Partial Public Class frmMAIN
         ' it. Application.Exit closes this form again, so this handler must not run twice.
         RemoveHandler Me.FormClosing, AddressOf frmMY10_FormClosing
         Application.Exit()
+        ' frmMAIN runs in frmLOGIN's ShowDialog; under Mono, Exit ends only that inner loop and the
+        ' hidden login's loop would keep the process alive, so the program ends here.
+        End
     End Sub
 
     Private Sub frmMAIN_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -55,19 +55,19 @@ Public Class LoginTests
                                If seen Is Nothing OrElse Not seen.Visible Then Return
                                t.Stop()
                                enabled = seen.MAIN1.Enabled And seen.MAIN2.Enabled And seen.MAIN3.Enabled And seen.MAIN4.Enabled And seen.MMAIN5.Enabled And seen.MAINSQL.Enabled And seen.MAIN7.Enabled And seen.ToolStripMenuItem10.Enabled
+                               RemoveHandler seen.FormClosing, CType([Delegate].CreateDelegate(GetType(FormClosingEventHandler), seen, "frmMY10_FormClosing"), FormClosingEventHandler)
                                seen.Hide()
                            End Sub
         t.Start()
         Click(login, "LinkLabel1_Click")
-        ' Closing the main window closed the settings key; later tests need it open.
-        Module1.mykey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("software \ CUSTOMS \ CUSTOMERS")
         Assert.NotNull(seen)
         Assert.EndsWith("نسخة تجريبية", seen.Text)
         Assert.True(enabled)
         Assert.True(Module1.BUTTONPRINT)
     End Sub
 
-    ' The 10-day check ends the program (End), so it runs in a program of its own, driven on the display.
+    ' Closing the main window and the 10-day check end the program (End), so they run in a program of its own,
+    ' driven on the display.
     <Fact>
     Public Sub TrialPastTenDaysEndsTheProgram()
         Dim home As String = IO.Path.Combine(IO.Path.GetTempPath(), "mohaseb-trial-" & Guid.NewGuid.ToString("N"))
@@ -79,8 +79,18 @@ Public Class LoginTests
             If config IsNot Nothing Then Exit For
             Threading.Thread.Sleep(500)
         Next
-        first.Kill()
+        ' A second click enters; the main window's End key closes it, and that ends the whole program.
+        ClickTrialLink(first)
+        For i As Integer = 1 To 60
+            If first.HasExited Then Exit For
+            Dim main As String = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)}).FirstOrDefault(Function(l) l.Contains("نسخة تجريبية"""))
+            If main IsNot Nothing Then Shell("xdotool key --window " & main.Trim.Split(" "c)(0) & " End")
+            Threading.Thread.Sleep(500)
+        Next
+        Dim closed As Boolean = first.HasExited
+        If Not closed Then first.Kill()
         first.WaitForExit()
+        Assert.True(closed)
         Assert.NotNull(config)
         IO.File.WriteAllText(config, IO.File.ReadAllText(config).Replace(Format(Date.Today, "yyyy-MM-dd"), Format(Date.Today.AddDays(-11), "yyyy-MM-dd")))
 

@@ -297,7 +297,7 @@ Public Class MainWindowSqlTests
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
                                    Dim box As TextBox = f.Controls.OfType(Of TextBox).FirstOrDefault
-                                   If box Is Nothing OrElse TypeOf f Is frmMAIN OrElse answers.Count = 0 Then Continue For
+                                   If box Is Nothing OrElse f.GetType() IsNot GetType(Form) OrElse answers.Count = 0 Then Continue For
                                    box.Text = answers.Dequeue()
                                    CType(f.AcceptButton, Button).PerformClick()
                                Next

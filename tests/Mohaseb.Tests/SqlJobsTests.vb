@@ -87,6 +87,7 @@ Public Class SqlJobsTests
         users.Show()
         Invoke(users, "ADDBUTTON_Click")
         Assert.Equal("2", users.TEXTBOX1.Text)
+        Assert.Equal("", users.TEXTBOX2.Text)
         users.TEXTBOX2.Text = "ali"
         users.TEXTBOX3.Text = "pw9"
         users.TEXTBOX4.Text = "pw9"
