@@ -906,7 +906,7 @@ Partial Class frmMAIN
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.AutoSize = False
+        Me.MenuStrip1.AutoSize = True
         Me.MenuStrip1.BackColor = System.Drawing.SystemColors.GrayText
         Me.MenuStrip1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.MenuStrip1.ContextMenuStrip = Me.MAIN5

@@ -208,7 +208,7 @@ Partial Public Class frmMAIN
         ' with it.
         If smom = "YES" Then
             ff1.Label1.Text = "البوم " & Format(Now, ("dddd")) & vbCrLf & vbCrLf & Format(Now, ("dd--MMMM--yyyy")) & vbCrLf & vbCrLf & "اهلاَ ومرحباً بكم مع برنامج" & vbCrLf & vbCrLf & "محاسبة مكاتب النقل والملاحة" & vbCrLf & vbCrLf & " رصيدك النهائى اليوم " & vbCrLf & vbCrLf & ModuleBalanceMoment.Fs5() & "ج م"
-            ff1.Show()
+            BeginInvoke(New MethodInvoker(AddressOf ff1.Show))
             MENU16.Visible = True
             ToolStripSeparator29.Visible = True
         ElseIf smom = "NO" Then
@@ -220,7 +220,7 @@ Partial Public Class frmMAIN
         ' The date screen opens only when MYVDATE returns True and SHOWPROMISED is "YES". Both
         ' conditions are needed.
         If MYVDATE() = True And sPRO = "YES" Then
-            ff.Show()
+            BeginInvoke(New MethodInvoker(AddressOf ff.Show))
         Else
             ff.Close()
         End If

@@ -52,9 +52,9 @@ Public Class frmOPTIONS
         Me.ComboBox10.Text = Module1.mykey.GetValue("TNEWS", "NO")
         Me.ComboBox11.Text = Module1.mykey.GetValue("eplor", "NO")
         Me.Label8.Text = Module1.mykey.GetValue("SONG", "None")
-        Me.ComboBox12.Text = Module1.mykey.GetValue("SHOWMOVIES", "NO")
-        Me.ComboBox13.Text = Module1.mykey.GetValue("SHOWMOMENT", "NO")
-        Me.ComboBox14.Text = Module1.mykey.GetValue("SHOWPROMISED", "NO")
+        Me.ComboBox12.Text = Module1.mykey.GetValue("SHOWMOVIES", "YES")
+        Me.ComboBox13.Text = Module1.mykey.GetValue("SHOWMOMENT", "YES")
+        Me.ComboBox14.Text = Module1.mykey.GetValue("SHOWPROMISED", "YES")
     End Sub
     Private Sub CMDPATHSONG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMDPATHSONG.Click
         On Error Resume Next

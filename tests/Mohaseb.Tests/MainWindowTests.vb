@@ -86,6 +86,22 @@ Public Class MainWindowTests
         Drop(again)
     End Sub
     <Fact>
+    Public Sub OptionsAppliedUntouchedOnAFreshProfileKeepTheStartSwitches()
+        Dim switches As String() = {"SHOWMOVIES", "SHOWMOMENT", "SHOWPROMISED"}
+        For Each name As String In switches
+            mykey.DeleteValue(name, False)
+        Next
+        Dim main As New frmMAIN
+        Invoke(main, "MENU23_Click")
+        Dim opt As frmOPTIONS = OpenForm(Of frmOPTIONS)()
+        Invoke(opt, "ButtonAPPLY_Click")
+        opt.Dispose()
+        main.Dispose()
+        For Each name As String In switches
+            Assert.Equal("YES", mykey.GetValue(name, "missing"))
+        Next
+    End Sub
+    <Fact>
     Public Sub ToolbarAndNewsBarTogglesPersist()
         mykey.SetValue("TBAR", "NO")
         mykey.SetValue("TNEWS", "NO")
