@@ -159,6 +159,12 @@ Partial Public Class frmMAIN
                 AxWindowsMediaPlayer1.Ctlcontrols.stop()
         End Select
 
+        ' The menu bar sizes itself: where its captions take a second row, what lies below it moves
+        ' down as much.
+        Dim grow As Integer = Math.Max(0, MenuStrip1.Bottom - Panel1.Top)
+        For Each c As Control In New Control() {Panel1, ToolStrip1, AxWindowsMediaPlayer1, Button1}
+            c.Top += grow
+        Next
         Select Case MY1BAR
             Case "YES"
                 ToolStrip1.Visible = True
