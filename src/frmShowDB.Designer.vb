@@ -154,6 +154,7 @@ Partial Class frmShowDB
         DataGridViewCellStyle8.SelectionBackColor = System.Drawing.Color.Gold
         DataGridViewCellStyle8.SelectionForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.DataGridView1.RowsDefaultCellStyle = DataGridViewCellStyle8
+        Me.DataGridView1.RowTemplate.Height = 30
         Me.DataGridView1.Size = New System.Drawing.Size(757, 186)
         Me.DataGridView1.TabIndex = 530
         '

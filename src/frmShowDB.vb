@@ -48,7 +48,7 @@ Public Class frmShowDB
         Me.Dispose()
     End Sub
 
-    Private Sub frmShowDB_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmShowDB_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.F3
@@ -416,6 +416,7 @@ Public Class frmShowDB
 
         With DataGridView1
             .DataBindings.Clear()
+            .DataSource = Nothing
             .DataSource = bs
             .AutoGenerateColumns = True
         End With
@@ -476,9 +477,9 @@ Public Class frmShowDB
                 Me.Cursor = Cursors.WaitCursor
                 ' Remove selected  rows    
                 For Each item As DataGridViewRow In DataGridView1.SelectedRows
-                    ' Removing a bound grid row deletes its DataRow in ds, and the Update below
-                    ' sends those deletions as DELETE statements.
-                    DataGridView1.Rows.RemoveAt(item.Index)
+                    ' Deleting the row's DataRowView marks its DataRow in ds as deleted, and the
+                    ' Update below sends those deletions as DELETE statements.
+                    CType(item.DataBoundItem, DataRowView).Delete()
                 Next
                 Dim ds1 As DataSet = ds.GetChanges()
                 Dim cnn As System.Data.SqlClient.SqlConnection
@@ -735,6 +736,7 @@ Public Class frmShowDB
         bs.DataMember = ListBox1.Text
         With DataGridView1
             .DataBindings.Clear()
+            .DataSource = Nothing
             .DataSource = bs
             .AutoGenerateColumns = True
         End With

@@ -270,6 +270,12 @@ Public Class SqlScreensTests
             f.BindingContext(f.DataGridView1.DataSource).EndCurrentEdit()
             Assert.Contains("تم تعديل البيانات بنجاح", Click(f, "ButtonSave_Click"))
             Assert.Equal("دفتر", Query(db, "SELECT Name FROM Items WHERE ID = 2").Rows(0)(0))
+            ' After the save the grid shows the table again, and a row deleted there leaves the database.
+            Assert.Equal(2, f.DataGridView1.Columns.Count)
+            f.DataGridView1.ClearSelection()
+            f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) Not r.IsNewRow AndAlso CInt(r.Cells("ID").Value) = 1).Selected = True
+            Assert.Contains("تمت عملية الحذف بنجاح", Click(f, "ButtonDelrecord_Click"))
+            Assert.Equal(2, CInt(Query(db, "SELECT ID FROM Items").Rows.Cast(Of DataRow).Single()(0)))
         Finally
             f.Close()
         End Try
