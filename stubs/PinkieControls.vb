@@ -19,6 +19,17 @@ Namespace PinkieControls
         Public Property Scheme As Schemes = Schemes.Blue
         Public Property Hint As String = ""
 
+        ' The XP button paints its caption itself, never see-through: a transparent colour (one
+        ' inherited from its form) is drawn opaque, as Windows draws it.
+        Public Overrides Property ForeColor As Color
+            Get
+                Return Color.FromArgb(255, MyBase.ForeColor)
+            End Get
+            Set(value As Color)
+                MyBase.ForeColor = value
+            End Set
+        End Property
+
         Public Property TextColor As Color
             Get
                 Return ForeColor
