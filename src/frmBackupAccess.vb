@@ -20,14 +20,15 @@ Public Class frmBackupAccess
             Dim path As String
 
             OldPath = TextBox7.Text
-            path = "C:\myDB_BackUp.mdb"
+            path = IO.Path.Combine(IO.Path.GetTempPath, "myDB_BackUp.mdb")
 
             'check if file  exists in the destination directory
             If File.Exists(OldPath) Then
                 'create db 
                 Dim dbe As New DAO.DBEngine
-                ' DAO CompactDatabase refuses to write over an existing target, so the fixed
-                ' temporary file must be gone before this call.
+                ' DAO CompactDatabase refuses to write over an existing target, so a working copy
+                ' left by a failed run is deleted first.
+                If File.Exists(path) Then File.Delete(path)
                 dbe.CompactDatabase(TextBox7.Text, path)
             End If
             ' Copying back with overwrite replaces the selected database in place, so the source
@@ -36,11 +37,9 @@ Public Class frmBackupAccess
                 'Copy files to the user selected directory
                 File.Copy(path, TextBox7.Text, True)
             End If
-            ' The temporary file is deleted so the next compaction can create it again. If a run
-            ' fails before this point, the file stays behind and later compactions fail until it
-            ' is removed.
-            If File.Exists("C:\myDB_BackUp.mdb") Then
-                File.Delete("C:\myDB_BackUp.mdb")
+            ' The working copy is deleted so the next compaction can create it again.
+            If File.Exists(path) Then
+                File.Delete(path)
             End If
 
             ' The loop runs only after the work has finished and does not measure it. Its one

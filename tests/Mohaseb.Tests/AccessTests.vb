@@ -93,6 +93,40 @@ Public Class AccessTests
     End Sub
 
     <Fact>
+    Public Sub CompactShrinksTheFileInPlaceAndKeepsItsDataTwiceInARow()
+        Dim seen As New List(Of String)
+        Dim file As String = NewProgramMdb(seen).TextBox1.Text
+        ' Appointments written through the agenda, all but the first deleted again: free pages to compact.
+        RSSModule.constring6 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & file
+        Dim agenda As New frmDATE
+        MainWindowTests.ClosingMessageBoxes(Sub()
+                                                For i As Integer = 1 To 5
+                                                    agenda.TextBox1.Text = New String("x"c, 100000)
+                                                    Invoke(agenda, "ButtonSAVE_Click")
+                                                Next
+                                            End Sub)
+        agenda.Dispose()
+        Dim cn As New ADODB.Connection With {.ConnectionString = RSSModule.constring6}
+        cn.Open()
+        cn.Execute("DELETE FROM TNote WHERE FIELD1 > 1")
+        cn.Close()
+        ' A working copy left behind by a failed run does not stop the compaction.
+        IO.File.WriteAllText(Path.Combine(Path.GetTempPath, "myDB_BackUp.mdb"), "leftover")
+        Dim size As Long = New FileInfo(file).Length
+        Dim b As New frmBackupAccess
+        b.Show()
+        b.TextBox7.Text = file
+        Dim texts As List(Of String) = MainWindowTests.ClosingMessageBoxes(Sub()
+                                                                               Invoke(b, "ButtonCOMPACT_Click")
+                                                                               Invoke(b, "ButtonCOMPACT_Click")
+                                                                           End Sub)
+        b.Close()
+        Assert.Equal(New String() {"تمت العملية بنجاح", "تمت العملية بنجاح"}, texts.ToArray)
+        Assert.True(New FileInfo(file).Length < size)
+        Assert.True(MYVDATE())
+    End Sub
+
+    <Fact>
     Public Sub BackupAndRestoreCopyTheFile()
         Dim seen As New List(Of String)
         Dim file As String = NewProgramMdb(seen).TextBox1.Text
