@@ -674,10 +674,9 @@ Public Class calculatorform
                 btce.PerformClick()
             Case Keys.F11
                 Mnureset.PerformClick()
-            ' End stops the process without raising Closing, so memory and window position are not
-            ' saved for F12. Escape goes through Me.Close, which does save them.
+            ' F12, like Escape, goes through Me.Close, which saves memory and window position.
             Case Keys.F12
-                End
+                Me.Close()
             Case Keys.Delete
                 btclear.PerformClick()
             Case Keys.Back
@@ -1018,7 +1017,7 @@ Public Class calculatorform
 
         Dim registrykey As Microsoft.Win32.RegistryKey
         registrykey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("software \ CUSTOMS \ CUSTOMERS")
-        registrykey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Startup, True)
+        registrykey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Startup)
         registrykey.DeleteValue("Mohaseb1", False)
 
 

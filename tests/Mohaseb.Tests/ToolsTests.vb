@@ -24,6 +24,15 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub CalculatorStartupButtonRemovesTheRunEntryWhereThereIsNone()
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Windows\CurrentVersion\Run", False)
+        Dim calc As New calculatorform
+        Click(calc, "Button1_Click")
+        Assert.Null(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run").GetValue("Mohaseb1"))
+        calc.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub CalculatorMemoryStoresRecallsAndKeepsAcrossRuns()
         calculatorform.m1 = 0 : calculatorform.m2 = 0 : calculatorform.m3 = 0 : calculatorform.m4 = 0
         Dim calc As New calculatorform
@@ -44,8 +53,9 @@ Public Class ToolsTests
         stat.Show()
         Assert.Equal("m2 = 42", stat.lblm2.Text)
         stat.Close()
-        ' Closing saves the slots; the next calculator's Load reads them back.
-        calc.Close()
+        ' F12 closes the calculator, which saves the slots; the next calculator's Load reads them back.
+        calc.GetType().GetMethod("calculatorform_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(calc, New Object() {calc, New KeyEventArgs(Keys.F12)})
+        Assert.False(calc.Visible)
         calculatorform.m2 = 0
         Dim calc2 As New calculatorform
         calc2.Show()
