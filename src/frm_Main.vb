@@ -34,13 +34,15 @@ Public Class frm_Main
         imgsCurnCnt = (item.Index + 1) & " / " & lvImgs.Items.Count
         img = Image.FromFile(imgPath4mlvimgs)
         pimg = Image.FromFile(imgPath4mlvimgs)
-        picImg.Image = pimg
+        ' The viewer paints its own copy: the editor disposes pimg when it deletes the file.
+        picImg.Image = New Bitmap(pimg)
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click, lvImgs.DoubleClick
         If lvImgs.SelectedItems.Count = 0 Then Exit Sub
         Dim ed As New frm_Editor
         ed.Dimg.Image = img
+        AddHandler ed.FormClosed, AddressOf frm_Main_Activated
         ed.Show()
     End Sub
 
@@ -67,7 +69,8 @@ Public Class frm_Main
         frm.ShowDialog()
     End Sub
 
-    ' An editor has closed and may have deleted the file: list the folder again.
+    ' An editor has closed and may have deleted the file: list the folder again (on the editor's
+    ' FormClosed too, since a window closing need not activate this one).
     Private Sub frm_Main_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         If ReceivedFocus4mEditor And folder <> "" Then
             ReceivedFocus4mEditor = False

@@ -132,6 +132,34 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub ImageDeletedInTheEditorLeavesTheViewerPaintingAndListsTheFolderAgain()
+        Dim path As String = MakeImage("gone.bmp")
+        Dim viewer As New frm_Main
+        viewer.Show()
+        viewer.ListImages(IO.Path.GetDirectoryName(path))
+        viewer.lvImgs.Items(0).Selected = True
+        Click(viewer, "btnEdit_Click")
+        Dim ed As frm_Editor = OpenForm(Of frm_Editor)()
+        ' The editor asks before it deletes: a timer answers Yes.
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   If f.GetType.Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
+                               Next
+                           End Sub
+        t.Start()
+        ed.GetType().GetMethod("ToolBar1_ButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ed, New Object() {ed.tb, New ToolBarButtonClickEventArgs(ed.btnDelete)})
+        t.Stop()
+        Assert.False(IO.File.Exists(path))
+        Using shot As New Bitmap(viewer.picImg.Width, viewer.picImg.Height)
+            viewer.picImg.DrawToBitmap(shot, New Rectangle(0, 0, shot.Width, shot.Height))
+        End Using
+        ed.Close()
+        Assert.Equal(0, viewer.lvImgs.Items.Count)
+        viewer.Close()
+    End Sub
+
+    <Fact>
     Public Sub LevelsScaleTheChannelTheyName()
         imgPath4mlvimgs = MakeImage("white.bmp")
         Using bmp As New Bitmap(imgPath4mlvimgs)
