@@ -265,11 +265,11 @@ Public Class frmSearchCustoms
 
                 Dim strDate2 As String
                 Dim strDate3 As String
-                ' Argument list for Crystal's DateTime(year, month, day, hour, minute, second),
-                ' with the time fixed at midnight. DateTimePicker4 is the start (beside "من") and
-                ' DateTimePicker3 is the end (beside "الى").
+                ' Argument list for Crystal's DateTime(year, month, day, hour, minute, second):
+                ' the start at midnight, the end at the last second of its day. DateTimePicker4 is
+                ' the start (beside "من") and DateTimePicker3 is the end (beside "الى").
                 strDate3 = Format(DateTimePicker4.Value, "yyyy, MM, dd, 00, 00, 00")
-                strDate2 = Format(DateTimePicker3.Value, "yyyy, MM, dd, 00, 00, 00")
+                strDate2 = Format(DateTimePicker3.Value, "yyyy, MM, dd, 23, 59, 59")
                 Dim rpt As New rptAMS
                 Dim atxtItem412 As CrystalDecisions.CrystalReports.Engine.TextObject = _
                                                rpt.Section1.ReportObjects.Item("Text10")
@@ -277,8 +277,8 @@ Public Class frmSearchCustoms
                                     & " الى " & Format(DateTimePicker3.Value, "dd - MM - yyyy")
 
                 Call GETSERVERNAMEANDDATABASENAME(rpt, MYDATABASE1, "", "")
-                ' Both bounds are at midnight, so on the end day only rows stamped exactly at
-                ' midnight fall inside the range. The client filter is ANDed with the date range.
+                ' The whole end day falls inside the range. The client filter is ANDed with the
+                ' date range.
                 rpt.RecordSelectionFormula = "{CABLESCUSTOMSEMPLOYEES.CEMP2} in DateTime (" & strDate3 & ") to DateTime (" _
                                     & strDate2 & ")" & "AND {CABLESCUSTOMSEMPLOYEES.CEMP28}='" & FormulaText(combo2.Text) & "'"
                 CrystalReportViewer1.ReportSource = rpt
@@ -368,7 +368,7 @@ Public Class frmSearchCustoms
             Case Is = "رقم الشهادة"
                 Dim rpt As New rptSearchCustoms
                 Call GETSERVERNAMEANDDATABASENAME(rpt, MYDATABASE1, "", "")
-                rpt.RecordSelectionFormula = "{CABLESCUSTOMSEMPLOYEES.CEMP3}=" & combo2.Text & ""
+                rpt.RecordSelectionFormula = "{CABLESCUSTOMSEMPLOYEES.CEMP3}='" & FormulaText(combo2.Text) & "'"
                 Dim txtItem4 As CrystalDecisions.CrystalReports.Engine.TextObject = _
                                               rpt.Section1.ReportObjects.Item("Text2")
                 txtItem4.Text = combo1.Text & " : " & combo2.Text
@@ -527,7 +527,7 @@ Public Class frmSearchCustoms
                 ' strDate is the start from DateTimePicker4, and strDate1 is the end from
                 ' DateTimePicker3.
                 strDate = Format(DateTimePicker4.Value, "yyyy, MM, dd, 00, 00, 00")
-                strDate1 = Format(DateTimePicker3.Value, "yyyy, MM, dd, 00, 00, 00")
+                strDate1 = Format(DateTimePicker3.Value, "yyyy, MM, dd, 23, 59, 59")
                 Dim rpt As New rptSearchCustoms
                 Call GETSERVERNAMEANDDATABASENAME(rpt, MYDATABASE1, "", "")
 
@@ -537,7 +537,7 @@ Public Class frmSearchCustoms
                 txtItem4.Text = "خلال الفترة من  " _
                           & Format(DateTimePicker4.Value, "dd - MM - yyyy") & " الى " _
                                     & Format(DateTimePicker3.Value, "dd - MM - yyyy")
-                ' Same midnight-to-midnight range on CEMP2 as the senior-clients report.
+                ' Same whole-day range on CEMP2 as the senior-clients report.
                 rpt.RecordSelectionFormula = "{CABLESCUSTOMSEMPLOYEES.CEMP2} in DateTime (" & strDate & ") to DateTime (" _
                                 & strDate1 & ")"
                 CrystalReportViewer1.ReportSource = rpt
@@ -595,8 +595,8 @@ Public Class frmSearchCustoms
             Case Is = "رقم الشهادة"
                 Dim rpt As New rptSearchCustoms
                 Call GETSERVERNAMEANDDATABASENAME(rpt, MYDATABASE1, "", "")
-                ' Here the certificate number is compared as a quoted string. In
-                ' combo2_SelectedIndexChanged the value goes into the formula without quotes.
+                ' The certificate number is compared as a quoted string, as in
+                ' combo2_SelectedIndexChanged.
                 rpt.RecordSelectionFormula = "{CABLESCUSTOMSEMPLOYEES.CEMP3}='" & FormulaText(combo2.Text) & "'"
 
                 Dim txtItem4 As CrystalDecisions.CrystalReports.Engine.TextObject = _

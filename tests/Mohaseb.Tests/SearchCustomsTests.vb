@@ -10,9 +10,9 @@ Public Class SearchCustomsTests
     Private Shared ReadOnly Columns() As String = {"CEMP1", "CEMP2", "CEMP3", "CEMP4", "CEMP5", "CEMP7", "CEMP9", "CEMP10", "CEMP14", "CEMP16", "CEMP25", "CEMP27", "CEMP28"}
     Private Shared ReadOnly Rows()() As Object = {
         New Object() {1, #1/5/2024#, "101", "A-1", "كابلات", "ماريديان", "B-7", "شركة النور", "يناير", "دولار", "جمرك السويس", "حاوية 40 قدم", "شركة الامل"},
-        New Object() {2, #2/10/2024#, "102", "A-2", "محولات", "ماريديان", "B-8", "شركة النور", "فبراير", "يورو", "جمرك بورسعيد", "طرود", "شركة الفجر"},
+        New Object() {2, #2/10/2024#, "A-77", "A-2", "محولات", "ماريديان", "B-8", "شركة النور", "فبراير", "يورو", "جمرك بورسعيد", "طرود", "شركة الفجر"},
         New Object() {3, #2/20/2024#, "103", "A-3", "كابلات", "التوكيل العربي", "B-9", "O'Brien", "فبراير", "دولار", "جمرك السويس", "حاوية تنك", "شركة الامل"},
-        New Object() {4, #3/15/2024#, "104", "A-4", "عدادات", "التوكيل العربي", "B-10", "شركة النور", "مارس", "دولار", "جمرك السويس", "صناديق", "شركة الفجر"}}
+        New Object() {4, #3/15/2024 2:30:00 PM#, "104", "A-4", "عدادات", "التوكيل العربي", "B-10", "شركة النور", "مارس", "دولار", "جمرك السويس", "صناديق", "شركة الفجر"}}
 
     Private Shared main As frmMAIN
     Private ReadOnly frm As frmSearchCustoms
@@ -84,14 +84,15 @@ Public Class SearchCustomsTests
         Assert.Equal("المورد : O'Brien", Heading())
     End Sub
 
-    ' The certificate number picked in combo2 goes into the formula without quotes.
+    ' The certificate number picked in combo2 goes into the formula quoted.
     <Fact>
     Public Sub CertificatePickedShowsItsRow()
         frm.combo1.SelectedItem = "رقم الشهادة"
-        Pick("102")
+        Pick("A-77")
         Assert.Equal(New Integer() {2}, Shown())
     End Sub
 
+    ' Row 4 is stamped in the afternoon of the period's last day.
     <Fact>
     Public Sub CertificateDateRangeShowsRowsInside()
         frm.combo1.SelectedItem = "ناريخ الشهادة"
