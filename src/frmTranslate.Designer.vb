@@ -279,6 +279,7 @@ Partial Class frmTranslate
         '
         'TextBox1
         '
+        Me.TextBox1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.TextBox1.ForeColor = System.Drawing.Color.Blue
         Me.TextBox1.Location = New System.Drawing.Point(12, 78)
         Me.TextBox1.Multiline = True
@@ -290,6 +291,7 @@ Partial Class frmTranslate
         '
         'TextBox2
         '
+        Me.TextBox2.ContextMenuStrip = Me.ContextMenuStrip2
         Me.TextBox2.ForeColor = System.Drawing.Color.Blue
         Me.TextBox2.Location = New System.Drawing.Point(12, 266)
         Me.TextBox2.Multiline = True

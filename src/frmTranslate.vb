@@ -184,10 +184,10 @@ Public Class frmTranslate
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If SaveFileDialog1.FileName = "" Then Exit Sub
 
-        ' The append flag is True, so saving to an existing file adds to its end instead of
-        ' replacing it. The saved text is the source, a blank line, "Translate To" with the target
-        ' name, another blank line, then the translation.
-        My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, TextBox1.Text.Trim & vbCrLf & vbCrLf & "Translate To  " & ComboBox2.Text.Trim & vbCrLf & vbCrLf & TextBox2.Text.Trim, True)
+        ' The append flag is False, so saving to an existing file (the dialog asks first) replaces
+        ' it. The saved text is the source, a blank line, "Translate To" with the target name,
+        ' another blank line, then the translation.
+        My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, TextBox1.Text.Trim & vbCrLf & vbCrLf & "Translate To  " & ComboBox2.Text.Trim & vbCrLf & vbCrLf & TextBox2.Text.Trim, False)
 
     End Sub
 
@@ -212,7 +212,7 @@ Public Class frmTranslate
 
     Private Sub mnu1copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu1copy.Click
         Try
-            TextBox1.Copy()
+            TextBox2.Copy()
 
         Catch ex As Exception
             MessageBox.Show("نسخ", "غير قادر على نسخ الملف", MessageBoxButtons.OK, MessageBoxIcon.Error)

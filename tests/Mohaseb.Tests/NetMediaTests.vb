@@ -102,6 +102,19 @@ Public Class NetMediaTests
         AnswerFileDialog(translate.SaveFileDialog1, saved)
         translate.Button.PerformClick()
         Assert.Equal("مرحبا بكم" & vbCrLf & vbCrLf & "Translate To  English" & vbCrLf & vbCrLf & "Welcome", File.ReadAllText(saved))
+        ' Saved again to the same file: the dialog asks to replace it, and Yes replaces it.
+        translate.TextBox2.Text = "Hello"
+        Dim yes As New Timer With {.Interval = 100}
+        AddHandler yes.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                     If f.GetType.Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
+                                 Next
+                             End Sub
+        yes.Start()
+        AnswerFileDialog(translate.SaveFileDialog1, saved)
+        translate.Button.PerformClick()
+        yes.Stop()
+        Assert.Equal("مرحبا بكم" & vbCrLf & vbCrLf & "Translate To  English" & vbCrLf & vbCrLf & "Hello", File.ReadAllText(saved))
 
         translate.TextBox1.Text = ""
         translate.OpenFileDialog1.InitialDirectory = dir
