@@ -199,9 +199,9 @@ Public Class frmEgyPlayer
                     ' Windows). For "C:\Music\song.mp3" the reversed string has its first "\" at
                     ' index 8, so Substring(17 - 8) gives "song.mp3".
                     Fn = ff.Substring((Len(ff) - fFn.IndexOfAny("\/".ToCharArray())))
-                    ' Cuts the name at its first dot, so "song.mp3" becomes "song" and "a.b.mp3"
-                    ' becomes "a".
-                    fn1 = Strings.Left(Fn, Fn.IndexOf("."))
+                    ' Cuts the name at its extension's dot, so "song.mp3" becomes "song" and
+                    ' "01. Intro.mp3" becomes "01. Intro".
+                    fn1 = Strings.Left(Fn, Fn.LastIndexOf("."))
                     ListBox2.Items.Add(fn1)
                 Next
                 ListBox1.SelectedIndex = 0

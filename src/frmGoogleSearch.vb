@@ -7,10 +7,10 @@ Public Class frmGoogleSearch
 
     Private Sub FullButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullButton.Click
         On Error Resume Next
-        ' The list stays hidden even when the user answers No.
-        ListView1.Visible = False
 
         If MessageBox.Show("هل تريد فتح كل روابط البحث", "فتح الكل", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
+            ' The list is hidden only when the pages are opened.
+            ListView1.Visible = False
             Dim i As Integer
             For i = 0 To ListView1.Items.Count - 1
                 ' Each result opens in its own Internet Explorer process.
