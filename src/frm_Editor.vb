@@ -552,8 +552,11 @@ Public Class frm_Editor
             gp = New GraphicsPath
 
             ' The selection is stored in Dimg client coordinates, taken from MouseDown and
-            ' MouseMove.
-            gp.AddRectangle(New Rectangle(PrevPosX, PrevPosY, recW, recH))
+            ' MouseMove. Dimg shows the image stretched to its size, so the selection is scaled
+            ' to the image's pixels.
+            Dim sx As Double = Dimg.Image.Width / Dimg.ClientSize.Width
+            Dim sy As Double = Dimg.Image.Height / Dimg.ClientSize.Height
+            gp.AddRectangle(New Rectangle(PrevPosX * sx, PrevPosY * sy, recW * sx, recH * sy))
 
             g.SetClip(gp)
             g.DrawImage(Dimg.Image, 0, 0, Dimg.Image.Width, Dimg.Image.Height)

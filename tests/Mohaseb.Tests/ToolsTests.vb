@@ -160,6 +160,31 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub CropOfTheFittedImageKeepsTheSelectedRegion()
+        Dim path As String = MakeImage("crop.bmp")
+        Dim viewer As New frm_Main
+        viewer.Show()
+        viewer.ListImages(IO.Path.GetDirectoryName(path))
+        viewer.lvImgs.Items(0).Selected = True
+        Click(viewer, "btnEdit_Click")
+        Dim ed As frm_Editor = OpenForm(Of frm_Editor)()
+        ' Fitted to the window, then the user drags over the middle of the blue right half as the editor shows it.
+        Click(ed, "MenuItem4_Click")
+        ed.crop.Pushed = True
+        Dim w As Integer = ed.Dimg.ClientSize.Width, h As Integer = ed.Dimg.ClientSize.Height
+        Dim mouse = Sub(handler As String, x As Integer, y As Integer) ed.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ed, New Object() {ed.Dimg, New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        mouse("Dimg_MouseDown", w * 6 \ 10, h \ 4)
+        mouse("Dimg_MouseMove", w * 9 \ 10, h * 3 \ 4)
+        Click(ed, "mnuCropTraget_Click")
+        Dim b As Bitmap = ed.Dimg.Image
+        Assert.Equal(Color.Blue.ToArgb(), b.GetPixel(30, 10).ToArgb())
+        Assert.Equal(0, b.GetPixel(30, 2).A)
+        Assert.Equal(0, b.GetPixel(10, 10).A)
+        ed.Close()
+        viewer.Close()
+    End Sub
+
+    <Fact>
     Public Sub LevelsScaleTheChannelTheyName()
         imgPath4mlvimgs = MakeImage("white.bmp")
         Using bmp As New Bitmap(imgPath4mlvimgs)
