@@ -214,6 +214,7 @@ Partial Public Class frmMAIN
         ' with it.
         If smom = "YES" Then
             ff1.Label1.Text = "البوم " & Format(Now, ("dddd")) & vbCrLf & vbCrLf & Format(Now, ("dd--MMMM--yyyy")) & vbCrLf & vbCrLf & "اهلاَ ومرحباً بكم مع برنامج" & vbCrLf & vbCrLf & "محاسبة مكاتب النقل والملاحة" & vbCrLf & vbCrLf & " رصيدك النهائى اليوم " & vbCrLf & vbCrLf & ModuleBalanceMoment.Fs5() & "ج م"
+            AddHandler ff1.FormClosed, AddressOf StartWindow_FormClosed
             BeginInvoke(New MethodInvoker(AddressOf ff1.Show))
             MENU16.Visible = True
             ToolStripSeparator29.Visible = True
@@ -226,6 +227,7 @@ Partial Public Class frmMAIN
         ' The date screen opens only when MYVDATE returns True and SHOWPROMISED is "YES". Both
         ' conditions are needed.
         If MYVDATE() = True And sPRO = "YES" Then
+            AddHandler ff.FormClosed, AddressOf StartWindow_FormClosed
             BeginInvoke(New MethodInvoker(AddressOf ff.Show))
         Else
             ff.Close()
@@ -233,6 +235,12 @@ Partial Public Class frmMAIN
         ' CreateDirectory does nothing when the folder already exists, so this is safe on every
         ' start.
         IO.Directory.CreateDirectory(Application.StartupPath & "\DOCUMENTS")
+    End Sub
+
+    ' The greeting and the agenda open once this window's modal loop runs; under Mono the keyboard
+    ' does not come back to this window when they close, so it takes the focus again.
+    Private Sub StartWindow_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        Focus()
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick

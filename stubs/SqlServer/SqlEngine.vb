@@ -205,7 +205,21 @@ Public Class SqlEngine
     End Function
 
     ' ---- statement splitting and translation ----
-    ' Splits a batch at top-level semicolons and before SET options written without one.
+    ' Splits a batch at top-level semicolons, before SET options written without one, and before
+    ' a statement keyword that starts the next statement, as SQL Server reads a batch.
+    Private Shared ReadOnly StatementStart As New Regex("^(INSERT|UPDATE|DELETE|CREATE|DROP|ALTER|EXEC|EXECUTE|DECLARE|TRUNCATE|USE|SELECT)\b", RegexOptions.IgnoreCase)
+
+    ' Whether keyword k continues the statement stmt: the statement of an IF, ON DELETE/UPDATE,
+    ' UNION ALL SELECT, ... AS SELECT, ALTER TABLE t DROP/ALTER ..., INSERT ... SELECT/EXEC.
+    Private Shared Function Continues(stmt As String, k As String) As Boolean
+        Dim t As String = stmt.Trim.ToUpperInvariant
+        k = k.ToUpperInvariant
+        Dim last As String = Regex.Match(t, "(\w+)\s*$").Groups(1).Value
+        If t.StartsWith("IF") OrElse {"ON", "UNION", "ALL", "EXCEPT", "INTERSECT", "AS"}.Contains(last) Then Return True
+        If t.StartsWith("ALTER") AndAlso (k = "DROP" OrElse k = "ALTER") Then Return True
+        Return t.StartsWith("INSERT") AndAlso (k = "SELECT" OrElse k.StartsWith("EXEC")) AndAlso Not Regex.IsMatch(t, "\bVALUES\b")
+    End Function
+
     Private Shared Function Split(sql As String) As List(Of String)
         Dim list As New List(Of String)
         Dim cur As New StringBuilder
@@ -239,6 +253,10 @@ Public Class SqlEngine
             If depth = 0 AndAlso (i = 0 OrElse Not (Char.IsLetterOrDigit(sql(i - 1)) OrElse sql(i - 1) = "_"c)) AndAlso
                Regex.IsMatch(sql.Substring(i, Math.Min(30, sql.Length - i)), "^SET\s+(FMTONLY|NO_BROWSETABLE|NOCOUNT)\b", RegexOptions.IgnoreCase) AndAlso cur.ToString.Trim <> "" Then
                 list.Add(cur.ToString) : cur.Clear()
+            End If
+            If depth = 0 AndAlso (i = 0 OrElse Not (Char.IsLetterOrDigit(sql(i - 1)) OrElse sql(i - 1) = "_"c OrElse sql(i - 1) = "@"c)) AndAlso cur.ToString.Trim <> "" Then
+                Dim k As Match = StatementStart.Match(sql.Substring(i, Math.Min(10, sql.Length - i)))
+                If k.Success AndAlso Not Continues(cur.ToString, k.Value) Then list.Add(cur.ToString) : cur.Clear()
             End If
             cur.Append(ch)
             i += 1

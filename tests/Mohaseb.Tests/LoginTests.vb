@@ -79,12 +79,19 @@ Public Class LoginTests
             If config IsNot Nothing Then Exit For
             Threading.Thread.Sleep(500)
         Next
-        ' A second click enters; the main window's End key closes it, and that ends the whole program.
+        ' A second click enters; the greeting is closed with Escape, then the main window's End key
+        ' closes it, and that ends the whole program.
         ClickTrialLink(first)
         For i As Integer = 1 To 60
             If first.HasExited Then Exit For
-            Dim main As String = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)}).FirstOrDefault(Function(l) l.Contains("نسخة تجريبية"""))
-            If main IsNot Nothing Then Shell("xdotool key --window " & main.Trim.Split(" "c)(0) & " End")
+            Dim windows As String() = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)})
+            Dim greeting As String = windows.FirstOrDefault(Function(l) l.Contains("""التنبيهات"""))
+            Dim main As String = windows.FirstOrDefault(Function(l) l.Contains("نسخة تجريبية"""))
+            If greeting IsNot Nothing Then
+                Shell("xdotool key --window " & greeting.Trim.Split(" "c)(0) & " Escape")
+            ElseIf main IsNot Nothing Then
+                Shell("xdotool key --window " & main.Trim.Split(" "c)(0) & " End")
+            End If
             Threading.Thread.Sleep(500)
         Next
         Dim closed As Boolean = first.HasExited

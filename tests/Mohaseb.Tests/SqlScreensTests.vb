@@ -96,14 +96,14 @@ Public Class SqlScreensTests
             Module1.ExecuteSql("SCRNEW", "INSERT INTO Goods (Title) VALUES (N'a')")
             Assert.Equal(1, CInt(Query("SCRNEW", "SELECT ID FROM Goods").Rows(0)(0)))
 
-            ' A script file of GO batches runs against the chosen database.
+            ' A script file of GO batches, one of two statements without ";", runs against the chosen database.
             Dim script As String = Path.Combine(Folder, "extra.sql")
-            File.WriteAllText(script, "CREATE TABLE Extra (A int)" & vbCrLf & "GO" & vbCrLf & "INSERT INTO Extra VALUES (7)" & vbCrLf & "GO" & vbCrLf)
+            File.WriteAllText(script, "CREATE TABLE Extra (A int)" & vbCrLf & "GO" & vbCrLf & "INSERT INTO Extra VALUES (7)" & vbCrLf & "INSERT INTO Extra VALUES (8)" & vbCrLf & "GO" & vbCrLf)
             f.OpenFileDialog1.FileName = script
             f.TextBox1.Text = Module1.ReadTextFromFile(script)
             Pick(f.ComboBox2, "SCRNEW")
             Click(f, "ButtonXP2_Click")
-            Assert.Equal(7, CInt(Query("SCRNEW", "SELECT A FROM Extra").Rows(0)(0)))
+            Assert.Equal(15, CInt(Query("SCRNEW", "SELECT SUM(A) FROM Extra").Rows(0)(0)))
 
             Pick(f.ComboBox2, "SCRNEW")
             Pick(f.ComboBox3, "Extra")
