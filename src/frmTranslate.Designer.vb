@@ -279,6 +279,8 @@ Partial Class frmTranslate
         '
         'TextBox1
         '
+        ' Mono's TextBox has a built-in menu of its own that is shown before the strip.
+        Me.TextBox1.ContextMenu = Nothing
         Me.TextBox1.ContextMenuStrip = Me.ContextMenuStrip1
         Me.TextBox1.ForeColor = System.Drawing.Color.Blue
         Me.TextBox1.Location = New System.Drawing.Point(12, 78)
@@ -291,6 +293,8 @@ Partial Class frmTranslate
         '
         'TextBox2
         '
+        ' Mono's TextBox has a built-in menu of its own that is shown before the strip.
+        Me.TextBox2.ContextMenu = Nothing
         Me.TextBox2.ContextMenuStrip = Me.ContextMenuStrip2
         Me.TextBox2.ForeColor = System.Drawing.Color.Blue
         Me.TextBox2.Location = New System.Drawing.Point(12, 266)
