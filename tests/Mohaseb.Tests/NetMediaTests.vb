@@ -62,6 +62,25 @@ Public Class NetMediaTests
     End Sub
 
     <Fact>
+    Public Sub OpenAllAnsweredNoKeepsTheSearchResults()
+        Dim search As New frmGoogleSearch
+        search.Show()
+        search.ListView1.Items.Add("http://127.0.0.1/customs")
+        search.ListView1.Visible = True
+        Dim no As New Timer With {.Interval = 100}
+        AddHandler no.Tick, Sub()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                    If f.GetType.Name = "MessageBoxForm" Then f.DialogResult = DialogResult.No
+                                Next
+                            End Sub
+        no.Start()
+        search.FullButton.PerformClick()
+        no.Stop()
+        Assert.True(search.ListView1.Visible)
+        search.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub PlayerKeepsItsPlaylistForTheNextTime()
         Dim dir As String = NewFolder()
         Dim before As String = Environment.CurrentDirectory
