@@ -37,6 +37,18 @@ Public Class MainWindowTests
         Return texts
     End Function
 
+    ' Starts a timer that answers every message box with the given result; the caller stops it.
+    Friend Shared Function Answering(ByVal result As DialogResult) As Timer
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   If f.GetType.Name = "MessageBoxForm" Then f.DialogResult = result
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
     ' The program's Access database, made and chosen as frmNewFileAccess does.
     Friend Shared Sub NewProgramMdb()
         Dim f As New frmNewFileAccess

@@ -67,13 +67,7 @@ Public Class NetMediaTests
         search.Show()
         search.ListView1.Items.Add("http://127.0.0.1/customs")
         search.ListView1.Visible = True
-        Dim no As New Timer With {.Interval = 100}
-        AddHandler no.Tick, Sub()
-                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                    If f.GetType.Name = "MessageBoxForm" Then f.DialogResult = DialogResult.No
-                                Next
-                            End Sub
-        no.Start()
+        Dim no As Timer = MainWindowTests.Answering(DialogResult.No)
         search.FullButton.PerformClick()
         no.Stop()
         Assert.True(search.ListView1.Visible)
@@ -123,13 +117,7 @@ Public Class NetMediaTests
         Assert.Equal("مرحبا بكم" & vbCrLf & vbCrLf & "Translate To  English" & vbCrLf & vbCrLf & "Welcome", File.ReadAllText(saved))
         ' Saved again to the same file: the dialog asks to replace it, and Yes replaces it.
         translate.TextBox2.Text = "Hello"
-        Dim yes As New Timer With {.Interval = 100}
-        AddHandler yes.Tick, Sub()
-                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                     If f.GetType.Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
-                                 Next
-                             End Sub
-        yes.Start()
+        Dim yes As Timer = MainWindowTests.Answering(DialogResult.Yes)
         AnswerFileDialog(translate.SaveFileDialog1, saved)
         translate.Button.PerformClick()
         yes.Stop()

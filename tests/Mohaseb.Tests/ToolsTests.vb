@@ -141,13 +141,7 @@ Public Class ToolsTests
         Click(viewer, "btnEdit_Click")
         Dim ed As frm_Editor = OpenForm(Of frm_Editor)()
         ' The editor asks before it deletes: a timer answers Yes.
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                   If f.GetType.Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
-                               Next
-                           End Sub
-        t.Start()
+        Dim t As Timer = MainWindowTests.Answering(DialogResult.Yes)
         ed.GetType().GetMethod("ToolBar1_ButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ed, New Object() {ed.tb, New ToolBarButtonClickEventArgs(ed.btnDelete)})
         t.Stop()
         Assert.False(IO.File.Exists(path))
