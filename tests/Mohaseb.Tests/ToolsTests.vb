@@ -131,15 +131,21 @@ Public Class ToolsTests
         viewer.Close()
     End Sub
 
-    <Fact>
-    Public Sub ImageDeletedInTheEditorLeavesTheViewerPaintingAndListsTheFolderAgain()
-        Dim path As String = MakeImage("gone.bmp")
-        Dim viewer As New frm_Main
+    ' The picture listed in the viewer and opened in the editor, as the viewer's Edit button does.
+    Private Shared Function EditorFromViewer(ByVal path As String, ByRef viewer As frm_Main) As frm_Editor
+        viewer = New frm_Main
         viewer.Show()
         viewer.ListImages(IO.Path.GetDirectoryName(path))
         viewer.lvImgs.Items(0).Selected = True
         Click(viewer, "btnEdit_Click")
-        Dim ed As frm_Editor = OpenForm(Of frm_Editor)()
+        Return OpenForm(Of frm_Editor)()
+    End Function
+
+    <Fact>
+    Public Sub ImageDeletedInTheEditorLeavesTheViewerPaintingAndListsTheFolderAgain()
+        Dim path As String = MakeImage("gone.bmp")
+        Dim viewer As frm_Main = Nothing
+        Dim ed As frm_Editor = EditorFromViewer(path, viewer)
         ' The editor asks before it deletes: a timer answers Yes.
         Dim t As Timer = MainWindowTests.Answering(DialogResult.Yes)
         ed.GetType().GetMethod("ToolBar1_ButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ed, New Object() {ed.tb, New ToolBarButtonClickEventArgs(ed.btnDelete)})
@@ -156,12 +162,8 @@ Public Class ToolsTests
     <Fact>
     Public Sub CropOfTheFittedImageKeepsTheSelectedRegion()
         Dim path As String = MakeImage("crop.bmp")
-        Dim viewer As New frm_Main
-        viewer.Show()
-        viewer.ListImages(IO.Path.GetDirectoryName(path))
-        viewer.lvImgs.Items(0).Selected = True
-        Click(viewer, "btnEdit_Click")
-        Dim ed As frm_Editor = OpenForm(Of frm_Editor)()
+        Dim viewer As frm_Main = Nothing
+        Dim ed As frm_Editor = EditorFromViewer(path, viewer)
         ' Fitted to the window, then the user drags over the middle of the blue right half as the editor shows it.
         Click(ed, "MenuItem4_Click")
         ed.crop.Pushed = True
