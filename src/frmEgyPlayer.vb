@@ -200,8 +200,8 @@ Public Class frmEgyPlayer
                     ' index 8, so Substring(17 - 8) gives "song.mp3".
                     Fn = ff.Substring((Len(ff) - fFn.IndexOfAny("\/".ToCharArray())))
                     ' Cuts the name at its extension's dot, so "song.mp3" becomes "song" and
-                    ' "01. Intro.mp3" becomes "01. Intro".
-                    fn1 = Strings.Left(Fn, Fn.LastIndexOf("."))
+                    ' "01. Intro.mp3" becomes "01. Intro"; a name without a dot is its own title.
+                    fn1 = IO.Path.GetFileNameWithoutExtension(Fn)
                     ListBox2.Items.Add(fn1)
                 Next
                 ListBox1.SelectedIndex = 0

@@ -207,16 +207,24 @@ Public Class SqlEngine
     ' ---- statement splitting and translation ----
     ' Splits a batch at top-level semicolons, before SET options written without one, and before
     ' a statement keyword that starts the next statement, as SQL Server reads a batch.
-    Private Shared ReadOnly StatementStart As New Regex("^(INSERT|UPDATE|DELETE|CREATE|DROP|ALTER|EXEC|EXECUTE|DECLARE|TRUNCATE|USE|SELECT)\b", RegexOptions.IgnoreCase)
+    Private Const Keywords As String = "(?<![\w@])(INSERT|UPDATE|DELETE|CREATE|DROP|ALTER|EXEC|EXECUTE|DECLARE|TRUNCATE|USE|SELECT)\b"
+    Private Shared ReadOnly StatementStart As New Regex("^" & Keywords, RegexOptions.IgnoreCase)
 
-    ' Whether keyword k continues the statement stmt: the statement of an IF, ON DELETE/UPDATE,
-    ' UNION ALL SELECT, ... AS SELECT, ALTER TABLE t DROP/ALTER ..., INSERT ... SELECT/EXEC.
-    Private Shared Function Continues(stmt As String, k As String) As Boolean
-        Dim t As String = stmt.Trim.ToUpperInvariant
-        k = k.ToUpperInvariant
+    ' Whether the text rest, which starts with a statement keyword, continues the statement stmt:
+    ' the one statement of an IF, ON DELETE/UPDATE, UNION ALL SELECT, ... AS SELECT, ELSE ...,
+    ' ALTER TABLE t ALTER COLUMN / DROP COLUMN or CONSTRAINT, INSERT ... SELECT/EXEC.
+    Private Shared Function Continues(stmt As String, rest As String) As Boolean
+        Dim t As String = Regex.Replace(stmt.Trim.ToUpperInvariant, "'(?:[^']|'')*'", "''")
+        Dim k As String = StatementStart.Match(rest).Value.ToUpperInvariant
+        Do While Regex.IsMatch(t, "\([^()]*\)") : t = Regex.Replace(t, "\([^()]*\)", " ") : Loop
+        If t.StartsWith("IF") Then
+            Dim body As Match = Regex.Match(t, Keywords)
+            If Not body.Success Then Return True
+            t = t.Substring(body.Index)
+        End If
         Dim last As String = Regex.Match(t, "(\w+)\s*$").Groups(1).Value
-        If t.StartsWith("IF") OrElse {"ON", "UNION", "ALL", "EXCEPT", "INTERSECT", "AS"}.Contains(last) Then Return True
-        If t.StartsWith("ALTER") AndAlso (k = "DROP" OrElse k = "ALTER") Then Return True
+        If {"ON", "UNION", "ALL", "EXCEPT", "INTERSECT", "AS", "ELSE"}.Contains(last) Then Return True
+        If t.StartsWith("ALTER") AndAlso Regex.IsMatch(rest, "^(ALTER\s+COLUMN|DROP\s+(COLUMN|CONSTRAINT))\b", RegexOptions.IgnoreCase) Then Return True
         Return t.StartsWith("INSERT") AndAlso (k = "SELECT" OrElse k.StartsWith("EXEC")) AndAlso Not Regex.IsMatch(t, "\bVALUES\b")
     End Function
 
@@ -255,8 +263,7 @@ Public Class SqlEngine
                 list.Add(cur.ToString) : cur.Clear()
             End If
             If depth = 0 AndAlso (i = 0 OrElse Not (Char.IsLetterOrDigit(sql(i - 1)) OrElse sql(i - 1) = "_"c OrElse sql(i - 1) = "@"c)) AndAlso cur.ToString.Trim <> "" Then
-                Dim k As Match = StatementStart.Match(sql.Substring(i, Math.Min(10, sql.Length - i)))
-                If k.Success AndAlso Not Continues(cur.ToString, k.Value) Then list.Add(cur.ToString) : cur.Clear()
+                If StatementStart.IsMatch(sql.Substring(i, Math.Min(10, sql.Length - i))) AndAlso Not Continues(cur.ToString, sql.Substring(i)) Then list.Add(cur.ToString) : cur.Clear()
             End If
             cur.Append(ch)
             i += 1

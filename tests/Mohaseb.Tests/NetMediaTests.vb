@@ -32,21 +32,21 @@ Public Class NetMediaTests
     <Fact>
     Public Sub PlayerBuildsPlaylistFromChosenFilesAndPlaysTheSelectedOne()
         Dim dir As String = NewFolder()
-        For Each n As String In {"song1.mp3", "02. Intro.mp3", "clip.avi"}
+        For Each n As String In {"song1.mp3", "02. Intro.mp3", "noext", "clip.avi"}
             File.WriteAllText(Path.Combine(dir, n), "media")
         Next
         Dim player As New frmEgyPlayer
         player.Show()
         player.OpenFileDialog1.InitialDirectory = dir
-        AnswerFileDialog(player.OpenFileDialog1, """song1.mp3"" ""02. Intro.mp3"" ""clip.avi""")
+        AnswerFileDialog(player.OpenFileDialog1, """song1.mp3"" ""02. Intro.mp3"" ""noext"" ""clip.avi""")
         player.MNU1001.PerformClick()
 
-        Assert.Equal(3, player.ListBox1.Items.Count)
-        Assert.Equal({"song1", "02. Intro", "clip"}, player.ListBox2.Items.Cast(Of String)().ToArray())
+        Assert.Equal(4, player.ListBox1.Items.Count)
+        Assert.Equal({"song1", "02. Intro", "noext", "clip"}, player.ListBox2.Items.Cast(Of String)().ToArray())
         Assert.Equal(Path.Combine(dir, "song1.mp3"), player.AxWindowsMediaPlayer1.URL)
         Assert.True(player.NextButton.Enabled)
 
-        player.ListBox2.SelectedIndex = 2
+        player.ListBox2.SelectedIndex = 3
         player.MNUPLAY.PerformClick()
         Assert.Equal(Path.Combine(dir, "clip.avi"), player.AxWindowsMediaPlayer1.URL)
         Assert.Equal(3, player.AxWindowsMediaPlayer1.playState)

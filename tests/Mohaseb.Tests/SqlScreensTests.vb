@@ -96,14 +96,16 @@ Public Class SqlScreensTests
             Module1.ExecuteSql("SCRNEW", "INSERT INTO Goods (Title) VALUES (N'a')")
             Assert.Equal(1, CInt(Query("SCRNEW", "SELECT ID FROM Goods").Rows(0)(0)))
 
-            ' A script file of GO batches, one of two statements without ";", runs against the chosen database.
+            ' A script file of GO batches written without ";" runs against the chosen database: an IF
+            ' governs only the statement after it, and each ALTER TABLE line is a statement of its own.
             Dim script As String = Path.Combine(Folder, "extra.sql")
-            File.WriteAllText(script, "CREATE TABLE Extra (A int)" & vbCrLf & "GO" & vbCrLf & "INSERT INTO Extra VALUES (7)" & vbCrLf & "INSERT INTO Extra VALUES (8)" & vbCrLf & "GO" & vbCrLf)
+            File.WriteAllText(script, "IF OBJECT_ID('Extra') IS NOT NULL DROP TABLE Extra" & vbCrLf & "CREATE TABLE Extra (A int)" & vbCrLf & "ALTER TABLE Extra ADD B int" & vbCrLf & "ALTER TABLE Extra ADD C int" & vbCrLf & "GO" & vbCrLf &
+                              "INSERT INTO Extra VALUES (7, 0, 1)" & vbCrLf & "INSERT INTO Extra VALUES (8, 0, 1)" & vbCrLf & "GO" & vbCrLf)
             f.OpenFileDialog1.FileName = script
             f.TextBox1.Text = Module1.ReadTextFromFile(script)
             Pick(f.ComboBox2, "SCRNEW")
             Click(f, "ButtonXP2_Click")
-            Assert.Equal(15, CInt(Query("SCRNEW", "SELECT SUM(A) FROM Extra").Rows(0)(0)))
+            Assert.Equal(17, CInt(Query("SCRNEW", "SELECT SUM(A) + SUM(C) FROM Extra").Rows(0)(0)))
 
             Pick(f.ComboBox2, "SCRNEW")
             Pick(f.ComboBox3, "Extra")
