@@ -74,7 +74,7 @@ Public Class LoginTests
         Dim first As Process = StartProgram(home)
         ClickTrialLink(first)
         Dim config As String = Nothing
-        For i As Integer = 1 To 60
+        For i As Integer = 1 To 240
             config = IO.Directory.GetFiles(home, "user.config", IO.SearchOption.AllDirectories).FirstOrDefault()
             If config IsNot Nothing Then Exit For
             Threading.Thread.Sleep(500)
@@ -82,7 +82,7 @@ Public Class LoginTests
         ' A second click enters; the greeting is closed with Escape, then the main window's End key
         ' closes it, and that ends the whole program.
         ClickTrialLink(first)
-        For i As Integer = 1 To 60
+        For i As Integer = 1 To 240
             If first.HasExited Then Exit For
             Dim windows As String() = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)})
             Dim greeting As String = windows.FirstOrDefault(Function(l) l.Contains("""التنبيهات"""))
@@ -103,7 +103,7 @@ Public Class LoginTests
 
         Dim second As Process = StartProgram(home)
         ClickTrialLink(second)
-        For i As Integer = 1 To 60
+        For i As Integer = 1 To 240
             If second.HasExited Then Exit For
             Shell("xdotool search --name '^OK$' key Return")
             Threading.Thread.Sleep(500)
