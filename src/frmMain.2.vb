@@ -24,6 +24,11 @@ Partial Public Class frmMAIN
 
     Private Sub frmMY10_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
+        ' Application.Exit (the calculator's File menu, or Mono after an unhandled exception) holds
+        ' its list of forms while it closes them, and End in there waits for ever for the
+        ' finalizers; so that call is refused and this window closes right after it, as the user
+        ' closes it.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then e.Cancel = True : BeginInvoke(New MethodInvoker(AddressOf Close)) : Exit Sub
         ' Lets pending window messages run before the backup and cleanup start.
         Application.DoEvents()
         ' Backup on exit runs only when BACKUP is exactly "YES". A missing key reads as "NO", and

@@ -72,32 +72,12 @@ Public Class LoginTests
     Public Sub TrialPastTenDaysEndsTheProgram()
         Dim home As String = IO.Path.Combine(IO.Path.GetTempPath(), "mohaseb-trial-" & Guid.NewGuid.ToString("N"))
         Dim first As Process = StartProgram(home)
-        ClickTrialLink(first)
-        Dim config As String = Nothing
-        For i As Integer = 1 To 240
-            config = IO.Directory.GetFiles(home, "user.config", IO.SearchOption.AllDirectories).FirstOrDefault()
-            If config IsNot Nothing Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        ' A second click enters; the greeting is closed with Escape, then the main window's End key
-        ' closes it, and that ends the whole program.
-        ClickTrialLink(first)
-        For i As Integer = 1 To 240
-            If first.HasExited Then Exit For
-            Dim windows As String() = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)})
-            Dim greeting As String = windows.FirstOrDefault(Function(l) l.Contains("""التنبيهات"""))
-            Dim main As String = windows.FirstOrDefault(Function(l) l.Contains("نسخة تجريبية"""))
-            If greeting IsNot Nothing Then
-                Shell("xdotool key --window " & greeting.Trim.Split(" "c)(0) & " Escape")
-            ElseIf main IsNot Nothing Then
-                Shell("xdotool key --window " & main.Trim.Split(" "c)(0) & " End")
-            End If
-            Threading.Thread.Sleep(500)
-        Next
-        Dim closed As Boolean = first.HasExited
-        If Not closed Then first.Kill()
-        first.WaitForExit()
-        Assert.True(closed)
+        Dim config As String = EnterTrial(first, home)
+        ' The main window's End key closes it, and that ends the whole program.
+        Assert.True(ProgramEnded(first, Sub(windows)
+                                     Dim main As String = windows.FirstOrDefault(Function(l) l.Contains("نسخة تجريبية"""))
+                                     If main IsNot Nothing Then Shell("xdotool key --window " & main.Trim.Split(" "c)(0) & " End")
+                                 End Sub))
         Assert.NotNull(config)
         IO.File.WriteAllText(config, IO.File.ReadAllText(config).Replace(Format(Date.Today, "yyyy-MM-dd"), Format(Date.Today.AddDays(-11), "yyyy-MM-dd")))
 
@@ -112,6 +92,63 @@ Public Class LoginTests
         If Not ended Then second.Kill()
         Assert.True(ended)
         Assert.DoesNotContain("نسخة تجريبية""", Shell("xwininfo -root -tree"))
+    End Sub
+
+    ' The calculator's File, Exit ends the whole program, as closing the main window does.
+    <Fact>
+    Public Sub CalculatorExitEndsTheProgram()
+        Dim home As String = IO.Path.Combine(IO.Path.GetTempPath(), "mohaseb-calc-" & Guid.NewGuid.ToString("N"))
+        Dim program As Process = StartProgram(home)
+        EnterTrial(program, home)
+        Assert.True(ProgramEnded(program, Sub(windows)
+                                       Dim calculator As String = windows.FirstOrDefault(Function(l) l.Contains(""" calculator"""))
+                                       Dim main As String = windows.FirstOrDefault(Function(l) l.Contains("نسخة تجريبية"""))
+                                       If calculator IsNot Nothing Then
+                                           ClickAt(calculator, 14, 10) : ClickAt(calculator, 20, 47)
+                                       ElseIf main IsNot Nothing Then
+                                           ' Tools, Calculator, the program's calculator.
+                                           ClickAt(main, 409, 13) : ClickAt(main, 456, 99) : ClickAt(main, 801, 132)
+                                       End If
+                                   End Sub))
+    End Sub
+
+    ' Clicks the trial link twice: the first click records the start in user.config (returned), the second enters.
+    Private Shared Function EnterTrial(ByVal program As Process, ByVal home As String) As String
+        ClickTrialLink(program)
+        Dim config As String = Nothing
+        For i As Integer = 1 To 240
+            config = IO.Directory.GetFiles(home, "user.config", IO.SearchOption.AllDirectories).FirstOrDefault()
+            If config IsNot Nothing Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        ClickTrialLink(program)
+        Return config
+    End Function
+
+    ' Until the program ends, closes the greeting with Escape and otherwise hands act the window list; returns
+    ' whether the program ended by itself within two minutes.
+    Private Shared Function ProgramEnded(ByVal program As Process, ByVal act As Action(Of String())) As Boolean
+        For i As Integer = 1 To 240
+            If program.HasExited Then Exit For
+            Dim windows As String() = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)})
+            Dim greeting As String = windows.FirstOrDefault(Function(l) l.Contains("""التنبيهات"""))
+            If greeting IsNot Nothing Then
+                Shell("xdotool key --window " & greeting.Trim.Split(" "c)(0) & " Escape")
+            Else
+                act(windows)
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Dim closed As Boolean = program.HasExited
+        If Not closed Then program.Kill()
+        program.WaitForExit()
+        Return closed
+    End Function
+
+    ' Points at x, y inside the window of an xwininfo line, waits for menus to follow, and clicks.
+    Private Shared Sub ClickAt(ByVal window As String, ByVal x As Integer, ByVal y As Integer)
+        Dim m = Text.RegularExpressions.Regex.Match(window, "\d+x\d+\+-?\d+\+-?\d+ +\+(-?\d+)\+(-?\d+)")
+        Shell("xdotool mousemove " & (CInt(m.Groups(1).Value) + x) & " " & (CInt(m.Groups(2).Value) + y) & " sleep 1 click 1 sleep 1")
     End Sub
 
     Private Shared Function StartProgram(ByVal home As String) As Process
