@@ -57,6 +57,8 @@ Public Class frmShowDB
                 ButtonALLRECORD_Click(sender, e)
             Case Keys.Escape
                 Me.Close()
+            Case Else
+                Exit Sub
         End Select
         e.Handled = True
     End Sub

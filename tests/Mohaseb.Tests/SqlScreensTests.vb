@@ -266,6 +266,10 @@ Public Class SqlScreensTests
             f.ListBox1.SelectedItem = "Items"
             Click(f, "ListBox1_SelectedIndexChanged")
             Assert.Equal(2, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            ' The form sees keys first (KeyPreview) and leaves the arrow keys to the grid.
+            Dim arrow As New KeyEventArgs(Keys.Down)
+            f.GetType.GetMethod("frmShowDB_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, New Object() {f, arrow})
+            Assert.False(arrow.Handled)
             Dim row As DataGridViewRow = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("ID").Value) = 2)
             row.Cells("Name").Value = "دفتر"
             f.DataGridView1.EndEdit()
