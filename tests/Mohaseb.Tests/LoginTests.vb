@@ -112,7 +112,8 @@ Public Class LoginTests
                                    End Sub))
     End Sub
 
-    ' Clicks the trial link twice: the first click records the start in user.config (returned), the second enters.
+    ' Clicks the trial link twice: the first click records the start in user.config (returned), the second enters;
+    ' then closes the greeting that a fresh profile shows over the main window.
     Private Shared Function EnterTrial(ByVal program As Process, ByVal home As String) As String
         ClickTrialLink(program)
         Dim config As String = Nothing
@@ -122,21 +123,23 @@ Public Class LoginTests
             Threading.Thread.Sleep(500)
         Next
         ClickTrialLink(program)
+        Dim seen As Boolean = False
+        For i As Integer = 1 To 240
+            Dim greeting As String = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)}).FirstOrDefault(Function(l) l.Contains("""التنبيهات"""))
+            If greeting Is Nothing AndAlso seen Then Exit For
+            If greeting IsNot Nothing Then Shell("xdotool key --window " & greeting.Trim.Split(" "c)(0) & " Escape")
+            seen = seen OrElse greeting IsNot Nothing
+            Threading.Thread.Sleep(500)
+        Next
         Return config
     End Function
 
-    ' Until the program ends, closes the greeting with Escape and otherwise hands act the window list; returns
-    ' whether the program ended by itself within two minutes.
+    ' Until the program ends, hands act the window list; returns whether the program ended by itself within two
+    ' minutes.
     Private Shared Function ProgramEnded(ByVal program As Process, ByVal act As Action(Of String())) As Boolean
         For i As Integer = 1 To 240
             If program.HasExited Then Exit For
-            Dim windows As String() = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)})
-            Dim greeting As String = windows.FirstOrDefault(Function(l) l.Contains("""التنبيهات"""))
-            If greeting IsNot Nothing Then
-                Shell("xdotool key --window " & greeting.Trim.Split(" "c)(0) & " Escape")
-            Else
-                act(windows)
-            End If
+            act(Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)}))
             Threading.Thread.Sleep(500)
         Next
         Dim closed As Boolean = program.HasExited
