@@ -262,8 +262,9 @@ Public Class SqlEngine
                Regex.IsMatch(sql.Substring(i, Math.Min(30, sql.Length - i)), "^SET\s+(FMTONLY|NO_BROWSETABLE|NOCOUNT)\b", RegexOptions.IgnoreCase) AndAlso cur.ToString.Trim <> "" Then
                 list.Add(cur.ToString) : cur.Clear()
             End If
-            If depth = 0 AndAlso (i = 0 OrElse Not (Char.IsLetterOrDigit(sql(i - 1)) OrElse sql(i - 1) = "_"c OrElse sql(i - 1) = "@"c)) AndAlso cur.ToString.Trim <> "" Then
-                If StatementStart.IsMatch(sql.Substring(i, Math.Min(10, sql.Length - i))) AndAlso Not Continues(cur.ToString, sql.Substring(i)) Then list.Add(cur.ToString) : cur.Clear()
+            If depth = 0 AndAlso (i = 0 OrElse Not (Char.IsLetterOrDigit(sql(i - 1)) OrElse sql(i - 1) = "_"c OrElse sql(i - 1) = "@"c)) AndAlso
+               StatementStart.IsMatch(sql.Substring(i, Math.Min(10, sql.Length - i))) AndAlso cur.ToString.Trim <> "" AndAlso Not Continues(cur.ToString, sql.Substring(i)) Then
+                list.Add(cur.ToString) : cur.Clear()
             End If
             cur.Append(ch)
             i += 1

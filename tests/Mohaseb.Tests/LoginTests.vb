@@ -126,9 +126,12 @@ Public Class LoginTests
         Dim seen As Boolean = False
         For i As Integer = 1 To 240
             Dim greeting As String = Shell("xwininfo -root -tree").Split(New Char() {ChrW(10)}).FirstOrDefault(Function(l) l.Contains("""التنبيهات"""))
-            If greeting Is Nothing AndAlso seen Then Exit For
-            If greeting IsNot Nothing Then Shell("xdotool key --window " & greeting.Trim.Split(" "c)(0) & " Escape")
-            seen = seen OrElse greeting IsNot Nothing
+            If greeting IsNot Nothing Then
+                Shell("xdotool key --window " & greeting.Trim.Split(" "c)(0) & " Escape")
+                seen = True
+            ElseIf seen Then
+                Exit For
+            End If
             Threading.Thread.Sleep(500)
         Next
         Return config
