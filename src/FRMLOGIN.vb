@@ -56,6 +56,8 @@ Public Class frmLOGIN
                     .Items.Add(rdr("name"))
                 End While
             End With
+            rdr.Close()
+            conSql.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -103,7 +105,7 @@ Public Class frmLOGIN
         SqlDataAdapter1.SelectCommand.Parameters.AddWithValue("@USR2", USERNAME)
         SqlDataAdapter1.SelectCommand.Parameters.AddWithValue("@USR3", PASSWORD)
         SqlDataAdapter1.Fill(ds, "USERS")
-        If ds.Tables("USERS").Rows.Count > 0 Then
+        If ds.Tables.Contains("USERS") AndAlso ds.Tables("USERS").Rows.Count > 0 Then
             If My.Settings.Demo = True Then
                 My.Settings.Demo = False
                 My.Settings.Save()
@@ -239,6 +241,8 @@ Public Class frmLOGIN
                 While rdr1.Read
                     Label6.Text = rdr1("filename")
                 End While
+                rdr1.Close()
+                conSql1.Close()
             Else
                 Label6.Text = ""
             End If
