@@ -57,7 +57,7 @@ Module RSSModule
         ad.Dispose()
     End Sub
     Public Sub FILLCOMBOBOXITEMS2(ByVal TABLE As String, ByVal FIELD As String, ByVal COMBO As Object, ByVal Where As String)
-        On Error Resume Next
+        On Error GoTo 0
         cnn.ConnectionString = constring6
         Dim ad As OleDbDataAdapter
         Dim ds As New DataSet
