@@ -118,7 +118,7 @@ Public Class frmAslamic
 
     Private Sub WebBrowser3_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser3.DocumentTitleChanged, WebBrowser6.DocumentTitleChanged, WebBrowser7.DocumentTitleChanged
         On Error Resume Next
-        Me.Text = WebBrowser3.DocumentTitle
+        Me.Text = DirectCast(sender, WebBrowser).DocumentTitle
     End Sub
     Private Sub WebBrowser3_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser3.ProgressChanged
         On Error Resume Next
@@ -234,6 +234,7 @@ Public Class frmAslamic
             Case 5 : WebBrowser5.ShowSaveAsDialog()
             Case 6 : WebBrowser6.ShowSaveAsDialog()
             Case 7 : WebBrowser7.ShowSaveAsDialog()
+            Case 8 : WebBrowser8.ShowSaveAsDialog()
 
         End Select
     End Sub
@@ -248,6 +249,7 @@ Public Class frmAslamic
             Case 5 : WebBrowser5.ShowPrintPreviewDialog()
             Case 6 : WebBrowser6.ShowPrintPreviewDialog()
             Case 7 : WebBrowser7.ShowPrintPreviewDialog()
+            Case 8 : WebBrowser8.ShowPrintPreviewDialog()
 
         End Select
     End Sub
@@ -266,6 +268,7 @@ Public Class frmAslamic
             Case 5 : WebBrowser5.ShowPrintDialog()
             Case 6 : WebBrowser6.ShowPrintDialog()
             Case 7 : WebBrowser7.ShowPrintDialog()
+            Case 8 : WebBrowser8.ShowPrintDialog()
 
         End Select
     End Sub
@@ -323,6 +326,7 @@ Public Class frmAslamic
             Case 5 : FAVOURATIES(WebBrowser5)
             Case 6 : FAVOURATIES(WebBrowser6)
             Case 7 : FAVOURATIES(WebBrowser7)
+            Case 8 : FAVOURATIES(WebBrowser8)
 
         End Select
     End Sub
