@@ -87,8 +87,8 @@ Public Class frmCreateDatabaseAccess
     End Sub
 
     Private Sub AddTables(ByVal SQL As String)
-        Dim conn As OleDbConnection
-        Dim cmd As OleDbCommand
+        Dim conn As OleDbConnection = Nothing
+        Dim cmd As OleDbCommand = Nothing
         Try
             Application.DoEvents()
             ' Each call opens and closes its own connection, built from the current path and
@@ -105,7 +105,11 @@ Public Class frmCreateDatabaseAccess
             cmd.ExecuteNonQuery()
             conn.Close()
             cmd.Dispose()
-        Catch ex As Exception : MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) : End Try
+        Catch ex As Exception : MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If cmd IsNot Nothing Then cmd.Dispose()
+            If conn IsNot Nothing Then conn.Dispose()
+        End Try
     End Sub
 
     Private Sub FILLCOMBOBOXITEMSAccess()
@@ -239,7 +243,10 @@ Public Class frmCreateDatabaseAccess
             MessageBox.Show("تم اضافة جدول جديد بنجاح", " اضافة جدول", MessageBoxButtons.OK, MessageBoxIcon.Information)
             TextBox4.Text = ""
             DataGridView1.Rows.Clear()
-        Catch ex As Exception : MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) : End Try
+        Catch ex As Exception : MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If cnn.State = ConnectionState.Open Then cnn.Close()
+        End Try
     End Sub
 
     Private Sub ButtonOpenDatabaseAccess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpenDatabaseAccess.Click
@@ -264,6 +271,7 @@ Public Class frmCreateDatabaseAccess
             TextBox3.Text = ""
             TextBox4.Text = ""
             DataGridView1.Rows.Clear()
+            List1.DataSource = Nothing
             List1.Items.Clear()
         End If
     End Sub
