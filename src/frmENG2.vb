@@ -24,6 +24,7 @@ Public Class frmENG2
         If RSSModule.InternetStatus() = True Then
             ' 1 matches the designer's SelectedIndex of 0, the first tab.
             TABNUMBER = 1
+            AddHandler TabControl1.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged
             WebBrowser1.ScrollBarsEnabled = True
             WebBrowser1.Navigate("http://www.4shared.com/account/dir/LIBRARY1/sharing.html#")
             WebBrowser2.Navigate("http://www.4shared.com/file/LIBRARY2/library.html")
@@ -333,9 +334,13 @@ Public Class frmENG2
         End If
     End Sub
 
+    Private Sub Tabs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        TABNUMBER = TabControl1.SelectedIndex + 1
+    End Sub
+
     ''' <summary>
     ''' Holds the current tab, where 1 to 6 select WebBrowser1 to WebBrowser6. It is set only by
-    ''' Load and the TabPage Click handlers, and is 0 until then.
+    ''' Load, tab selection changes and the TabPage Click handlers, and is 0 until then.
     ''' </summary>
     Dim TABNUMBER As Integer
 End Class
