@@ -60,9 +60,9 @@ Public Class frmENG3
         ' or Value falls outside 0..Maximum, the error is skipped and the bar keeps its old value.
         ProgressBar1.Maximum = CInt(e.MaximumProgress)
         ProgressBar1.Value = CInt(e.CurrentProgress)
-        ' The bar hides once current progress reaches the maximum. For example, 100 of 100 hides
-        ' it and 40 of 100 keeps it shown.
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        ' The bar hides once current progress reaches the maximum or is -1 (loading ended). For
+        ' example, 100 of 100 hides it and 40 of 100 keeps it shown.
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
     Private Sub BackButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton.Click
         On Error Resume Next
@@ -103,7 +103,7 @@ Public Class frmENG3
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = CInt(e.MaximumProgress)
         ProgressBar1.Value = CInt(e.CurrentProgress)
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
     Private Sub WebBrowser3_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser3.DocumentTitleChanged
         On Error Resume Next
@@ -114,7 +114,7 @@ Public Class frmENG3
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = CInt(e.MaximumProgress)
         ProgressBar1.Value = CInt(e.CurrentProgress)
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
     Private Sub WebBrowser4_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser4.DocumentTitleChanged
         On Error Resume Next
@@ -125,7 +125,7 @@ Public Class frmENG3
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = CInt(e.MaximumProgress)
         ProgressBar1.Value = CInt(e.CurrentProgress)
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
     Private Sub WebBrowser5_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser5.DocumentTitleChanged
         On Error Resume Next
@@ -136,7 +136,7 @@ Public Class frmENG3
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = CInt(e.MaximumProgress)
         ProgressBar1.Value = CInt(e.CurrentProgress)
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
     Private Sub WebBrowser1_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser1.DocumentTitleChanged
         On Error Resume Next
