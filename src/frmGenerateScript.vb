@@ -47,6 +47,8 @@ Public Class frmGenerateScript
                 .DropDownStyle = ComboBoxStyle.DropDownList
                 .EndUpdate()
             End With
+            rdr.Close()
+            cn.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -75,6 +77,9 @@ Public Class frmGenerateScript
             cnn.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            cnn.Dispose()
         End Try
     End Sub
     
@@ -93,8 +98,10 @@ Public Class frmGenerateScript
                     Call Buttonopenfile_Click(sender, e)
                 Case Keys.Escape
                     Me.Close()
+                Case Else
+                    Exit Sub
             End Select
-            ' Every key is marked handled, including keys not listed above.
+            ' Only the keys listed above are marked handled.
             e.Handled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -135,17 +142,16 @@ Public Class frmGenerateScript
         cmmd.CommandText = "GenerateScript"
         cmmd.Connection = cnnn
         If cnnn.State = ConnectionState.Open Then cnnn.Close()
-        cnnn.Open()
         Me.Cursor = Cursors.WaitCursor
         Try
+            cnnn.Open()
             cmmd.Parameters.Add("@tableName", SqlDbType.NVarChar, 500).Value = ComboBox3.Text
             cmmd.ExecuteNonQuery()
             rdr = cmmd.ExecuteReader()
             While rdr.Read = True
-                ' Each row goes after the existing text, and two line breaks are put in front of
-                ' the whole box each time. For example, rows "A" and "B" give CRLF CRLF CRLF CRLF
-                ' "AB": the rows join with no separator and the blank lines pile up at the top.
-                TextBox1.Text = vbCrLf & vbCrLf & TextBox1.Text & rdr.GetString(0)
+                ' Each row goes after the existing text, followed by a line break. For example,
+                ' rows "A" and "B" give "A" CRLF "B" CRLF.
+                TextBox1.Text = TextBox1.Text & rdr.GetString(0) & vbCrLf
             End While
             cnnn.Dispose()
         Catch ex As Exception
