@@ -18,7 +18,7 @@ Public Class frmGoogleSearch
                 psi.WindowStyle = ProcessWindowStyle.Normal
                 psi.Arguments = ListView1.Items(i).SubItems(0).Text
                 System.Diagnostics.Process.Start(psi)
-                SendKeys.SendWait("{Ctrl+T}")
+                SendKeys.SendWait("^t")
             Next
         Else
             Exit Sub
@@ -183,7 +183,7 @@ Public Class frmGoogleSearch
         ' Maximum is set before Value so the new value falls within range.
         ProgressBar1.Maximum = CInt(e.MaximumProgress)
         ProgressBar1.Value = CInt(e.CurrentProgress)
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False Else ProgressBar1.Visible = True
     End Sub
 
     Private Sub WebBrowser1_StatusTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser1.StatusTextChanged
