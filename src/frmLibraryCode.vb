@@ -128,6 +128,8 @@ Public Class frmLibraryCode
             RecordCount()
         Catch ex As OleDb.OleDbException
             MessageBox.Show(ex.Message & ex.Source)
+        Finally
+            cnn.Close()
         End Try
 
         ' Reload the table first so that the new row is in the list. The list is ordered by Field1
@@ -142,7 +144,6 @@ Public Class frmLibraryCode
 
         bq = BS.Position
         Dim stmsg As String
-        cnn.Open()
         stmsg = "update TCode set FIELD1=?,FIELD2=?,FIELD3=?,FIELD4=?,FIELD5=? where FIELD1=?"
         Try
             AddButton.Enabled = True
@@ -159,9 +160,9 @@ Public Class frmLibraryCode
             cmd.Parameters.AddWithValue("@Field3", ComboBox.Text)
             cmd.Parameters.AddWithValue("@Field4", TextBox1.Text)
             cmd.Parameters.AddWithValue("@Field5", TextBox2.Text)
-            ' The WHERE key is the same serial box that supplies the new Field1. The row updated
-            ' is therefore the one whose serial matches the box's current text.
-            cmd.Parameters.AddWithValue("@Key", Text1.Text)
+            ' The WHERE key is the serial of the record on screen as it was loaded, so the row
+            ' updated is the shown one even when the serial box has been changed.
+            cmd.Parameters.AddWithValue("@Key", If(bq >= 0, ds.Tables("TCode").Rows(bq)("Field1"), CObj(Text1.Text)))
 
             If cnn.State = ConnectionState.Open Then cnn.Close()
             cnn.Open()
@@ -176,6 +177,8 @@ Public Class frmLibraryCode
         Catch ex As OleDb.OleDbException
 
             MessageBox.Show(ex.Message & ex.Source)
+        Finally
+            cnn.Close()
         End Try
     End Sub
     Private Sub RecordCount()
@@ -264,6 +267,8 @@ Public Class frmLibraryCode
             cnn.Close()
         Catch ex As OleDb.OleDbException
             MessageBox.Show(ex.Message)
+        Finally
+            cnn.Close()
         End Try
         frmLibraryCode_Load(sender, e)
 
