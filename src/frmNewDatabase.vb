@@ -39,8 +39,10 @@ Public Class frmNewDatabase
 
                 Case Keys.Escape
                     Me.Close()
+                Case Else
+                    Return
             End Select
-            ' Handled is set for every key, not only the ones matched above.
+            ' Handled is set only for the keys matched above.
             e.Handled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -120,6 +122,8 @@ Public Class frmNewDatabase
                 .DropDownStyle = ComboBoxStyle.DropDownList
                 .EndUpdate()
             End With
+            rdr.Close()
+            MyConnection.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -181,9 +185,11 @@ Public Class frmNewDatabase
                 TextBox1.Focus()
                 Return
             End If
-            ' TextBox1 only has to be non-empty here. The path passed is the one last picked in
-            ' OpenFileDialog1.
-            Call ExecutesqlFile(ComboBox2.Text, OpenFileDialog1.FileName)
+            ' The text shown in TextBox1 is written to a temporary file, and that file is run.
+            Dim scriptPath As String = Path.GetTempFileName()
+            WriteTextToFile(scriptPath, TextBox1.Text)
+            Call ExecutesqlFile(ComboBox2.Text, scriptPath)
+            File.Delete(scriptPath)
 
             ' The lists are reloaded because the script may have added databases or tables.
             Call frmNewDatabase_Load(sender, e)
@@ -239,9 +245,9 @@ Public Class frmNewDatabase
             .Title = "حفظ ملف"
             .InitialDirectory = "D:\Bellavan\MyDATA\Script"
             .AddExtension = True
-            .ShowDialog()
-            If Len(.FileName) > 0 Then
+            If .ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Len(.FileName) > 0 Then
                 WriteTextToFile(SaveFileDialog1.FileName, TextBox1.Text)
+                If Err.Number <> 0 Then MessageBox.Show(Err.Description)
             End If
         End With
 
@@ -263,6 +269,7 @@ Public Class frmNewDatabase
 
                 cmd.Parameters.AddWithValue("@name", DbName)
                 If MessageBox.Show("هل تريد حذف قاعدة البيانات  " & DbName, "حذف قاعدة البيانات", MessageBoxButtons.YesNo, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
+                    Call CloseAllConnection(DbName, Me)
                     cmd.ExecuteNonQuery() 'the database is dropped
                 Else
                     Return
@@ -350,9 +357,9 @@ Public Class frmNewDatabase
 
 
 
-        ' On Error Resume Next in this handler swallows a failed drop, and the form is reloaded
-        ' regardless.
+        ' A failed drop is reported, and the form is reloaded regardless.
         Call DropTable(ComboBox2.Text, ComboBox3.Text, True)
+        If Err.Number <> 0 Then MessageBox.Show(Err.Description)
         frmNewDatabase_Load(sender, e)
     End Sub
 
@@ -367,9 +374,6 @@ Public Class frmNewDatabase
     Private Sub ButtonXP5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP5.Click
         On Error Resume Next
 
-        ' This is called before the empty-name check below, so it runs even when ComboBox2 is
-        ' blank.
-        Call CloseAllConnection(ComboBox2.Text, Me)
         If Len(ComboBox2.Text) = 0 Then
             MessageBox.Show("من فضلك حدد قاعدة البيانات التى تريد حذفها  ", "حدد قاعدة البيانات", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
             ComboBox2.Focus()
@@ -381,6 +385,7 @@ Public Class frmNewDatabase
                                   "Server =" & My.Computer.Name & "\SQLEXPRESS; Integrated Security = SSPI;"
 
         Call DropDataBase(constring, ComboBox2.Text, True)
+        If Err.Number <> 0 Then MessageBox.Show(Err.Description)
         Call frmNewDatabase_Load(sender, e)
 
     End Sub
@@ -520,9 +525,11 @@ Public Class frmNewDatabase
                 connection.Close()
             End If
             connection.Open()
-            command.ExecuteNonQuery()
-
-            connection.Dispose()
+            Try
+                command.ExecuteNonQuery()
+            Finally
+                connection.Dispose()
+            End Try
 
             ' This runs only after the table has been created and hides the bar at i = 5000. It
             ' has no bearing on the command.
