@@ -253,7 +253,7 @@ Public Class frmNewFile
                     ProgressBar1.Visible = False
                 End If
             Next
-            ComboBox1.Text = ""
+            ComboBox2.Text = ""
         Catch ex As Exception
             MessageBox.Show("فشل البرنامج فى الغاء اتصال  قاعدة البيانات الحالية بالسرفر", "DEATTCH DATABASE", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
         End Try
@@ -293,15 +293,15 @@ Public Class frmNewFile
         End With
         ' Preview of the two files CREATE DATABASE will make, e.g. name Acc in D:\Db gives
         ' D:\Db\Acc_Data.mdf and D:\Db\Acc_log.ldf.
-        TextBox1.Text = TextBox3.Text & "\" & TextBox2.Text & "_Data.mdf'"
-        TextBox1.Text = TextBox1.Text & vbCrLf & vbCrLf & TextBox3.Text & "\" & TextBox2.Text & "_log.ldf'"
+        TextBox1.Text = TextBox3.Text & "\" & TextBox2.Text & "_Data.mdf"
+        TextBox1.Text = TextBox1.Text & vbCrLf & vbCrLf & TextBox3.Text & "\" & TextBox2.Text & "_log.ldf"
         ButtonXP1.Focus()
 
     End Sub
 
     Private Sub ButtonXP1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonXP1.Click
-        ' Under On Error Resume Next, a failed CREATE DATABASE does not stop the script and ALTER
-        ' steps that follow.
+        ' Under On Error Resume Next, a failed CREATE DATABASE is reported and stops the script
+        ' and ALTER steps that follow.
         On Error Resume Next
         Cursor = Cursors.WaitCursor
         Dim sql As String = ""
@@ -344,9 +344,14 @@ Public Class frmNewFile
 
         ' Runs in master because the new database does not exist yet; LoadDataBase then lists it.
         ExecuteSql("master", sql)
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description)
+            Cursor = Cursors.Default
+            Exit Sub
+        End If
         LoadDataBase()
-        TextBox1.Text = TextBox3.Text & "\" & TextBox2.Text & "_Data.mdf'"
-        TextBox1.Text = TextBox1.Text & vbCrLf & vbCrLf & TextBox3.Text & "\" & TextBox2.Text & "_log.ldf'"
+        TextBox1.Text = TextBox3.Text & "\" & TextBox2.Text & "_Data.mdf"
+        TextBox1.Text = TextBox1.Text & vbCrLf & vbCrLf & TextBox3.Text & "\" & TextBox2.Text & "_log.ldf"
         If TextBox2.Text <> "" Then
             BUILD_Database_ART_By_Script()
         End If
