@@ -14,6 +14,7 @@ Public Class frmNewFileAccess
 
             'Create mdb file
             mcatalog.Create("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & TextBox1.Text.Trim & ";Jet OLEDB:Database Password=" & TextBox3.Text.Trim & "")
+            mcatalog.ActiveConnection.Close()
 
             'Create table
             Dim TCode As String = "CREATE TABLE TCode([FIELD1] Number  PRIMARY KEY, [FIELD2] Memo, [FIELD3] Memo,[FIELD4] Memo ,[FIELD5] Memo)"

@@ -1,6 +1,7 @@
 ' Stand-in for ADOX (Microsoft ADO Extensions for DDL): Catalog.Create makes a new database file
 ' (a SQLite file standing in for the .mdb, with its password in MSysDbPassword as the OleDb/ADODB
-' stand-ins expect); Tables.Append creates a table over the catalog's ADODB connection.
+' stand-ins expect) and leaves the catalog connected to it; Tables.Append creates a table over
+' the catalog's ADODB connection.
 Imports Mono.Data.Sqlite
 
 Namespace Global.ADOX
@@ -24,7 +25,8 @@ Namespace Global.ADOX
                 c.Open()
                 ADODB.JetFile.SetPassword(c, ADODB.JetFile.Part(ConnectString, "Jet OLEDB:Database Password"))
             End Using
-            ActiveConnection = Nothing
+            ActiveConnection = New ADODB.Connection With {.ConnectionString = ConnectString}
+            ActiveConnection.Open()
         End Sub
     End Class
 
