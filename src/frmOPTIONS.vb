@@ -27,7 +27,7 @@ Public Class frmOPTIONS
                 Case Keys.Escape
                     Me.Close()
             End Select
-            e.Handled = True
+            e.Handled = (e.KeyCode = Keys.F1 OrElse e.KeyCode = Keys.F2 OrElse e.KeyCode = Keys.Escape)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -60,7 +60,7 @@ Public Class frmOPTIONS
         On Error Resume Next
         Me.OpenFileDialog1.Filter = "Mpeg Files (*.mp2;*.mp3;*.mp4;*.mpeg;*.mpg;*.dat)|*.mp2;*.mp3;*.mp4;*.mpeg;*.mpg;*.dat|Wave Files (*.wav)| *.wav|RealMedia(*.rm;*.ram)|*.rm;*.ram|Windows Media(*.avi;*.asf;*.wmf)|*.avi;*.asf;*.wmf|FLASHFILES (*.SWF)|*.SWF|Image Files (*.bmp) | *.bmp|JPEG Files (*.jpg)|*.jpg|Acrobat Reader Files|*.pdf|All Files(*.*)|*.*"
         Me.OpenFileDialog1.RestoreDirectory = True
-        Me.OpenFileDialog1.ShowDialog()
+        If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The Else branch below never runs, because an empty FileName exits here first.
         If Me.OpenFileDialog1.FileName = "" Then Exit Sub
         If Len(OpenFileDialog1.FileName) > 0 Then
@@ -81,10 +81,12 @@ Public Class frmOPTIONS
             ' logs on.
             Module1.key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Startup, True)
             Module1.key.SetValue("WelneNo1", Application.ExecutablePath)
+            Module1.key.Close()
             Module1.mykey.SetValue("UP", "YES")
         ElseIf ComboBox1.Text = "NO" Then
             Module1.key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Startup, True)
             Module1.key.DeleteValue("WelneNo1")
+            Module1.key.Close()
             Module1.mykey.SetValue("UP", "NO")
         End If
 
@@ -170,7 +172,7 @@ Public Class frmOPTIONS
             ' The label shows the text after the first "is" in the page title. For example, "X is
             ' Y" shows " Y" with its leading space, and a title with no "is" shows the fallback
             ' text.
-            Dim MySplit As String() = Split(WebBrowser1.DocumentTitle, "is")
+            Dim MySplit As String() = New System.Text.RegularExpressions.Regex("\bis\b").Split(WebBrowser1.DocumentTitle, 2)
             If MySplit.Length > 1 Then
                 Label15.Text = MySplit(1)
             Else
