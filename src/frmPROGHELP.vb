@@ -153,12 +153,12 @@ Public Class frmPROGHELP
     End Sub
 
     ''' <summary>
-    ''' This one handler serves three browsers and always reads WebBrowser3's title, whichever
-    ''' browser raised the event.
+    ''' This one handler serves three browsers and reads the title of whichever browser raised
+    ''' the event.
     ''' </summary>
     Private Sub WebBrowser3_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser3.DocumentTitleChanged, WebBrowser6.DocumentTitleChanged, WebBrowser7.DocumentTitleChanged
         On Error Resume Next
-        Me.Text = WebBrowser3.DocumentTitle
+        Me.Text = DirectCast(sender, WebBrowser).DocumentTitle
     End Sub
 
     Private Sub WebBrowser3_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser3.ProgressChanged
