@@ -41,7 +41,7 @@ Public Class frmPublicLibrary
     ''' an error that is skipped, and the hide check still runs. For example, 10000 of 10000 hides
     ''' the bar.
     ''' </summary>
-    Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
         On Error Resume Next
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
