@@ -164,6 +164,8 @@ Public Class frmShowDB
             ListBox1.Items.Clear()
             ListBox2.Items.Clear()
             DataGridView1.DataSource = Nothing
+            rdr.Close()
+            cnn.Dispose()
             Exit Sub
         End If
         With ListBox1
@@ -197,6 +199,8 @@ Public Class frmShowDB
             ListBox1.Items.Clear()
             ListBox2.Items.Clear()
             DataGridView1.DataSource = Nothing
+            rdr.Close()
+            cnn.Dispose()
             Exit Sub
         End If
         With ListBox1
@@ -355,7 +359,11 @@ Public Class frmShowDB
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         On Error Resume Next
         Application.DoEvents()
-        LoadTables(ComboBox2.SelectedItem.ToString)
+        If RadioButton2.Checked = True Then
+            LoadViews(ComboBox2.SelectedItem.ToString)
+        Else
+            LoadTables(ComboBox2.SelectedItem.ToString)
+        End If
         ListBox1.SelectedIndex = 0
         LoadDataFromTable(ListBox1.SelectedItem.ToString)
         LoadColumns(ListBox1.SelectedItem.ToString)
@@ -460,8 +468,16 @@ Public Class frmShowDB
         adp.InsertCommand = cmdb.GetInsertCommand
         adp.UpdateCommand = cmdb.GetUpdateCommand
         ' The DataSet table name must equal ListBox1.Text, the name that FillDataBS and
-        ' LoadDataFromTable fill it under.
+        ' LoadDataFromTable fill it under. Only the update's own error is reported: a table
+        ' without a key still takes new rows.
+        Err.Clear()
         adp.Update(ds, ListBox1.Text)
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description)
+            adp.Dispose()
+            cnn.Close()
+            Exit Sub
+        End If
         MessageBox.Show("تم تعديل البيانات بنجاح", "تعديل ناجح", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ' Reloads from the server so the grid shows the stored values.
         FillData()
@@ -471,6 +487,7 @@ Public Class frmShowDB
     End Sub
 
     Private Sub ButtonDelrecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelrecord.Click
+        Dim cnn As System.Data.SqlClient.SqlConnection = Nothing
         Try
             Dim rd As DialogResult = Nothing
             ' Button2 (No) is the default, so pressing Enter does not delete.
@@ -484,7 +501,6 @@ Public Class frmShowDB
                     CType(item.DataBoundItem, DataRowView).Delete()
                 Next
                 Dim ds1 As DataSet = ds.GetChanges()
-                Dim cnn As System.Data.SqlClient.SqlConnection
                 Dim sql As String
                 Dim cmdb As System.Data.SqlClient.SqlCommandBuilder
                 cnn = New SqlClient.SqlConnection("integrated security=SSPI;" & "Server =" & _
@@ -505,6 +521,8 @@ Public Class frmShowDB
                 cnn.Close()
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            If cnn IsNot Nothing Then cnn.Close()
             MessageBox.Show(ex.Message & ex.Source)
         End Try
     End Sub
@@ -529,6 +547,10 @@ Public Class frmShowDB
                 cmd.ExecuteNonQuery()
                 cnn.Close()
                 Me.Cursor = Cursors.Default
+                If Err.Number <> 0 Then
+                    MessageBox.Show(Err.Description)
+                    Exit Sub
+                End If
                 MessageBox.Show(" تمت عملية الحذف بنجاح", "حذف جدول", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 FillData()
         End Select
@@ -573,7 +595,9 @@ Public Class frmShowDB
     ''' </summary>
     Private Sub RecordCount()
         On Error Resume Next
+        Dim Saved_Position As Integer = bs.Position
         FillDataBS()
+        bs.Position = Saved_Position
         Dim BOF_Flag As Boolean = False
         Dim EOF_Flag As Boolean = False
         Dim Current_Row As Integer
@@ -744,6 +768,7 @@ Public Class frmShowDB
         End With
         cmd.Dispose()
         adp.Dispose()
+        cnn1.Dispose()
         RSSModule.con.Dispose()
     End Sub
 
