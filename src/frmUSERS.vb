@@ -2,6 +2,7 @@ Public Class frmUSERS
 
     Private WithEvents BS As New BindingSource
     Dim flag As Boolean = False
+    Dim saveError As String = ""
     Private Sub frmUSERS_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             Select Case e.KeyCode
@@ -115,6 +116,7 @@ Public Class frmUSERS
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         cmd.ExecuteNonQuery()
+        saveError = Err.Description
         SqlConnection1.Close()
     End Sub
     Private Sub SEARCHUSERS()
@@ -200,6 +202,7 @@ Public Class frmUSERS
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         cmd.ExecuteNonQuery()
+        If Err.Number <> 0 Then MessageBox.Show(Err.Description)
         SqlConnection1.Close()
     End Sub
     Private Sub frmUsers_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
@@ -246,14 +249,23 @@ Public Class frmUSERS
             DELETEBUTTON.Enabled = True
             cb = BS.Count
             SEARCHUSERS()
-            If flag = True Then Return
+            If flag = True Then
+                SAVEBUTTON.Enabled = True
+                Return
+            End If
             If TEXTBOX3.Text <> TEXTBOX4.Text Then
                 MessageBox.Show("من فضلك تأكد من صحة كلمة المرور", "حفظ سجل", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
                 TEXTBOX4.Focus()
+                SAVEBUTTON.Enabled = True
                 Return
             Else
                 UPDATERECORD()
                 SAVERECORD()
+                If saveError <> "" Then
+                    MessageBox.Show(saveError)
+                    SAVEBUTTON.Enabled = True
+                    Return
+                End If
                 frmUSERS_Load(sender, e)
                 RecordCount()
                 BS.Position = cb + 1
@@ -271,7 +283,6 @@ Public Class frmUSERS
             BUTTONCANCEL.Enabled = True
             DELETEBUTTON.Enabled = True
             cc = BS.Position
-            If flag = True Then Return
             If TEXTBOX3.Text <> TEXTBOX4.Text Then
                 MessageBox.Show("من فضلك تأكد من صحة كلمة المرور", "حفظ سجل", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
                 TEXTBOX4.Focus()
