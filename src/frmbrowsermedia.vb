@@ -57,6 +57,7 @@ Public Class frmbrowsermedia
     ''' bar, so it shows whichever browser reported last.
     ''' </summary>
     Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser6.ProgressChanged, WebBrowser1.ProgressChanged
+        On Error Resume Next
         Me.ProgressBar1.Visible = True
         ' Maximum is set before Value because ProgressBar rejects a Value above its Maximum.
         Me.ProgressBar1.Maximum = e.MaximumProgress
