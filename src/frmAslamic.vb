@@ -56,7 +56,7 @@ Public Class frmAslamic
         ProgressBar1.Value = e.CurrentProgress
         ' The bar hides only on an exact match, for example 10000 of 10000. At 9999 of 10000 it
         ' stays shown until a later event reaches the maximum.
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -111,7 +111,7 @@ Public Class frmAslamic
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -125,7 +125,7 @@ Public Class frmAslamic
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -138,7 +138,7 @@ Public Class frmAslamic
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -151,7 +151,7 @@ Public Class frmAslamic
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -336,7 +336,7 @@ Public Class frmAslamic
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -346,7 +346,7 @@ Public Class frmAslamic
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -394,7 +394,7 @@ Public Class frmAslamic
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub

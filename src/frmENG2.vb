@@ -114,7 +114,7 @@ Public Class frmENG2
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
     Private Sub WebBrowser3_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser3.DocumentTitleChanged
@@ -126,7 +126,7 @@ Public Class frmENG2
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
     Private Sub WebBrowser4_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser4.DocumentTitleChanged
@@ -138,7 +138,7 @@ Public Class frmENG2
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
     Private Sub WebBrowser5_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser5.DocumentTitleChanged
         On Error Resume Next
@@ -149,7 +149,7 @@ Public Class frmENG2
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
     Private Sub WebBrowser1_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser1.DocumentTitleChanged

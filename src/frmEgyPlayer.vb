@@ -609,7 +609,7 @@ Public Class frmEgyPlayer
         ToolStripProgressBar1.Maximum = e.MaximumProgress
         ToolStripProgressBar1.Value = e.CurrentProgress
 
-        If ToolStripProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ToolStripProgressBar1.Value = e.MaximumProgress Then
             ToolStripProgressBar1.Visible = False
         End If
 

@@ -183,7 +183,7 @@ Public Class frmGoogleSearch
         ' Maximum is set before Value so the new value falls within range.
         ProgressBar1.Maximum = CInt(e.MaximumProgress)
         ProgressBar1.Value = CInt(e.CurrentProgress)
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False Else ProgressBar1.Visible = True
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False Else ProgressBar1.Visible = True
     End Sub
 
     Private Sub WebBrowser1_StatusTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser1.StatusTextChanged

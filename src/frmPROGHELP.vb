@@ -64,7 +64,7 @@ Public Class frmPROGHELP
         ProgressBar1.Value = e.CurrentProgress
         ' The bar hides once the reported progress reaches its maximum and reappears on the next
         ' event.
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
 
@@ -149,7 +149,7 @@ Public Class frmPROGHELP
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
     ''' <summary>
@@ -166,7 +166,7 @@ Public Class frmPROGHELP
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
     Private Sub WebBrowser4_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser4.DocumentTitleChanged
@@ -179,7 +179,7 @@ Public Class frmPROGHELP
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
 
     End Sub
 
@@ -193,7 +193,7 @@ Public Class frmPROGHELP
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
     Private Sub WebBrowser1_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser1.DocumentTitleChanged
@@ -433,7 +433,7 @@ Public Class frmPROGHELP
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
     Private Sub WebBrowser7_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser7.ProgressChanged
@@ -441,7 +441,7 @@ Public Class frmPROGHELP
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
     ''' <summary>
     ''' TabPage6 to TabPage9 have no own DocumentTitleChanged handler. Tabs 6 and 7 go through the
@@ -490,7 +490,7 @@ Public Class frmPROGHELP
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
     Private Sub WebBrowser9_DocumentTitleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebBrowser9.DocumentTitleChanged
@@ -503,7 +503,7 @@ Public Class frmPROGHELP
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then ProgressBar1.Visible = False
     End Sub
 
     Private Sub TabPage9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage9.Click

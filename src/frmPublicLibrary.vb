@@ -47,7 +47,7 @@ Public Class frmPublicLibrary
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
         '// نخفي شريط التقدم إذا كان وصل إلى الحد الأقصى فهذا دليل أن التحميل تم.
-        If (ProgressBar1.Value = e.MaximumProgress) Then
+        If e.CurrentProgress < 0 OrElse (ProgressBar1.Value = e.MaximumProgress) Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -188,7 +188,7 @@ Public Class frmPublicLibrary
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If (ProgressBar1.Value = e.MaximumProgress) Then
+        If e.CurrentProgress < 0 OrElse (ProgressBar1.Value = e.MaximumProgress) Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -203,7 +203,7 @@ Public Class frmPublicLibrary
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If (ProgressBar1.Value = e.MaximumProgress) Then
+        If e.CurrentProgress < 0 OrElse (ProgressBar1.Value = e.MaximumProgress) Then
             ProgressBar1.Visible = False
         End If
     End Sub

@@ -63,7 +63,7 @@ Public Class frmbrowsermedia
         Me.ProgressBar1.Maximum = e.MaximumProgress
         Me.ProgressBar1.Value = e.CurrentProgress
         ' The bar hides once a load reports completion and shows again on the next progress event.
-        If Me.ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse Me.ProgressBar1.Value = e.MaximumProgress Then
             Me.ProgressBar1.Visible = False
         End If
     End Sub
@@ -113,7 +113,7 @@ Public Class frmbrowsermedia
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
 
@@ -129,7 +129,7 @@ Public Class frmbrowsermedia
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -144,7 +144,7 @@ Public Class frmbrowsermedia
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
     End Sub
@@ -159,7 +159,7 @@ Public Class frmbrowsermedia
         ProgressBar1.Visible = True
         ProgressBar1.Maximum = e.MaximumProgress
         ProgressBar1.Value = e.CurrentProgress
-        If ProgressBar1.Value = e.MaximumProgress Then
+        If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
 
