@@ -1,8 +1,8 @@
 Public Class frmAslamic
     ''' <summary>
-    ''' 1-based index of the tab the toolbar buttons act on. Only Load (to 1) and the TabPageN_Click
-    ''' handlers set it. If Load finds no connection it stays 0, so no Select Case matches and the
-    ''' buttons do nothing until a tab page is clicked.
+    ''' 1-based index of the tab the toolbar buttons act on. Load (to 1), tab selection changes and
+    ''' the TabPageN_Click handlers set it. If Load finds no connection it stays 0, so no Select Case
+    ''' matches and the buttons do nothing until a tab page is clicked.
     ''' </summary>
     Dim TABNUMBER As Integer
 
@@ -29,6 +29,7 @@ Public Class frmAslamic
     Private Sub frmbrowsermedia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If InternetStatus() = True Then
             TABNUMBER = 1
+            AddHandler TabControl1.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged
             WebBrowser1.ScrollBarsEnabled = True
             WebBrowser1.Navigate("http://www.4shared.com/dir/1758505/dc9a8074/Tajweed.html#")
             WebBrowser2.Navigate("http://www.4shared.com/dir/2365322/6bf6f161/sharing.html#")
@@ -46,7 +47,7 @@ Public Class frmAslamic
     ''' Same body as the other ProgressChanged handlers. There is one shared bar, so progress from a
     ''' tab in the background moves it too.
     ''' </summary>
-    Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
         On Error Resume Next
         ProgressBar1.Visible = True
         ' Maximum is set before Value because ProgressBar throws when Value is outside
@@ -397,5 +398,8 @@ Public Class frmAslamic
         If e.CurrentProgress < 0 OrElse ProgressBar1.Value = e.MaximumProgress Then
             ProgressBar1.Visible = False
         End If
+    End Sub
+    Private Sub Tabs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        TABNUMBER = TabControl1.SelectedIndex + 1
     End Sub
 End Class

@@ -3,8 +3,8 @@ Option Explicit On
 Public Class frmENG3
 
     ''' <summary>
-    ''' Picks which browser the toolbar buttons act on, 1 to 6. It is set only in Load and in the
-    ''' TabPage Click handlers. Any other value makes the buttons do nothing.
+    ''' Picks which browser the toolbar buttons act on, 1 to 6. It is set in Load, on tab selection
+    ''' changes and in the TabPage Click handlers. Any other value makes the buttons do nothing.
     ''' </summary>
     Private TABNUMBER As Integer
 
@@ -29,6 +29,7 @@ Public Class frmENG3
     Private Sub frmbrowsermedia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If InternetStatus() = True Then
             TABNUMBER = 1
+            AddHandler TabControl1.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged
             WebBrowser1.ScrollBarsEnabled = True
             WebBrowser1.Navigate("http://library1.example/sharing.html")
             WebBrowser2.Navigate("http://library2.example/")
@@ -315,4 +316,7 @@ Public Class frmENG3
         End If
     End Sub
 
+    Private Sub Tabs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        TABNUMBER = TabControl1.SelectedIndex + 1
+    End Sub
 End Class

@@ -1,13 +1,13 @@
 Imports Microsoft.Office.Interop
 ''' <summary>
 ''' Help window with nine tabs, each holding one WebBrowser. The toolbar buttons act on the browser
-''' chosen by TABNUMBER, not on the selected tab.
+''' chosen by TABNUMBER, the selected tab.
 ''' </summary>
 Public Class frmPROGHELP
     ''' <summary>
-    ''' Holds 1 to 9 and picks WebBrowser1 to WebBrowser9. It is set only in Load (to 1, when
-    ''' online) and in the TabPageN_Click handlers. If Load finds no connection it stays 0, no Case
-    ''' matches, and Back, Forward, Save, Print and Favourites do nothing.
+    ''' Holds 1 to 9 and picks WebBrowser1 to WebBrowser9. It is set in Load (to 1, when online),
+    ''' on tab selection changes and in the TabPageN_Click handlers. If Load finds no connection it
+    ''' stays 0, no Case matches, and Back, Forward, Save, Print and Favourites do nothing.
     ''' </summary>
     Private TABNUMBER As Integer
     ''' <summary>
@@ -32,6 +32,7 @@ Public Class frmPROGHELP
         ' browsers in turn.
         If InternetStatus() = True Then
             TABNUMBER = 1
+            AddHandler TabControl1.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged
             WebBrowser1.ScrollBarsEnabled = True
             WebBrowser1.Navigate("http://www.4shared.com/account/dir/LB4n1eHm/sharing.html")
             WebBrowser2.Navigate("http://www.4shared.com/account/dir/Y38KpIAJ/sharing.html?rnd=53")
@@ -50,9 +51,9 @@ Public Class frmPROGHELP
     End Sub
 
     ''' <summary>
-    ''' This handler has no Handles clause, so only an explicit AddHandler would connect it.
+    ''' Shows WebBrowser1's loading progress on the shared ProgressBar1.
     ''' </summary>
-    Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs)
+    Private Sub WebBrowser1_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles WebBrowser1.ProgressChanged
         On Error Resume Next
         ProgressBar1.Visible = True
         ' Maximum is set before Value so that Value is checked against this event's range.
@@ -396,7 +397,7 @@ Public Class frmPROGHELP
     End Sub
     Private Sub ButtonPROPERTY_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonPROPERTY.Click
         On Error Resume Next
-        ' TABNUMBER decides which page is added, so it may not be the page on the visible tab.
+        ' TABNUMBER decides which page is added.
         Select Case TABNUMBER
             Case 1
 
@@ -518,4 +519,7 @@ Public Class frmPROGHELP
     End Sub
 
 
+    Private Sub Tabs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        TABNUMBER = TabControl1.SelectedIndex + 1
+    End Sub
 End Class

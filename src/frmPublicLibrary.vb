@@ -23,6 +23,7 @@ Public Class frmPublicLibrary
         If InternetStatus() = True Then
 			' Starts at 1 because the first tab is selected when the form opens.
 			TABNUMBER = 1
+			AddHandler TabControl1.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged
 			WebBrowser1.ScrollBarsEnabled = True
 			WebBrowser1.Navigate("http://www.4shared.com/account/dir/aIIuku9b/sharing.html?rnd=49")
 			WebBrowser3.ScrollBarsEnabled = True
@@ -232,4 +233,7 @@ Public Class frmPublicLibrary
 		End If
 	End Sub
 
+	Private Sub Tabs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+		TABNUMBER = New Integer() {1, 3, 4}(TabControl1.SelectedIndex)
+	End Sub
 End Class

@@ -4,8 +4,9 @@
 ''' </summary>
 Public Class frmbrowsermedia
     ''' <summary>
-    ''' Set only by Load (to 1) and by the TabPageN_Click handlers. If InternetStatus() is False at
-    ''' load, it stays 0, and every Select Case on it does nothing until a tab page is clicked.
+    ''' Set by Load (to 1), tab selection changes and the TabPageN_Click handlers. If
+    ''' InternetStatus() is False at load, it stays 0, and every Select Case on it does nothing until
+    ''' a tab page is clicked.
     ''' </summary>
     Dim TABNUMBER As Integer
     ''' <summary>
@@ -27,6 +28,7 @@ Public Class frmbrowsermedia
         ' Otherwise only the message is shown and every browser stays empty.
         If InternetStatus() Then
             TABNUMBER = 1
+            AddHandler TabControl1.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged
             WebBrowser1.ScrollBarsEnabled = True
             ' Each library's address also appears in its TabPageN_Click handler. Keep the two
             ' copies the same.
@@ -355,4 +357,7 @@ Public Class frmbrowsermedia
     End Sub
 
 
+    Private Sub Tabs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        TABNUMBER = TabControl1.SelectedIndex + 1
+    End Sub
 End Class
