@@ -13,6 +13,8 @@ Public Class frmLOGIN
             Select Case e.KeyCode
                 Case Keys.Escape
                     Me.Close()
+                Case Else
+                    Exit Sub
             End Select
             e.Handled = True
         Catch ex As Exception

@@ -242,6 +242,8 @@ Public Class frmBackupAccess
     ''' </summary>
     Private Sub frmBackupAccess_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Try
+                Case Else
+                    Exit Sub
             Select Case e.KeyCode
                 Case Keys.Escape
                     Me.Close()

@@ -72,9 +72,10 @@ Public Class frmCreateDatabaseAccess
         Try
             Select Case e.KeyCode
                 ' Enter moves focus as Tab does. KeyPreview lets the form see keys before its
-                ' controls. e.Handled is set for every key.
+                ' controls. e.Handled is set for these two keys only.
                 Case Keys.Enter : SendKeys.SendWait("{TAB}")
                 Case Keys.Escape : Me.Close()
+                Case Else : Exit Sub
             End Select
             e.Handled = True
         Catch ex As Exception : MessageBox.Show(ex.Message) : End Try

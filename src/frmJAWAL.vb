@@ -222,6 +222,8 @@ Public Class frmJAWAL
                     LABEL14_Click(sender, e)
                 Case System.Windows.Forms.Keys.Escape
                     Me.Close()
+                Case Else
+                    Exit Sub
             End Select
             e.Handled = True
         Catch ex As Exception

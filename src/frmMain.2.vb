@@ -74,8 +74,10 @@ Partial Public Class frmMAIN
                 Call MNUOPENPROGRAM_Click(sender, e)
             Case Keys.End
                 Me.Close()
+            Case Else
+                Exit Sub
         End Select
-        ' Marked handled for every key, including keys not listed above.
+        ' Only the keys listed above are marked handled.
         e.Handled = True
     End Sub
     Private Sub frmMY10_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

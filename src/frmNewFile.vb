@@ -14,6 +14,8 @@ Public Class frmNewFile
             Select Case e.KeyCode
                 Case Keys.Escape
                     Me.Close()
+                Case Else
+                    Exit Sub
             End Select
             e.Handled = True
             Exit Sub

@@ -113,6 +113,8 @@ Public Class frmNewFileAccess
                     SendKeys.SendWait("{TAB}")
                 Case Keys.Escape
                     Me.Close()
+                Case Else
+                    Exit Sub
             End Select
             e.Handled = True
         Catch ex As Exception

@@ -413,8 +413,10 @@ Public Class frmSearchCustoms
                     SEARCHBUTTON_Click(sender, e)
                 Case Keys.Escape
                     Me.Close()
+                Case Else
+                    Exit Sub
             End Select
-            ' Marks every key as handled, not only Enter and Escape.
+            ' Marks only Enter and Escape as handled.
             e.Handled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -20,6 +20,8 @@ Public Class frmUSERS
                     NEXTBUTTON_Click(sender, e)
                 Case Keys.Escape
                     Me.Close()
+                Case Else
+                    Exit Sub
             End Select
             e.Handled = True
         Catch ex As Exception
