@@ -78,8 +78,7 @@ Public Class frmBackupAccess
                 .Title = "حفظ ملف"
                 .InitialDirectory = "D:\Bellavan\MyDATA\ACCESS"
                 .AddExtension = True
-                .ShowDialog()
-                If Len(.FileName) > 0 Then
+                If .ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Len(.FileName) > 0 Then
                     TextBox6.Text = SaveFileDialog1.FileName
                 Else : Return
                 End If
@@ -99,8 +98,7 @@ Public Class frmBackupAccess
                 .Title = "اختيار قاعدة بيانات اكسس"
                 .InitialDirectory = "D:\Bellavan\MyDATA\ACCESS"
                 .AddExtension = True
-                .ShowDialog()
-                If Len(.FileName) > 0 Then
+                If .ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Len(.FileName) > 0 Then
                     TextBox7.Text = OpenFileDialog1.FileName
                 Else
                     Return
@@ -178,8 +176,7 @@ Public Class frmBackupAccess
                 .Title = "حدد مسار النسخة الاحتياطية"
                 .InitialDirectory = "D:\Bellavan\MyDATA\ACCESS"
                 .AddExtension = True
-                .ShowDialog()
-                If Len(.FileName) > 0 Then
+                If .ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Len(.FileName) > 0 Then
                     TextBox6.Text = OpenFileDialog1.FileName
                 Else : Return
                 End If
@@ -242,11 +239,11 @@ Public Class frmBackupAccess
     ''' </summary>
     Private Sub frmBackupAccess_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Try
-                Case Else
-                    Exit Sub
             Select Case e.KeyCode
                 Case Keys.Escape
                     Me.Close()
+                Case Else
+                    Exit Sub
             End Select
             e.Handled = True
         Catch ex As Exception
@@ -323,8 +320,7 @@ Public Class frmBackupAccess
                 .InitialDirectory = "D:\Bellavan\MyDATA\ACCESS"
 
                 .AddExtension = True
-                .ShowDialog()
-                If Len(.FileName) > 0 Then
+                If .ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Len(.FileName) > 0 Then
                     TextBox8.Text = OpenFileDialog1.FileName
                 Else
                     Return

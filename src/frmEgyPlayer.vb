@@ -172,8 +172,7 @@ Public Class frmEgyPlayer
         On Error Resume Next
         OpenFileDialog1.Filter = "Media Files (*.wav;*.mp3;*.mp4;*.mpeg;*.dat;*.wma;*.wmv;*.rm;*.ram;*.avi;*.asf;*.3gp;*.mov;*.divx;*.swf;*.flv;*.bmp;*.png;*.jpg;*.jepg;*.gif)|*.wav;*.mp3;*.mp4;*.mpeg;*.dat;*.wma;*.wmv;*.rm;*.ram;*.avi;*.asf;*.3gp;*.mov;*.divx;*.swf;*.flv;*.bmp;*.png;*.jpg;*.jepg;*.gif|All Files(*.*)|*.*"
         OpenFileDialog1.RestoreDirectory = True
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName = "" Then
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK OrElse OpenFileDialog1.FileName = "" Then
             Return
         End If
         ' Hides and blanks the browser so a web channel stops before the player takes over. Every
