@@ -155,6 +155,8 @@ Public Class frmDelDataTable
                 .EndUpdate()
 
             End With
+            rdr.Close()
+            cnn.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -387,6 +389,8 @@ Public Class frmDelDataTable
         If rdr.Read = False Then
             ComboBox4.Items.Clear()
             ComboBox4.Items.Clear()
+            rdr.Close()
+            cnn.Dispose()
             Exit Sub
         End If
         With ComboBox4
@@ -950,6 +954,8 @@ Public Class frmDelDataTable
                     FILELOGICAL = rdr("filename")
 
                 End While
+                rdr.Close()
+                Conn.Close()
 
             Else
                 ' An empty database name returns "" without connecting.
