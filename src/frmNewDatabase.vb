@@ -164,8 +164,8 @@ Public Class frmNewDatabase
             Call ExecuteSql("master", StrCreate)
             LoadDataBase()
             ' After creation, TextBox1 shows the paths of the two new files.
-            TextBox1.Text = TextBox3.Text & "\" & TextBox2.Text & "_Data.mdf'"
-            TextBox1.Text = TextBox1.Text & vbCrLf & vbCrLf & TextBox3.Text & "\" & TextBox2.Text & "_log.ldf'"
+            TextBox1.Text = TextBox3.Text & "\" & TextBox2.Text & "_Data.mdf"
+            TextBox1.Text = TextBox1.Text & vbCrLf & vbCrLf & TextBox3.Text & "\" & TextBox2.Text & "_log.ldf"
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -410,8 +410,8 @@ Public Class frmNewDatabase
             TextBox3.Text = .SelectedPath
         End With
         ' This is a preview of the data and log file paths that ButtonXP1 will create.
-        TextBox1.Text = TextBox3.Text & "\" & TextBox2.Text & "_Data.mdf'"
-        TextBox1.Text = TextBox1.Text & vbCrLf & vbCrLf & TextBox3.Text & "\" & TextBox2.Text & "_log.ldf'"
+        TextBox1.Text = TextBox3.Text & "\" & TextBox2.Text & "_Data.mdf"
+        TextBox1.Text = TextBox1.Text & vbCrLf & vbCrLf & TextBox3.Text & "\" & TextBox2.Text & "_log.ldf"
         ButtonXP1.Focus()
 
     End Sub
