@@ -190,9 +190,13 @@ Public Class AccessTests
         Assert.Equal("Hello world", f.Text2.Text)
         ' Delete it.
         Invoke(f, "DeleteButton_Click")
+        ' A serial typed over the shown one renumbers that snippet.
+        f.Text1.Text = "5"
+        Invoke(f, "EditButton_Click")
         t.Stop()
         Assert.Equal(1, f.ds.Tables("TCode").Rows.Count)
         Assert.Equal("Sum", f.ds.Tables("TCode").Rows(0)("FIELD2"))
+        Assert.Equal(5, CInt(f.ds.Tables("TCode").Rows(0)("FIELD1")))
         Assert.Equal(New String() {"حذف بيانات"}, seen.ToArray)
         f.Close()
     End Sub

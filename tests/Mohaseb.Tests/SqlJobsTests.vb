@@ -60,6 +60,8 @@ Public Class SqlJobsTests
     <Fact>
     Public Sub NewFileMakesADatabaseThatLoginListsWithTheSchemaTables()
         Dim name As String = "MOHASEB" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim taken As String = "TAKEN" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        ExecuteSql("master", "CREATE DATABASE [" & taken & "] ON PRIMARY (NAME = N'" & taken & "_Data', FILENAME = N'" & folder & "\" & taken & "_Data.mdf')")
         Dim frm As New frmNewFile
         frm.TextBox2.Text = name
         frm.TextBox3.Text = folder
@@ -78,6 +80,13 @@ Public Class SqlJobsTests
         For Each t As String In {"USERS", "COMPANY", "CABLESCUSTOMSEMPLOYEES", "BASICDATA", "TELEPHONE", "LINES"}
             Assert.Contains(t, tables)
         Next
+
+        ' A name the server already has: the failed CREATE DATABASE is reported, and the schema
+        ' script leaves that database alone.
+        frm.TextBox2.Text = taken
+        Assert.Single(WithWindows(Sub() Invoke(frm, "ButtonXP1_Click")))
+        frm.ComboBox2.SelectedItem = taken
+        Assert.DoesNotContain("USERS", frm.ComboBox3.Items.Cast(Of Object).Select(Function(x) x.ToString))
     End Sub
 
     <Fact>
@@ -116,6 +125,18 @@ Public Class SqlJobsTests
         login.Label3.Text = Path.Combine(folder, "x.mdb")
         login.TEXTBOX1.Text = "ali"
         login.TEXTBOX2.Text = "wrong"
+        seen = WithWindows(Sub() Invoke(login, "OKBUTTON_Click"))
+        Assert.Equal(1, seen.Count)
+        Assert.Contains("كلمة السر", seen(0))
+
+        ' A database name the server hasn't got fills no USERS table, here at the program's start
+        ' when none was filled before: the login is refused too.
+        Module1.ds = New DataSet
+        login = New frmLOGIN
+        login.COMBO1.Text = "NOSUCH" & name
+        login.Label3.Text = Path.Combine(folder, "x.mdb")
+        login.TEXTBOX1.Text = "ali"
+        login.TEXTBOX2.Text = "pw9"
         seen = WithWindows(Sub() Invoke(login, "OKBUTTON_Click"))
         Assert.Equal(1, seen.Count)
         Assert.Contains("كلمة السر", seen(0))

@@ -98,14 +98,15 @@ Public Class SqlScreensTests
 
             ' A script file of GO batches written without ";" runs against the chosen database: an IF
             ' governs only the statement after it, and each ALTER TABLE line is a statement of its own.
+            ' A line typed into the box after the file is opened runs with it.
             Dim script As String = Path.Combine(Folder, "extra.sql")
             File.WriteAllText(script, "IF OBJECT_ID('Extra') IS NOT NULL DROP TABLE Extra" & vbCrLf & "CREATE TABLE Extra (A int)" & vbCrLf & "ALTER TABLE Extra ADD B int" & vbCrLf & "ALTER TABLE Extra ADD C int" & vbCrLf & "GO" & vbCrLf &
                               "INSERT INTO Extra VALUES (7, 0, 1)" & vbCrLf & "INSERT INTO Extra VALUES (8, 0, 1)" & vbCrLf & "GO" & vbCrLf)
             f.OpenFileDialog1.FileName = script
-            f.TextBox1.Text = Module1.ReadTextFromFile(script)
+            f.TextBox1.Text = Module1.ReadTextFromFile(script) & "INSERT INTO Extra VALUES (9, 0, 1)" & vbCrLf
             Pick(f.ComboBox2, "SCRNEW")
             Click(f, "ButtonXP2_Click")
-            Assert.Equal(17, CInt(Query("SCRNEW", "SELECT SUM(A) + SUM(C) FROM Extra").Rows(0)(0)))
+            Assert.Equal(27, CInt(Query("SCRNEW", "SELECT SUM(A) + SUM(C) FROM Extra").Rows(0)(0)))
 
             Pick(f.ComboBox2, "SCRNEW")
             Pick(f.ComboBox3, "Extra")
@@ -248,6 +249,10 @@ Public Class SqlScreensTests
             Assert.Contains("CREATE TABLE", f.TextBox1.Text)
             Assert.Contains("[ID]", f.TextBox1.Text)
             Assert.Contains("[Name]", f.TextBox1.Text)
+            ' The database is gone before the next click: the screen says the script failed.
+            Module1.CloseAllConnection(db, f)
+            Module1.ExecuteSql("master", "DROP DATABASE [" & db & "]")
+            Assert.Contains("فشل البرنامج فى عرض السكربت", Click(f, "BUTTONGenerateScript_Click"))
         Finally
             f.Close()
         End Try
