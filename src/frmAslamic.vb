@@ -10,7 +10,7 @@ Public Class frmAslamic
     ''' KeyPreview is set on the form, so this sees keys before the focused control. Enter is turned
     ''' into Tab to move focus, and Escape closes the window.
     ''' </summary>
-    Private Sub frmbrowsermedia_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmAslamic_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -26,7 +26,7 @@ Public Class frmAslamic
     ''' into the single ProgressBar1 and can all change the caption. Only WebBrowser1 gets
     ''' ScrollBarsEnabled here; the others get it when their page is clicked.
     ''' </summary>
-    Private Sub frmbrowsermedia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAslamic_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If InternetStatus() = True Then
             TABNUMBER = 1
             AddHandler TabControl1.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged

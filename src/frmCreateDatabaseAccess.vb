@@ -81,7 +81,7 @@ Public Class frmCreateDatabaseAccess
         Catch ex As Exception : MessageBox.Show(ex.Message) : End Try
     End Sub
 
-    Private Sub frmNewFileAccess_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCreateDatabaseAccess_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             TextBox3.Text = ""
         Catch ex As Exception : MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) : End Try

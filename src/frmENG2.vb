@@ -4,7 +4,7 @@ Public Class frmENG2
     ''' Enter is turned into Tab so it moves focus to the next control, and Escape closes the
     ''' window.
     ''' </summary>
-    Private Sub frmbrowsermedia_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmENG2_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -20,7 +20,7 @@ Public Class frmENG2
     ''' connection. Otherwise TABNUMBER stays 0, so the toolbar buttons match no case and do
     ''' nothing.
     ''' </summary>
-    Private Sub frmbrowsermedia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmENG2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If RSSModule.InternetStatus() = True Then
             ' 1 matches the designer's SelectedIndex of 0, the first tab.
             TABNUMBER = 1

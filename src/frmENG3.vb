@@ -8,7 +8,7 @@ Public Class frmENG3
     ''' </summary>
     Private TABNUMBER As Integer
 
-    Private Sub frmbrowsermedia_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmENG3_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         ' Errors here are skipped silently, so a failed SendKeys or Close leaves the form as it
         ' was.
         On Error Resume Next
@@ -26,7 +26,7 @@ Public Class frmENG3
     ''' TABNUMBER stays 0, and every toolbar button matches no Case and does nothing until a tab
     ''' page is clicked.
     ''' </summary>
-    Private Sub frmbrowsermedia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmENG3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If InternetStatus() = True Then
             TABNUMBER = 1
             AddHandler TabControl1.SelectedIndexChanged, AddressOf Tabs_SelectedIndexChanged

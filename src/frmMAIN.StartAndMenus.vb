@@ -22,7 +22,7 @@ Partial Public Class frmMAIN
 
     Private WithEvents BS As New BindingSource
 
-    Private Sub frmMY10_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmMAIN_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
         ' Application.Exit (the calculator's File menu, or Mono after an unhandled exception) holds
         ' its list of forms while it closes them, and End in there waits for ever for the
@@ -44,7 +44,7 @@ Partial Public Class frmMAIN
         mykey.Close()
         ' Exits the whole application, not just this form, so every other open screen closes with
         ' it. Application.Exit closes this form again, so this handler must not run twice.
-        RemoveHandler Me.FormClosing, AddressOf frmMY10_FormClosing
+        RemoveHandler Me.FormClosing, AddressOf frmMAIN_FormClosing
         Application.Exit()
         ' frmMAIN runs in frmLOGIN's ShowDialog; under Mono, Exit ends only that inner loop and the
         ' hidden login's loop would keep the process alive, so the program ends here.
@@ -80,7 +80,7 @@ Partial Public Class frmMAIN
         ' Only the keys listed above are marked handled.
         e.Handled = True
     End Sub
-    Private Sub frmMY10_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMAIN_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         Call LoadMyDatabase()
         TBUTTON3.Enabled = True

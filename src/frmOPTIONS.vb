@@ -32,7 +32,7 @@ Public Class frmOPTIONS
             MessageBox.Show(ex.Message)
         End Try
     End Sub
-    Private Sub frmMOHASEBA20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmOPTIONS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' On Error Resume Next skips any failing line, so one missing registry value does not stop
         ' the remaining controls from loading.
         On Error Resume Next

@@ -14,7 +14,7 @@ Public Class frmPROGHELP
     ''' KeyPreview is True in the designer, so this runs for keys pressed in any child control as
     ''' well.
     ''' </summary>
-    Private Sub frmbrowsermedia_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub frmPROGHELP_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         On Error Resume Next
 
         Select Case e.KeyCode
@@ -27,7 +27,7 @@ Public Class frmPROGHELP
         End Select
     End Sub
 
-    Private Sub frmbrowsermedia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmPROGHELP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' All nine tabs start loading at once, so ProgressBar1 may show progress from several
         ' browsers in turn.
         If InternetStatus() = True Then

@@ -9,7 +9,7 @@ Public Class frmPublicLibrary
 	''' KeyPreview is on, so the form sees these keys before the focused control. Enter moves focus
 	''' like Tab, and Escape closes the form.
 	''' </summary>
-	Private Sub frmbrowsermedia_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+	Private Sub frmPublicLibrary_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
 		On Error Resume Next
 		Select Case (e.KeyCode)
 			Case Keys.Enter
@@ -18,7 +18,7 @@ Public Class frmPublicLibrary
 				Me.Close()
 		End Select
 	End Sub
-    Private Sub frmbrowsermedia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPublicLibrary_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If the check fails, no browser is sent anywhere and only the message appears.
         If InternetStatus() = True Then
 			' Starts at 1 because the first tab is selected when the form opens.

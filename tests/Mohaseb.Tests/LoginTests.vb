@@ -55,7 +55,7 @@ Public Class LoginTests
                                If seen Is Nothing OrElse Not seen.Visible Then Return
                                t.Stop()
                                enabled = seen.MAIN1.Enabled And seen.MAIN2.Enabled And seen.MAIN3.Enabled And seen.MAIN4.Enabled And seen.MMAIN5.Enabled And seen.MAINSQL.Enabled And seen.MAIN7.Enabled And seen.ToolStripMenuItem10.Enabled
-                               RemoveHandler seen.FormClosing, CType([Delegate].CreateDelegate(GetType(FormClosingEventHandler), seen, "frmMY10_FormClosing"), FormClosingEventHandler)
+                               RemoveHandler seen.FormClosing, CType([Delegate].CreateDelegate(GetType(FormClosingEventHandler), seen, "frmMAIN_FormClosing"), FormClosingEventHandler)
                                seen.Hide()
                            End Sub
         t.Start()

@@ -34,7 +34,7 @@ Public Class SqlJobsTests
                                    seen.Add(f.GetType().Name & ":" & f.Text)
                                    If look IsNot Nothing Then look(f)
                                    If TypeOf f Is frmMAIN Then
-                                       RemoveHandler f.FormClosing, CType([Delegate].CreateDelegate(GetType(FormClosingEventHandler), f, "frmMY10_FormClosing"), FormClosingEventHandler)
+                                       RemoveHandler f.FormClosing, CType([Delegate].CreateDelegate(GetType(FormClosingEventHandler), f, "frmMAIN_FormClosing"), FormClosingEventHandler)
                                    End If
                                    f.Close()
                                Next
