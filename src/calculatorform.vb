@@ -58,7 +58,7 @@ Public Class calculatorform
                 ' the decimal count.
                 roundedno = CType(sender, Button).Text
                 newnumber = Math.Round(rounder, roundedno)
-                txtdisplay.Text = newnumber
+                txtdisplay.Text = newnumber.ToString(Globalization.CultureInfo.InvariantCulture)
                 lbloperation.Text = "≈"
                 lbloperation.ForeColor = Color.White
                 txtdisplay.ForeColor = Color.Gold
@@ -212,7 +212,7 @@ Public Class calculatorform
             Else
                 ' cleardisplay lets the next digit start a fresh number instead of extending the
                 ' result.
-                txtdisplay.Text = result
+                txtdisplay.Text = result.ToString(Globalization.CultureInfo.InvariantCulture)
                 cleardisplay = True
                 coloredresult()
 
@@ -299,7 +299,7 @@ Public Class calculatorform
     Private Sub BTNEGATE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnegate.Click
         ' Replaces the display with the negated value. cleardisplay makes the next digit start a
         ' new number.
-        txtdisplay.Text = -(Val(txtdisplay.Text))
+        txtdisplay.Text = (-Val(txtdisplay.Text)).ToString(Globalization.CultureInfo.InvariantCulture)
         cleardisplay = True
         txtdisplay.ForeColor = Color.LightSteelBlue
         lbloperation.Text = "+/-"
@@ -314,7 +314,7 @@ Public Class calculatorform
             txtdisplay.ForeColor = Color.LightSteelBlue
             Exit Sub
         Else
-            txtdisplay.Text = 1 / result
+            txtdisplay.Text = (1 / result).ToString(Globalization.CultureInfo.InvariantCulture)
             lbloperation.Text = "1/X"
             cleardisplay = True
             txtdisplay.ForeColor = Color.LightSteelBlue
@@ -348,7 +348,7 @@ Public Class calculatorform
         If iData.GetDataPresent(DataFormats.Text) Then
             ' Only the leading numeric part of the clipboard text is kept. For example, "12abc"
             ' pastes 12 and "abc" pastes 0.
-            txtdisplay.Text = Val(iData.GetData(DataFormats.Text))
+            txtdisplay.Text = Val(iData.GetData(DataFormats.Text)).ToString(Globalization.CultureInfo.InvariantCulture)
             lblstatdisplayer.ForeColor = Color.Lime
             lblstatdisplayer.Text = "clipboard contents pasted"
         End If
@@ -404,7 +404,7 @@ Public Class calculatorform
             Exit Sub
         End If
         If shift = False And m4 <> Val("0") Then
-            txtdisplay.Text = CStr(m4)
+            txtdisplay.Text = m4.ToString(Globalization.CultureInfo.InvariantCulture)
             lblstatdisplayer.Text = "m4 on screen"
             lblstatdisplayer.ForeColor = Color.Lime
             lblm4.ForeColor = Color.Yellow
@@ -449,7 +449,7 @@ Public Class calculatorform
             Exit Sub
         End If
         If shift = False And m3 <> Val("0") Then
-            txtdisplay.Text = CStr(m3)
+            txtdisplay.Text = m3.ToString(Globalization.CultureInfo.InvariantCulture)
             lblstatdisplayer.Text = "m3 on screen"
             lblstatdisplayer.ForeColor = Color.Lime
             lblm3.ForeColor = Color.Yellow
@@ -493,7 +493,7 @@ Public Class calculatorform
             Exit Sub
         End If
         If shift = False And m2 <> Val("0") Then
-            txtdisplay.Text = CStr(m2)
+            txtdisplay.Text = m2.ToString(Globalization.CultureInfo.InvariantCulture)
             lblstatdisplayer.Text = "m2 on screen"
             lblstatdisplayer.ForeColor = Color.Lime
             lblm2.ForeColor = Color.Yellow
@@ -537,7 +537,7 @@ Public Class calculatorform
             Exit Sub
         End If
         If shift = False And m1 <> Val("0") Then
-            txtdisplay.Text = CStr(m1)
+            txtdisplay.Text = m1.ToString(Globalization.CultureInfo.InvariantCulture)
             lblstatdisplayer.Text = "m1 on screen"
             lblstatdisplayer.ForeColor = Color.Lime
             lblm1.ForeColor = Color.Yellow
@@ -816,15 +816,15 @@ Public Class calculatorform
     Private Sub bt2ndroot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt2ndroot.Click
         Dim number As Double
         Try
-            ' Unlike Val, the implicit String-to-Double conversion throws on empty or non-numeric
-            ' text, and the Catch turns that into "invalid input".
-            number = txtdisplay.Text
+            ' Unlike Val, Double.Parse throws on empty or non-numeric text, and the Catch turns that
+            ' into "invalid input".
+            number = Double.Parse(txtdisplay.Text, Globalization.CultureInfo.InvariantCulture)
             If number < 0 Then
                 lblstatdisplayer.Text = "can't get sqr root for negative no!"
                 smallflash()
                 Exit Sub
             End If
-            txtdisplay.Text = number ^ 0.5
+            txtdisplay.Text = (number ^ 0.5).ToString(Globalization.CultureInfo.InvariantCulture)
             lbloperation.Text = "x^1/2"
             txtdisplay.ForeColor = Color.Gold
             lbloperation.ForeColor = Color.White
@@ -840,15 +840,15 @@ Public Class calculatorform
 
     Private Sub bt3rdroot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt3rdroot.Click
         Dim number As Double
-        number = txtdisplay.Text
+        number = Val(txtdisplay.Text)
 
         ' A negative number raised to 1/3 gives NaN, so the sign is taken off, the root taken, and
         ' the sign put back. For example, -8 becomes 8, then 2, then -2.
         If number < 0 Then
-            txtdisplay.Text = number * -1
+            txtdisplay.Text = (number * -1).ToString(Globalization.CultureInfo.InvariantCulture)
             Try
-                txtdisplay.Text = txtdisplay.Text ^ (1 / 3)
-                txtdisplay.Text = txtdisplay.Text * -1
+                txtdisplay.Text = (Val(txtdisplay.Text) ^ (1 / 3)).ToString(Globalization.CultureInfo.InvariantCulture)
+                txtdisplay.Text = (Val(txtdisplay.Text) * -1).ToString(Globalization.CultureInfo.InvariantCulture)
                 lbloperation.Text = "x^1/3"
                 lblstatdisplayer.Text = "3rd root"
                 lbloperation.ForeColor = Color.White
@@ -862,7 +862,7 @@ Public Class calculatorform
             End Try
         Else
             Try
-                txtdisplay.Text = txtdisplay.Text ^ (1 / 3)
+                txtdisplay.Text = (Double.Parse(txtdisplay.Text, Globalization.CultureInfo.InvariantCulture) ^ (1 / 3)).ToString(Globalization.CultureInfo.InvariantCulture)
                 lbloperation.Text = "x^1/3"
                 lbloperation.ForeColor = Color.White
                 lblstatdisplayer.Text = "3rd root"
@@ -885,7 +885,7 @@ Public Class calculatorform
         ' Randomize reseeds from the system timer. Rnd returns a value from 0 up to, but not
         ' including, 1.
         Randomize()
-        txtdisplay.Text = Rnd() * 1
+        txtdisplay.Text = (Rnd() * 1).ToString(Globalization.CultureInfo.InvariantCulture)
         lbloperation.Text = "rnd no."
         lbloperation.ForeColor = Color.White
         lblstatdisplayer.ForeColor = Color.Gold
@@ -902,7 +902,7 @@ Public Class calculatorform
             ln = Val(txtdisplay.Text)
             ' Math.Log is the natural log. 0 gives negative infinity and a negative number gives
             ' NaN. Neither throws, so both reach the display.
-            txtdisplay.Text = Math.Log(ln)  'print log result
+            txtdisplay.Text = Math.Log(ln).ToString(Globalization.CultureInfo.InvariantCulture)  'print log result
             lblstatdisplayer.Text = "number Log"
             lbloperation.ForeColor = Color.White
             lbloperation.Text = "log"
@@ -921,7 +921,7 @@ Public Class calculatorform
         Try
             ln10 = Val(txtdisplay.Text)
             ' Same as btlog: 0 and negative input give infinity or NaN rather than an exception.
-            txtdisplay.Text = Math.Log10(ln10)  'print log10 result
+            txtdisplay.Text = Math.Log10(ln10).ToString(Globalization.CultureInfo.InvariantCulture)  'print log10 result
             lblstatdisplayer.Text = "number Log10"
             lbloperation.ForeColor = Color.White
             lbloperation.Text = "log10"
@@ -962,7 +962,7 @@ Public Class calculatorform
             operand2 = Val(txtdisplay.Text)
             If operand2 <> Val("") Or operand2 <> Val("0") Then
                 percentcalculator = operand1 / operand2 * percentex
-                txtdisplay.Text = CStr(percentcalculator) & " %"
+                txtdisplay.Text = percentcalculator.ToString(Globalization.CultureInfo.InvariantCulture) & " %"
                 lbloperation.Text = "%"
                 lbloperation.ForeColor = Color.White
                 txtdisplay.ForeColor = Color.Gold
@@ -994,7 +994,7 @@ Public Class calculatorform
                     txtdisplay.Clear()
                     Exit Sub
                 Else
-                    txtdisplay.Text = CStr(SquareValue)
+                    txtdisplay.Text = SquareValue.ToString(Globalization.CultureInfo.InvariantCulture)
                     lbloperation.Text = "x^y"
                     lbloperation.ForeColor = Color.White
                     txtdisplay.ForeColor = Color.Gold

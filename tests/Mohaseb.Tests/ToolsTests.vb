@@ -24,6 +24,34 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub CalculatorKeepsFractionsUnderACommaLocaleAndRefusesAnEmptyCubeRoot()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Dim calc As New calculatorform
+            Click(calc, "Digit_Click", calc.bt1)
+            Click(calc, "btperiod_Click")
+            Click(calc, "Digit_Click", calc.bt5)
+            Click(calc, "btadd_Click")
+            Click(calc, "Digit_Click", calc.bt1)
+            Click(calc, "Btequals_Click")
+            Click(calc, "btadd_Click")
+            Click(calc, "Digit_Click", calc.bt1)
+            Click(calc, "Btequals_Click")
+            Assert.Equal("3.5", calc.txtdisplay.Text)
+            calc.txtdisplay.Text = "2.25"
+            Click(calc, "bt2ndroot_Click")
+            Assert.Equal("1.5", calc.txtdisplay.Text)
+            calc.txtdisplay.Clear()
+            Click(calc, "bt3rdroot_Click")
+            Assert.Equal("invalid input", calc.lblstatdisplayer.Text)
+            calc.Dispose()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CalculatorStartupButtonRemovesTheRunEntryWhereThereIsNone()
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Windows\CurrentVersion\Run", False)
         Dim calc As New calculatorform
