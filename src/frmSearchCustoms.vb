@@ -75,6 +75,8 @@ Public Class frmSearchCustoms
                     Module1.FILLCOMBOBOX("CABLESCUSTOMSEMPLOYEES", "CEMP4", combo2)
                 Case Is = "رقم البوليصة"
                     combo2.Enabled = True
+                    DateTimePicker3.Enabled = False
+                    DateTimePicker4.Enabled = False
                     Module1.FILLCOMBOBOX("CABLESCUSTOMSEMPLOYEES", "CEMP9", combo2)
                 Case Is = "رقم الشهادة"
                     combo2.Enabled = True

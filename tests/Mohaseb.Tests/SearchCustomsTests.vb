@@ -134,13 +134,15 @@ Public Class SearchCustomsTests
         Assert.Empty(Shown())
     End Sub
 
-    ' After a choice that turns combo2 off, the bill of lading turns it on again.
+    ' After choices that turn combo2 off, the bill of lading turns it on again and the dates off.
     <Fact>
     Public Sub BillOfLadingAfterShowAllCanBePicked()
         frm.combo1.SelectedItem = "عرض الكل"
         Assert.False(frm.combo2.Enabled)
+        frm.combo1.SelectedItem = "ناريخ الشهادة"
         frm.combo1.SelectedItem = "رقم البوليصة"
         Assert.True(frm.combo2.Enabled)
+        Assert.False(frm.DateTimePicker3.Enabled Or frm.DateTimePicker4.Enabled)
         Assert.Equal(4, frm.combo2.Items.Count)
     End Sub
 
