@@ -30,6 +30,8 @@ Public Class frmBackupAccess
                 ' left by a failed run is deleted first.
                 If File.Exists(path) Then File.Delete(path)
                 dbe.CompactDatabase(TextBox7.Text, path)
+            Else
+                Throw New FileNotFoundException(OldPath)
             End If
             ' Copying back with overwrite replaces the selected database in place, so the source
             ' must not be held open by another process.
@@ -136,6 +138,8 @@ Public Class frmBackupAccess
                 'create backup db 
                 Dim dbe As New DAO.DBEngine
                 dbe.CompactDatabase(OLDFile, CompactedFile)
+            Else
+                Throw New FileNotFoundException(OLDFile)
             End If
 
             For i As Integer = 1 To 5000

@@ -154,6 +154,13 @@ Public Class AccessTests
         Assert.NotEqual(before, IO.File.ReadAllBytes(file))
         Assert.Equal(IO.File.ReadAllBytes(backup), IO.File.ReadAllBytes(file))
         Assert.Equal("استعادة البيانات", seen.Last)
+        ' A database that is no longer there is reported as a failure by the backup and the compaction.
+        b.TextBox7.Text = file & ".gone"
+        Dim failed As List(Of String) = MainWindowTests.ClosingMessageBoxes(Sub()
+                                                                                Invoke(b, "ButtonBACKUP_Click")
+                                                                                Invoke(b, "ButtonCOMPACT_Click")
+                                                                            End Sub)
+        Assert.Equal(New String() {"فشل البرنامج فى انشاء نسخه احتياطيه", "فشل البرنامج فى عملية الضغط"}, failed.ToArray)
         b.Close()
     End Sub
 
