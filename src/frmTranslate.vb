@@ -168,7 +168,7 @@ Public Class frmTranslate
 
         On Error Resume Next
 
-        TextBox1.ClearUndo()
+        TextBox1.Undo()
 
     End Sub
 
