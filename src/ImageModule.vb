@@ -15,7 +15,7 @@ Module ImageModule
     ' Top-left of the image on the printed page.
     Public imgX, imgY As Integer
     ' Levels chosen in frm_Levels; 0 means none applied yet.
-    Public imgRed, imgGreen, imgBlue, imgAlpha As Single
+    Public imgRed, imgGreen, imgBlue, imgAlpha, imgGamma As Single
     ' Set when an editor closes, so the viewer reloads its list.
     Public ReceivedFocus4mEditor As Boolean
 

@@ -16,8 +16,8 @@ Public Class frm_Editor
     Private recH As Integer
 
     Public Sub ExportImage()
-        ' With Resume Next, any failing statement is skipped and the rest still run, for example
-        ' when no image is loaded and Dimg.Image is Nothing.
+        ' With Resume Next, a failing save is skipped and then reported, for example when no
+        ' image is loaded and Dimg.Image is Nothing.
         On Error Resume Next
         Dim dlg As New SaveFileDialog
 
@@ -38,6 +38,7 @@ Public Class frm_Editor
                 Case 4
                     Dimg.Image.Save(dlg.FileName, Imaging.ImageFormat.Png)
             End Select
+            If Err.Number <> 0 Then MessageBox.Show(Err.Description, "Image Factory", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
     End Sub
 
@@ -80,6 +81,7 @@ Public Class frm_Editor
 
         Dim bmpImg As New Bitmap(imgPath4mlvimgs)
         pnldimension.Text = bmpImg.Width.ToString & " x " & bmpImg.Height.ToString
+        bmpImg.Dispose()
 
         pnlCount.Text = imgsCurnCnt
 
@@ -303,8 +305,9 @@ Public Class frm_Editor
             Case 15
                 Dimg.Refresh()
                 If MessageBox.Show("Do you really want to delete " + imgName + " ?", "Image Factory", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                    ' Dimg is cleared and pimg and img are disposed before the delete, because an
+                    ' Dimg's image, pimg and img are disposed before the delete, because an
                     ' image loaded from a file keeps that file locked while it is alive.
+                    Dimg.Image.Dispose()
                     Dimg.Image = Nothing
                     pimg.Dispose()
                     img.Dispose()
@@ -384,6 +387,7 @@ Public Class frm_Editor
         On Error Resume Next
         Dim b As Bitmap = New Bitmap(imgPath4mlvimgs)
         e.Graphics.DrawImage(b, New Point(imgX, imgY))
+        b.Dispose()
         pp.Invalidate()
     End Sub
 
@@ -475,9 +479,9 @@ Public Class frm_Editor
             Dim cm As New Imaging.ColorMatrix(matches)
 
             ia.SetColorMatrix(cm, Imaging.ColorMatrixFlag.Default, Imaging.ColorAdjustType.Bitmap)
-            ' imgAlpha is used both as the alpha factor in the matrix and as the gamma value.
-            ia.SetGamma(imgAlpha, Imaging.ColorAdjustType.Bitmap)
+            ia.SetGamma(imgGamma, Imaging.ColorAdjustType.Bitmap)
             e.Graphics.DrawImage(bmp, New Rectangle(0, 0, Width, Height), 0, 0, Width, Height, GraphicsUnit.Pixel, ia)
+            bmp.Dispose()
         End If
 
         ' MouseButtons is read at paint time, so the selection rectangle shows only while the left

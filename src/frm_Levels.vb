@@ -30,6 +30,7 @@ Public Class frm_Levels
         ' Resizing to the box size (176 by 136) lets the source rectangle below cover the whole
         ' image.
         Dim bmp As System.Drawing.Bitmap = New Bitmap(Somebitmap, New Size(Aimg.Width, Aimg.Height))
+        Somebitmap.Dispose()
         Dim imgAttr As New System.Drawing.Imaging.ImageAttributes
         Dim width As Integer = Aimg.Width
         Dim height As Integer = Aimg.Height
@@ -50,6 +51,7 @@ Public Class frm_Levels
 
         e.Graphics.DrawImage(bmp, New Rectangle(0, 0, width, height), 0, 0, width, height, _
                 GraphicsUnit.Pixel, imgAttr)
+        bmp.Dispose()
     End Sub
 
     Private Sub nudgamma_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudgamma.ValueChanged
@@ -70,6 +72,7 @@ Public Class frm_Levels
         imgRed = CSng(nudR.Value)
         imgBlue = CSng(nudB.Value)
         imgAlpha = CSng(nudalpha.Value)
+        imgGamma = CSng(nudgamma.Value)
         Me.Close()
 
     End Sub
